@@ -1,0 +1,4 @@
+Partial Class Dashboard
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class Dashboard
+    Inherits System.Windows.Forms.Form
+
+
+End Class

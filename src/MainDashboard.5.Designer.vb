@@ -1,0 +1,4 @@
+Partial Class MainDashboard
+    Inherits System.Windows.Forms.Form
+
+End Class

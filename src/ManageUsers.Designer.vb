@@ -1,0 +1,340 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ManageUsers
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim CustomizableEdges41 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges42 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges35 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges36 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges37 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges40 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges43 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges34 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges33 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges38 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges39 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges46 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges45 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges44 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges1 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges2 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges3 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges4 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges5 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges6 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges7 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Dim CustomizableEdges8 As Guna.UI2.WinForms.Suite.CustomizableEdges = New Guna.UI2.WinForms.Suite.CustomizableEdges()
+        Guna2Button1 = New Guna.UI2.WinForms.Guna2Button()
+        searchBy = New Guna.UI2.WinForms.Guna2ComboBox()
+        GroupBox1 = New GroupBox()
+        txtVal = New Guna.UI2.WinForms.Guna2TextBox()
+        Guna2Button4 = New Guna.UI2.WinForms.Guna2Button()
+        Guna2Button2 = New Guna.UI2.WinForms.Guna2Button()
+        GroupBox2 = New GroupBox()
+        Guna2CustomGradientPanel3 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Guna2Button3 = New Guna.UI2.WinForms.Guna2Button()
+        Guna2CustomGradientPanel6 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        DataGridView1 = New DataGridView()
+        Guna2CustomGradientPanel1 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Guna2CustomGradientPanel5 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Guna2HtmlLabel20 = New Guna.UI2.WinForms.Guna2HtmlLabel()
+        Guna2CustomGradientPanel2 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Guna2HtmlLabel1 = New Guna.UI2.WinForms.Guna2HtmlLabel()
+        GroupBox1.SuspendLayout()
+        GroupBox2.SuspendLayout()
+        Guna2CustomGradientPanel3.SuspendLayout()
+        Guna2CustomGradientPanel6.SuspendLayout()
+        CType(DataGridView1, ComponentModel.ISupportInitialize).BeginInit()
+        Guna2CustomGradientPanel1.SuspendLayout()
+        Guna2CustomGradientPanel5.SuspendLayout()
+        Guna2CustomGradientPanel2.SuspendLayout()
+        SuspendLayout()
+        ' 
+        ' Guna2Button1
+        ' 
+        Guna2Button1.CustomizableEdges = CustomizableEdges41
+        Guna2Button1.DisabledState.BorderColor = Color.DarkGray
+        Guna2Button1.DisabledState.CustomBorderColor = Color.DarkGray
+        Guna2Button1.DisabledState.FillColor = Color.FromArgb(CByte(169), CByte(169), CByte(169))
+        Guna2Button1.DisabledState.ForeColor = Color.FromArgb(CByte(141), CByte(141), CByte(141))
+        Guna2Button1.Font = New Font("Segoe UI", 9F, FontStyle.Regular, GraphicsUnit.Point)
+        Guna2Button1.ForeColor = Color.White
+        Guna2Button1.Location = New Point(519, 33)
+        Guna2Button1.Name = "Guna2Button1"
+        Guna2Button1.ShadowDecoration.CustomizableEdges = CustomizableEdges42
+        Guna2Button1.Size = New Size(118, 37)
+        Guna2Button1.TabIndex = 12
+        Guna2Button1.Text = "Search"
+        ' 
+        ' searchBy
+        ' 
+        searchBy.BackColor = Color.Transparent
+        searchBy.CustomizableEdges = CustomizableEdges35
+        searchBy.DrawMode = DrawMode.OwnerDrawFixed
+        searchBy.DropDownStyle = ComboBoxStyle.DropDownList
+        searchBy.FocusedColor = Color.FromArgb(CByte(94), CByte(148), CByte(255))
+        searchBy.FocusedState.BorderColor = Color.FromArgb(CByte(94), CByte(148), CByte(255))
+        searchBy.Font = New Font("Segoe UI", 10F, FontStyle.Regular, GraphicsUnit.Point)
+        searchBy.ForeColor = Color.FromArgb(CByte(68), CByte(88), CByte(112))
+        searchBy.ItemHeight = 20
+        searchBy.Location = New Point(10, 19)
+        searchBy.Name = "searchBy"
+        searchBy.ShadowDecoration.CustomizableEdges = CustomizableEdges36
+        searchBy.Size = New Size(241, 26)
+        searchBy.TabIndex = 4
+        ' 
+        ' GroupBox1
+        ' 
+        GroupBox1.BackColor = Color.Transparent
+        GroupBox1.Controls.Add(searchBy)
+        GroupBox1.Location = New Point(12, 14)
+        GroupBox1.Name = "GroupBox1"
+        GroupBox1.Size = New Size(259, 61)
+        GroupBox1.TabIndex = 14
+        GroupBox1.TabStop = False
+        GroupBox1.Text = "Search By"
+        ' 
+        ' txtVal
+        ' 
+        txtVal.CustomizableEdges = CustomizableEdges37
+        txtVal.DefaultText = ""
+        txtVal.DisabledState.BorderColor = Color.FromArgb(CByte(208), CByte(208), CByte(208))
+        txtVal.DisabledState.FillColor = Color.FromArgb(CByte(226), CByte(226), CByte(226))
+        txtVal.DisabledState.ForeColor = Color.FromArgb(CByte(138), CByte(138), CByte(138))
+        txtVal.DisabledState.PlaceholderForeColor = Color.FromArgb(CByte(138), CByte(138), CByte(138))
+        txtVal.FocusedState.BorderColor = Color.FromArgb(CByte(94), CByte(148), CByte(255))
+        txtVal.Font = New Font("Segoe UI", 9F, FontStyle.Regular, GraphicsUnit.Point)
+        txtVal.HoverState.BorderColor = Color.FromArgb(CByte(94), CByte(148), CByte(255))
+        txtVal.Location = New Point(10, 24)
+        txtVal.Name = "txtVal"
+        txtVal.PasswordChar = ChrW(0)
+        txtVal.PlaceholderText = ""
+        txtVal.SelectedText = ""
+        txtVal.ShadowDecoration.CustomizableEdges = CustomizableEdges40
+        txtVal.Size = New Size(200, 22)
+        txtVal.TabIndex = 7
+        ' 
+        ' Guna2Button4
+        ' 
+        Guna2Button4.CustomizableEdges = CustomizableEdges43
+        Guna2Button4.DisabledState.BorderColor = Color.DarkGray
+        Guna2Button4.DisabledState.CustomBorderColor = Color.DarkGray
+        Guna2Button4.DisabledState.FillColor = Color.FromArgb(CByte(169), CByte(169), CByte(169))
+        Guna2Button4.DisabledState.ForeColor = Color.FromArgb(CByte(141), CByte(141), CByte(141))
+        Guna2Button4.FillColor = Color.FromArgb(CByte(192), CByte(192), CByte(0))
+        Guna2Button4.Font = New Font("Segoe UI", 9F, FontStyle.Regular, GraphicsUnit.Point)
+        Guna2Button4.ForeColor = Color.White
+        Guna2Button4.Location = New Point(898, 33)
+        Guna2Button4.Name = "Guna2Button4"
+        Guna2Button4.ShadowDecoration.CustomizableEdges = CustomizableEdges34
+        Guna2Button4.Size = New Size(110, 37)
+        Guna2Button4.TabIndex = 17
+        Guna2Button4.Text = "Edit Details"
+        ' 
+        ' Guna2Button2
+        ' 
+        Guna2Button2.CustomizableEdges = CustomizableEdges33
+        Guna2Button2.DisabledState.BorderColor = Color.DarkGray
+        Guna2Button2.DisabledState.CustomBorderColor = Color.DarkGray
+        Guna2Button2.DisabledState.FillColor = Color.FromArgb(CByte(169), CByte(169), CByte(169))
+        Guna2Button2.DisabledState.ForeColor = Color.FromArgb(CByte(141), CByte(141), CByte(141))
+        Guna2Button2.FillColor = Color.Green
+        Guna2Button2.Font = New Font("Segoe UI", 9F, FontStyle.Regular, GraphicsUnit.Point)
+        Guna2Button2.ForeColor = Color.White
+        Guna2Button2.Location = New Point(770, 33)
+        Guna2Button2.Name = "Guna2Button2"
+        Guna2Button2.ShadowDecoration.CustomizableEdges = CustomizableEdges38
+        Guna2Button2.Size = New Size(115, 37)
+        Guna2Button2.TabIndex = 16
+        Guna2Button2.Text = "Details"
+        ' 
+        ' GroupBox2
+        ' 
+        GroupBox2.BackColor = Color.Transparent
+        GroupBox2.Controls.Add(txtVal)
+        GroupBox2.Location = New Point(286, 14)
+        GroupBox2.Name = "GroupBox2"
+        GroupBox2.Size = New Size(227, 61)
+        GroupBox2.TabIndex = 15
+        GroupBox2.TabStop = False
+        GroupBox2.Text = "Enter Value"
+        ' 
+        ' Guna2CustomGradientPanel3
+        ' 
+        Guna2CustomGradientPanel3.BorderColor = Color.FromArgb(CByte(64), CByte(64), CByte(64))
+        Guna2CustomGradientPanel3.BorderThickness = 2
+        Guna2CustomGradientPanel3.Controls.Add(Guna2Button4)
+        Guna2CustomGradientPanel3.Controls.Add(Guna2Button2)
+        Guna2CustomGradientPanel3.Controls.Add(GroupBox2)
+        Guna2CustomGradientPanel3.Controls.Add(GroupBox1)
+        Guna2CustomGradientPanel3.Controls.Add(Guna2Button3)
+        Guna2CustomGradientPanel3.Controls.Add(Guna2Button1)
+        Guna2CustomGradientPanel3.CustomizableEdges = CustomizableEdges39
+        Guna2CustomGradientPanel3.Location = New Point(3, 38)
+        Guna2CustomGradientPanel3.Name = "Guna2CustomGradientPanel3"
+        Guna2CustomGradientPanel3.ShadowDecoration.CustomizableEdges = CustomizableEdges46
+        Guna2CustomGradientPanel3.Size = New Size(1022, 91)
+        Guna2CustomGradientPanel3.TabIndex = 4
+        ' 
+        ' Guna2Button3
+        ' 
+        Guna2Button3.CustomizableEdges = CustomizableEdges45
+        Guna2Button3.DisabledState.BorderColor = Color.DarkGray
+        Guna2Button3.DisabledState.CustomBorderColor = Color.DarkGray
+        Guna2Button3.DisabledState.FillColor = Color.FromArgb(CByte(169), CByte(169), CByte(169))
+        Guna2Button3.DisabledState.ForeColor = Color.FromArgb(CByte(141), CByte(141), CByte(141))
+        Guna2Button3.FillColor = Color.Red
+        Guna2Button3.Font = New Font("Segoe UI", 9F, FontStyle.Regular, GraphicsUnit.Point)
+        Guna2Button3.ForeColor = Color.White
+        Guna2Button3.Location = New Point(643, 33)
+        Guna2Button3.Name = "Guna2Button3"
+        Guna2Button3.ShadowDecoration.CustomizableEdges = CustomizableEdges44
+        Guna2Button3.Size = New Size(104, 37)
+        Guna2Button3.TabIndex = 9
+        Guna2Button3.Text = "Close"
+        ' 
+        ' Guna2CustomGradientPanel6
+        ' 
+        Guna2CustomGradientPanel6.Controls.Add(DataGridView1)
+        Guna2CustomGradientPanel6.CustomizableEdges = CustomizableEdges1
+        Guna2CustomGradientPanel6.Location = New Point(4, 163)
+        Guna2CustomGradientPanel6.Name = "Guna2CustomGradientPanel6"
+        Guna2CustomGradientPanel6.ShadowDecoration.CustomizableEdges = CustomizableEdges2
+        Guna2CustomGradientPanel6.Size = New Size(1021, 391)
+        Guna2CustomGradientPanel6.TabIndex = 7
+        ' 
+        ' DataGridView1
+        ' 
+        DataGridView1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridView1.Dock = DockStyle.Fill
+        DataGridView1.Location = New Point(0, 0)
+        DataGridView1.Name = "DataGridView1"
+        DataGridView1.RowTemplate.Height = 25
+        DataGridView1.Size = New Size(1021, 391)
+        DataGridView1.TabIndex = 0
+        ' 
+        ' Guna2CustomGradientPanel1
+        ' 
+        Guna2CustomGradientPanel1.BorderColor = Color.FromArgb(CByte(64), CByte(64), CByte(64))
+        Guna2CustomGradientPanel1.BorderThickness = 2
+        Guna2CustomGradientPanel1.Controls.Add(Guna2CustomGradientPanel6)
+        Guna2CustomGradientPanel1.Controls.Add(Guna2CustomGradientPanel5)
+        Guna2CustomGradientPanel1.Controls.Add(Guna2CustomGradientPanel3)
+        Guna2CustomGradientPanel1.Controls.Add(Guna2CustomGradientPanel2)
+        Guna2CustomGradientPanel1.CustomizableEdges = CustomizableEdges3
+        Guna2CustomGradientPanel1.Location = New Point(12, 12)
+        Guna2CustomGradientPanel1.Name = "Guna2CustomGradientPanel1"
+        Guna2CustomGradientPanel1.ShadowDecoration.CustomizableEdges = CustomizableEdges4
+        Guna2CustomGradientPanel1.Size = New Size(1030, 557)
+        Guna2CustomGradientPanel1.TabIndex = 4
+        ' 
+        ' Guna2CustomGradientPanel5
+        ' 
+        Guna2CustomGradientPanel5.Controls.Add(Guna2HtmlLabel20)
+        Guna2CustomGradientPanel5.CustomizableEdges = CustomizableEdges5
+        Guna2CustomGradientPanel5.FillColor = Color.Green
+        Guna2CustomGradientPanel5.FillColor4 = Color.Green
+        Guna2CustomGradientPanel5.Location = New Point(4, 133)
+        Guna2CustomGradientPanel5.Name = "Guna2CustomGradientPanel5"
+        Guna2CustomGradientPanel5.ShadowDecoration.CustomizableEdges = CustomizableEdges6
+        Guna2CustomGradientPanel5.Size = New Size(1021, 26)
+        Guna2CustomGradientPanel5.TabIndex = 6
+        ' 
+        ' Guna2HtmlLabel20
+        ' 
+        Guna2HtmlLabel20.BackColor = Color.Transparent
+        Guna2HtmlLabel20.Font = New Font("Segoe UI", 10F, FontStyle.Bold, GraphicsUnit.Point)
+        Guna2HtmlLabel20.ForeColor = Color.White
+        Guna2HtmlLabel20.Location = New Point(511, 5)
+        Guna2HtmlLabel20.Name = "Guna2HtmlLabel20"
+        Guna2HtmlLabel20.Size = New Size(33, 19)
+        Guna2HtmlLabel20.TabIndex = 1
+        Guna2HtmlLabel20.Text = "View"
+        ' 
+        ' Guna2CustomGradientPanel2
+        ' 
+        Guna2CustomGradientPanel2.Controls.Add(Guna2HtmlLabel1)
+        Guna2CustomGradientPanel2.CustomizableEdges = CustomizableEdges7
+        Guna2CustomGradientPanel2.FillColor = Color.Green
+        Guna2CustomGradientPanel2.FillColor4 = Color.Green
+        Guna2CustomGradientPanel2.Location = New Point(3, 3)
+        Guna2CustomGradientPanel2.Name = "Guna2CustomGradientPanel2"
+        Guna2CustomGradientPanel2.ShadowDecoration.CustomizableEdges = CustomizableEdges8
+        Guna2CustomGradientPanel2.Size = New Size(1024, 32)
+        Guna2CustomGradientPanel2.TabIndex = 0
+        ' 
+        ' Guna2HtmlLabel1
+        ' 
+        Guna2HtmlLabel1.BackColor = Color.Transparent
+        Guna2HtmlLabel1.Font = New Font("Segoe UI", 10F, FontStyle.Bold, GraphicsUnit.Point)
+        Guna2HtmlLabel1.ForeColor = Color.White
+        Guna2HtmlLabel1.Location = New Point(433, 7)
+        Guna2HtmlLabel1.Name = "Guna2HtmlLabel1"
+        Guna2HtmlLabel1.Size = New Size(89, 19)
+        Guna2HtmlLabel1.TabIndex = 0
+        Guna2HtmlLabel1.Text = "Manage Users"
+        ' 
+        ' ManageUsers
+        ' 
+        AutoScaleDimensions = New SizeF(5F, 12F)
+        AutoScaleMode = AutoScaleMode.Font
+        BackColor = Color.DarkSalmon
+        ClientSize = New Size(1054, 581)
+        Controls.Add(Guna2CustomGradientPanel1)
+        Font = New Font("Segoe UI", 7F, FontStyle.Regular, GraphicsUnit.Point)
+        FormBorderStyle = FormBorderStyle.None
+        Margin = New Padding(2)
+        MinimumSize = New Size(1054, 581)
+        Name = "ManageUsers"
+        StartPosition = FormStartPosition.CenterScreen
+        Text = "ManageUsers"
+        GroupBox1.ResumeLayout(False)
+        GroupBox2.ResumeLayout(False)
+        Guna2CustomGradientPanel3.ResumeLayout(False)
+        Guna2CustomGradientPanel6.ResumeLayout(False)
+        CType(DataGridView1, ComponentModel.ISupportInitialize).EndInit()
+        Guna2CustomGradientPanel1.ResumeLayout(False)
+        Guna2CustomGradientPanel5.ResumeLayout(False)
+        Guna2CustomGradientPanel5.PerformLayout()
+        Guna2CustomGradientPanel2.ResumeLayout(False)
+        Guna2CustomGradientPanel2.PerformLayout()
+        ResumeLayout(False)
+    End Sub
+
+    Friend WithEvents Guna2Button1 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents searchBy As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents txtVal As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents Guna2Button4 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Guna2Button2 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Guna2CustomGradientPanel3 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2Button3 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Guna2CustomGradientPanel6 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents Guna2CustomGradientPanel1 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2CustomGradientPanel5 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2HtmlLabel20 As Guna.UI2.WinForms.Guna2HtmlLabel
+    Friend WithEvents Guna2CustomGradientPanel2 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2HtmlLabel1 As Guna.UI2.WinForms.Guna2HtmlLabel
+End Class

@@ -1,0 +1,4 @@
+Partial Class MemberEntry
+    Inherits System.Windows.Forms.Form
+
+End Class
