@@ -260,7 +260,7 @@ Public Class ApiHost
         type = "image/png"
         If name <> "" Then
             Dim file = _store.ImagePath(name)
-            If IO.File.Exists(file) Then
+            If IO.File.Exists(file) AndAlso New IO.FileInfo(file).Length > 0 Then
                 Select Case IO.Path.GetExtension(file).ToLowerInvariant()
                     Case ".jpg", ".jpeg" : type = "image/jpeg"
                     Case ".gif" : type = "image/gif"
