@@ -176,7 +176,7 @@ Partial Public Class MainDashboard
     End Sub
 
     Private Sub EmployeeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmployeeToolStripMenuItem.Click
-        MemberJoiningApproval.Show()
+        MemberJoiningReport.Show()
     End Sub
 
     Private Sub MemberEntryValidationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MemberEntryValidationToolStripMenuItem.Click

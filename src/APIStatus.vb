@@ -1,0 +1,2 @@
+Public Class APIStatus
+End Class

@@ -1,0 +1,2 @@
+Public Class AccountAutoInterest
+End Class

@@ -1,0 +1,2 @@
+Public Class BackupDownload
+End Class

@@ -1,0 +1,2 @@
+Public Class IncentiveChart
+End Class

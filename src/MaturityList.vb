@@ -1,0 +1,2 @@
+Public Class MaturityList
+End Class

@@ -1,0 +1,2 @@
+Public Class MemberSearch
+End Class

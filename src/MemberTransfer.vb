@@ -1,0 +1,2 @@
+Public Class MemberTransfer
+End Class

@@ -1,0 +1,3 @@
+Public Class PolicyEdit
+    Public value As String
+End Class

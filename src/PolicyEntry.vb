@@ -1,0 +1,2 @@
+Public Class PolicyEntry
+End Class

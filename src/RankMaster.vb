@@ -1,0 +1,2 @@
+Public Class RankMaster
+End Class

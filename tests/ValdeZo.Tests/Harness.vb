@@ -1,0 +1,117 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+Imports ApiServer
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A fresh API stand-in on a free loopback port with a new data file, and GLobalData pointed at
+''' it the way the program's start does.
+''' </summary>
+Public Class Api
+    Implements IDisposable
+
+    Public ReadOnly Host As ApiHost
+    Public ReadOnly Root As String
+    Public ReadOnly Folder As String
+
+    Public Sub New()
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Folder = Path.Combine(Path.GetTempPath(), "valdezo-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
+        Host = New ApiHost(port, Path.Combine(Folder, "data.json"))
+        Host.Start()
+        Root = "http://127.0.0.1:" & port
+        ValdeZo.My.MyApplication.UseApiRoot(Root)
+    End Sub
+
+    ''' <summary>Rows of a table of the stand-in's data.</summary>
+    Public Function Rows(table As String) As List(Of JObject)
+        Return Host.Store.Rows(table)
+    End Function
+
+    ''' <summary>Logs in the way Login does, which fills GLobalData, and closes the forms it opened.</summary>
+    Public Async Function LoginAs(email As String, password As String) As Task(Of Boolean)
+        Dim login As New ValdeZo.Login()
+        Dim ok = Await login.LoginAsync(GLobalData.APP_API, email, password)
+        Return ok
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' Runs a test's body on its own thread with a WinForms message loop, as the program runs, so the
+''' forms' awaits resume. Message boxes are read and answered by a timer in their modal loop.
+''' </summary>
+Public Class Ui
+    Public Shared ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to the next boxes (Yes answers a confirmation).</summary>
+    Public Shared Answer As DialogResult = DialogResult.Yes
+
+    Public Shared Sub Run(body As Func(Of Task), Optional seconds As Integer = 90)
+        Messages.Clear()
+        Answer = DialogResult.Yes
+        Dim err As Exception = Nothing
+        Dim th As New Thread(
+            Sub()
+                Dim sc As New WindowsFormsSynchronizationContext()
+                SynchronizationContext.SetSynchronizationContext(sc)
+                Dim ctx As New ApplicationContext()
+                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler boxes.Tick, Sub() AnswerBoxes()
+                boxes.Start()
+                sc.Post(Async Sub(s)
+                            Try
+                                Await body()
+                            Catch ex As Exception
+                                err = ex
+                            Finally
+                                boxes.Stop()
+                                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                    f.Dispose()
+                                Next
+                                ctx.ExitThread()
+                            End Try
+                        End Sub, Nothing)
+                Application.Run(ctx)
+            End Sub)
+        th.SetApartmentState(ApartmentState.STA)
+        th.IsBackground = True
+        th.Start()
+        If Not th.Join(TimeSpan.FromSeconds(seconds)) Then Throw New TimeoutException("the test's forms did not finish in " & seconds & " s; messages: " & String.Join(" | ", Messages))
+        If err IsNot Nothing Then Throw New Exception(err.Message & " (messages: " & String.Join(" | ", Messages) & ")", err)
+    End Sub
+
+    Private Shared Sub AnswerBoxes()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Waits, pumping the loop, until the condition holds (the forms' handlers don't return their tasks).</summary>
+    Public Shared Async Function Until(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Task
+        Dim stopAt = DateTime.Now.AddSeconds(seconds)
+        While Not condition()
+            If DateTime.Now > stopAt Then Throw New TimeoutException("condition not met; messages: " & String.Join(" | ", Messages))
+            Await Task.Delay(50)
+        End While
+    End Function
+
+    ''' <summary>The last message box's text.</summary>
+    Public Shared Function LastMessage() As String
+        Return If(Messages.Count = 0, Nothing, Messages(Messages.Count - 1))
+    End Function
+End Class
