@@ -258,7 +258,7 @@ Partial Public Class Dashboard
     End Sub
 
     Private Sub Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Form.ActiveForm.Text = MyConfig.GLobalData.APP_NAME
+        Me.Text = MyConfig.GLobalData.APP_NAME
         ' APP_VER is shown with a leading "v", e.g. "v" + "2.1" gives "v2.1".
         software_version.Text = "v" + MyConfig.GLobalData.APP_VER
 
