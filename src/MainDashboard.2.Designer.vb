@@ -38,6 +38,12 @@ Partial Public Class MainDashboard
         Me.CapitalManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShareManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BankMasterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CompanyInvestmentDipositToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CompanyInvestmentWithdrawlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MemberClosureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SavingsAccountTransactionApprovalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InterestMasterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MemberAssociateTransferToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CompanyDirectorRegisterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.ManageUsersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -275,7 +281,7 @@ Partial Public Class MainDashboard
         '
         'TestToolStripMenuItem
         '
-        Me.TestToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Test2ToolStripMenuItem, Me.CapitalManagementToolStripMenuItem, Me.ShareManagementToolStripMenuItem, Me.BankMasterToolStripMenuItem, Me.CompanyDirectorRegisterToolStripMenuItem, Me.ToolStripSeparator4, Me.ManageUsersToolStripMenuItem, Me.MemberEntryValidationToolStripMenuItem, Me.InternalMessagesToolStripMenuItem, Me.ToolStripSeparator3, Me.LogoutAccountToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.TestToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Test2ToolStripMenuItem, Me.CapitalManagementToolStripMenuItem, Me.ShareManagementToolStripMenuItem, Me.BankMasterToolStripMenuItem, Me.CompanyDirectorRegisterToolStripMenuItem, Me.CompanyInvestmentDipositToolStripMenuItem, Me.CompanyInvestmentWithdrawlToolStripMenuItem, Me.ToolStripSeparator4, Me.ManageUsersToolStripMenuItem, Me.MemberEntryValidationToolStripMenuItem, Me.InternalMessagesToolStripMenuItem, Me.ToolStripSeparator3, Me.LogoutAccountToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
         Me.TestToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
         Me.TestToolStripMenuItem.Text = "Admin"
@@ -309,6 +315,18 @@ Partial Public Class MainDashboard
         Me.CompanyDirectorRegisterToolStripMenuItem.Name = "CompanyDirectorRegisterToolStripMenuItem"
         Me.CompanyDirectorRegisterToolStripMenuItem.Size = New System.Drawing.Size(226, 22)
         Me.CompanyDirectorRegisterToolStripMenuItem.Text = "Company Director Register"
+        '
+        'CompanyInvestmentDipositToolStripMenuItem
+        '
+        Me.CompanyInvestmentDipositToolStripMenuItem.Name = "CompanyInvestmentDipositToolStripMenuItem"
+        Me.CompanyInvestmentDipositToolStripMenuItem.Size = New System.Drawing.Size(226, 22)
+        Me.CompanyInvestmentDipositToolStripMenuItem.Text = "Company Investment Deposit"
+        '
+        'CompanyInvestmentWithdrawlToolStripMenuItem
+        '
+        Me.CompanyInvestmentWithdrawlToolStripMenuItem.Name = "CompanyInvestmentWithdrawlToolStripMenuItem"
+        Me.CompanyInvestmentWithdrawlToolStripMenuItem.Size = New System.Drawing.Size(226, 22)
+        Me.CompanyInvestmentWithdrawlToolStripMenuItem.Text = "Company Investment Withdrawal"
         '
         'ToolStripSeparator4
         '
@@ -356,7 +374,7 @@ Partial Public Class MainDashboard
         '
         'MasterToolStripMenuItem
         '
-        Me.MasterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BranchMasterToolStripMenuItem, Me.StateMasterToolStripMenuItem, Me.BankMasterToolStripMenuItem1, Me.ToolStripSeparator8, Me.MaturityMasterToolStripMenuItem, Me.LoanMasterToolStripMenuItem, Me.GroupLoanMasterToolStripMenuItem1, Me.ToolStripSeparator9, Me.ToolStripMenuItem4, Me.IncentiveMasterToolStripMenuItem})
+        Me.MasterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BranchMasterToolStripMenuItem, Me.StateMasterToolStripMenuItem, Me.BankMasterToolStripMenuItem1, Me.ToolStripSeparator8, Me.MaturityMasterToolStripMenuItem, Me.LoanMasterToolStripMenuItem, Me.GroupLoanMasterToolStripMenuItem1, Me.ToolStripSeparator9, Me.ToolStripMenuItem4, Me.IncentiveMasterToolStripMenuItem, Me.InterestMasterToolStripMenuItem})
         Me.MasterToolStripMenuItem.Name = "MasterToolStripMenuItem"
         Me.MasterToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
         Me.MasterToolStripMenuItem.Text = "Master"
@@ -419,9 +437,15 @@ Partial Public Class MainDashboard
         Me.IncentiveMasterToolStripMenuItem.Size = New System.Drawing.Size(175, 22)
         Me.IncentiveMasterToolStripMenuItem.Text = "Incentive Master"
         '
+        'InterestMasterToolStripMenuItem
+        '
+        Me.InterestMasterToolStripMenuItem.Name = "InterestMasterToolStripMenuItem"
+        Me.InterestMasterToolStripMenuItem.Size = New System.Drawing.Size(175, 22)
+        Me.InterestMasterToolStripMenuItem.Text = "Interest Master"
+        '
         'MemberToolStripMenuItem
         '
-        Me.MemberToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MemberEntryToolStripMenuItem, Me.MemberSearchToolStripMenuItem, Me.MemberJoiningReportToolStripMenuItem, Me.ToolStripSeparator6, Me.AssociateChainToolStripMenuItem, Me.ToolStripSeparator7, Me.MemberAssociateDownLineToolStripMenuItem, Me.MemberAssociateRankPromotionToolStripMenuItem})
+        Me.MemberToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MemberEntryToolStripMenuItem, Me.MemberSearchToolStripMenuItem, Me.MemberJoiningReportToolStripMenuItem, Me.ToolStripSeparator6, Me.AssociateChainToolStripMenuItem, Me.ToolStripSeparator7, Me.MemberAssociateDownLineToolStripMenuItem, Me.MemberAssociateTransferToolStripMenuItem, Me.MemberAssociateRankPromotionToolStripMenuItem, Me.MemberClosureToolStripMenuItem})
         Me.MemberToolStripMenuItem.Name = "MemberToolStripMenuItem"
         Me.MemberToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
         Me.MemberToolStripMenuItem.Text = "Member"
@@ -468,11 +492,23 @@ Partial Public Class MainDashboard
         Me.MemberAssociateDownLineToolStripMenuItem.Size = New System.Drawing.Size(208, 22)
         Me.MemberAssociateDownLineToolStripMenuItem.Text = "Member Down line"
         '
+        'MemberAssociateTransferToolStripMenuItem
+        '
+        Me.MemberAssociateTransferToolStripMenuItem.Name = "MemberAssociateTransferToolStripMenuItem"
+        Me.MemberAssociateTransferToolStripMenuItem.Size = New System.Drawing.Size(208, 22)
+        Me.MemberAssociateTransferToolStripMenuItem.Text = "Member / Associate Transfer"
+        '
         'MemberAssociateRankPromotionToolStripMenuItem
         '
         Me.MemberAssociateRankPromotionToolStripMenuItem.Name = "MemberAssociateRankPromotionToolStripMenuItem"
         Me.MemberAssociateRankPromotionToolStripMenuItem.Size = New System.Drawing.Size(208, 22)
         Me.MemberAssociateRankPromotionToolStripMenuItem.Text = "Member Rank Promotion"
+        '
+        'MemberClosureToolStripMenuItem
+        '
+        Me.MemberClosureToolStripMenuItem.Name = "MemberClosureToolStripMenuItem"
+        Me.MemberClosureToolStripMenuItem.Size = New System.Drawing.Size(208, 22)
+        Me.MemberClosureToolStripMenuItem.Text = "Member Closure"
         '
         'ExecutivesToolStripMenuItem
         '
@@ -708,7 +744,7 @@ Partial Public Class MainDashboard
         '
         'ApprovalToolStripMenuItem
         '
-        Me.ApprovalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeeToolStripMenuItem, Me.MemberDocumentsApprovalToolStripMenuItem, Me.ToolStripSeparator19, Me.SavingsAccountApprovalToolStripMenuItem, Me.ToolStripSeparator18, Me.LoanApprovalToolStripMenuItem1, Me.GroupToolStripMenuItem})
+        Me.ApprovalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeeToolStripMenuItem, Me.MemberDocumentsApprovalToolStripMenuItem, Me.ToolStripSeparator19, Me.SavingsAccountApprovalToolStripMenuItem, Me.SavingsAccountTransactionApprovalToolStripMenuItem, Me.ToolStripSeparator18, Me.LoanApprovalToolStripMenuItem1, Me.GroupToolStripMenuItem})
         Me.ApprovalToolStripMenuItem.Name = "ApprovalToolStripMenuItem"
         Me.ApprovalToolStripMenuItem.Size = New System.Drawing.Size(67, 20)
         Me.ApprovalToolStripMenuItem.Text = "Approval"
@@ -735,6 +771,12 @@ Partial Public Class MainDashboard
         Me.SavingsAccountApprovalToolStripMenuItem.Name = "SavingsAccountApprovalToolStripMenuItem"
         Me.SavingsAccountApprovalToolStripMenuItem.Size = New System.Drawing.Size(234, 22)
         Me.SavingsAccountApprovalToolStripMenuItem.Text = "Savings Account Approval"
+        '
+        'SavingsAccountTransactionApprovalToolStripMenuItem
+        '
+        Me.SavingsAccountTransactionApprovalToolStripMenuItem.Name = "SavingsAccountTransactionApprovalToolStripMenuItem"
+        Me.SavingsAccountTransactionApprovalToolStripMenuItem.Size = New System.Drawing.Size(234, 22)
+        Me.SavingsAccountTransactionApprovalToolStripMenuItem.Text = "Savings Account Transaction Approval"
         '
         'ToolStripSeparator18
         '

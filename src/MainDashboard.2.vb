@@ -150,11 +150,11 @@ Partial Public Class MainDashboard
     End Sub
 
 
-    Private Sub CompanyInvestmentDipositToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CompanyInvestmentDipositToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompanyInvestmentDipositToolStripMenuItem.Click
         CompanyInvestmentDiposit.Show()
     End Sub
 
-    Private Sub CompanyInvestmentWithdrawlToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CompanyInvestmentWithdrawlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompanyInvestmentWithdrawlToolStripMenuItem.Click
         CompanyInvestmentWithdrawl.Show()
     End Sub
 
@@ -187,7 +187,7 @@ Partial Public Class MainDashboard
         MemberSearch.Show()
     End Sub
 
-    Private Sub MemberClosureToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MemberClosureToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MemberClosureToolStripMenuItem.Click
         MemberClosure.Show()
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class MainDashboard
         BankAccountSearch.Show()
     End Sub
 
-    Private Sub SavingsAccountTransactionApprovalToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SavingsAccountTransactionApprovalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SavingsAccountTransactionApprovalToolStripMenuItem.Click
         BankAccountTransactionApproval.Show()
     End Sub
 
@@ -336,7 +336,7 @@ Partial Public Class MainDashboard
         ManageUsers.Show()
     End Sub
 
-    Private Sub MemberAssociateTransferToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MemberAssociateTransferToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MemberAssociateTransferToolStripMenuItem.Click
         MemberTransfer.Show()
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class MainDashboard
         ExecutiveActiveList.Show()
     End Sub
 
-    Private Sub InterestMasterToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub InterestMasterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InterestMasterToolStripMenuItem.Click
         InterestMaster.Show()
     End Sub
 
