@@ -19,17 +19,161 @@ Partial Class RankMaster
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
+        Me.Guna2CustomGradientPanel1 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Me.Guna2CustomGradientPanel2 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Me.Guna2HtmlLabel1 = New Guna.UI2.WinForms.Guna2HtmlLabel()
+        Me.Guna2CustomGradientPanel3 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Me.GroupBox_rtitle = New System.Windows.Forms.GroupBox()
+        Me.rtitle = New Guna.UI2.WinForms.Guna2TextBox()
+        Me.save = New Guna.UI2.WinForms.Guna2Button()
+        Me.Guna2Button3 = New Guna.UI2.WinForms.Guna2Button()
+        Me.Guna2CustomGradientPanel6 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Guna2CustomGradientPanel1.SuspendLayout()
+        Me.Guna2CustomGradientPanel2.SuspendLayout()
+        Me.Guna2CustomGradientPanel3.SuspendLayout()
+        Me.GroupBox_rtitle.SuspendLayout()
+        Me.Guna2CustomGradientPanel6.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'Guna2CustomGradientPanel1
+        '
+        Me.Guna2CustomGradientPanel1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Guna2CustomGradientPanel1.BorderThickness = 2
+        Me.Guna2CustomGradientPanel1.Controls.Add(Me.Guna2CustomGradientPanel2)
+        Me.Guna2CustomGradientPanel1.Controls.Add(Me.Guna2CustomGradientPanel3)
+        Me.Guna2CustomGradientPanel1.Controls.Add(Me.Guna2CustomGradientPanel6)
+        Me.Guna2CustomGradientPanel1.Location = New System.Drawing.Point(12, 12)
+        Me.Guna2CustomGradientPanel1.Name = "Guna2CustomGradientPanel1"
+        Me.Guna2CustomGradientPanel1.Size = New System.Drawing.Size(1030, 557)
+        Me.Guna2CustomGradientPanel1.TabIndex = 0
+        '
+        'Guna2CustomGradientPanel2
+        '
+        Me.Guna2CustomGradientPanel2.FillColor = System.Drawing.Color.Green
+        Me.Guna2CustomGradientPanel2.FillColor4 = System.Drawing.Color.Green
+        Me.Guna2CustomGradientPanel2.Controls.Add(Me.Guna2HtmlLabel1)
+        Me.Guna2CustomGradientPanel2.Location = New System.Drawing.Point(3, 3)
+        Me.Guna2CustomGradientPanel2.Name = "Guna2CustomGradientPanel2"
+        Me.Guna2CustomGradientPanel2.Size = New System.Drawing.Size(1024, 32)
+        Me.Guna2CustomGradientPanel2.TabIndex = 1
+        '
+        'Guna2HtmlLabel1
+        '
+        Me.Guna2HtmlLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.Guna2HtmlLabel1.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
+        Me.Guna2HtmlLabel1.ForeColor = System.Drawing.Color.White
+        Me.Guna2HtmlLabel1.Location = New System.Drawing.Point(440, 5)
+        Me.Guna2HtmlLabel1.Name = "Guna2HtmlLabel1"
+        Me.Guna2HtmlLabel1.Size = New System.Drawing.Size(140, 19)
+        Me.Guna2HtmlLabel1.TabIndex = 2
+        Me.Guna2HtmlLabel1.Text = "Rank Master"
+        '
+        'Guna2CustomGradientPanel3
+        '
+        Me.Guna2CustomGradientPanel3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Guna2CustomGradientPanel3.BorderThickness = 2
+        Me.Guna2CustomGradientPanel3.Controls.Add(Me.GroupBox_rtitle)
+        Me.Guna2CustomGradientPanel3.Controls.Add(Me.save)
+        Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2Button3)
+        Me.Guna2CustomGradientPanel3.Location = New System.Drawing.Point(3, 38)
+        Me.Guna2CustomGradientPanel3.Name = "Guna2CustomGradientPanel3"
+        Me.Guna2CustomGradientPanel3.Size = New System.Drawing.Size(1022, 91)
+        Me.Guna2CustomGradientPanel3.TabIndex = 3
+        '
+        'GroupBox_rtitle
+        '
+        Me.GroupBox_rtitle.BackColor = System.Drawing.Color.Transparent
+        Me.GroupBox_rtitle.Controls.Add(Me.rtitle)
+        Me.GroupBox_rtitle.Location = New System.Drawing.Point(22, 10)
+        Me.GroupBox_rtitle.Name = "GroupBox_rtitle"
+        Me.GroupBox_rtitle.Size = New System.Drawing.Size(450, 66)
+        Me.GroupBox_rtitle.TabIndex = 4
+        Me.GroupBox_rtitle.TabStop = False
+        Me.GroupBox_rtitle.Text = "Enter Rank Title"
+        '
+        'rtitle
+        '
+        Me.rtitle.DefaultText = ""
+        Me.rtitle.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.rtitle.Location = New System.Drawing.Point(10, 22)
+        Me.rtitle.Name = "rtitle"
+        Me.rtitle.Size = New System.Drawing.Size(430, 30)
+        Me.rtitle.TabIndex = 5
+        '
+        'save
+        '
+        Me.save.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.save.ForeColor = System.Drawing.Color.White
+        Me.save.Location = New System.Drawing.Point(519, 33)
+        Me.save.Name = "save"
+        Me.save.Size = New System.Drawing.Size(118, 37)
+        Me.save.TabIndex = 6
+        Me.save.Text = "Save"
+        '
+        'Guna2Button3
+        '
+        Me.Guna2Button3.FillColor = System.Drawing.Color.Red
+        Me.Guna2Button3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.Guna2Button3.ForeColor = System.Drawing.Color.White
+        Me.Guna2Button3.Location = New System.Drawing.Point(655, 33)
+        Me.Guna2Button3.Name = "Guna2Button3"
+        Me.Guna2Button3.Size = New System.Drawing.Size(104, 37)
+        Me.Guna2Button3.TabIndex = 7
+        Me.Guna2Button3.Text = "Close"
+        '
+        'Guna2CustomGradientPanel6
+        '
+        Me.Guna2CustomGradientPanel6.Controls.Add(Me.DataGridView1)
+        Me.Guna2CustomGradientPanel6.Location = New System.Drawing.Point(4, 133)
+        Me.Guna2CustomGradientPanel6.Name = "Guna2CustomGradientPanel6"
+        Me.Guna2CustomGradientPanel6.Size = New System.Drawing.Size(1021, 420)
+        Me.Guna2CustomGradientPanel6.TabIndex = 8
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowTemplate.Height = 25
+        Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(1021, 420)
+        Me.DataGridView1.TabIndex = 9
         '
         'RankMaster
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(5.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 450)
+        Me.BackColor = System.Drawing.Color.DarkSalmon
+        Me.ClientSize = New System.Drawing.Size(1054, 581)
+        Me.Controls.Add(Me.Guna2CustomGradientPanel1)
+        Me.Font = New System.Drawing.Font("Segoe UI", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.MinimumSize = New System.Drawing.Size(1054, 581)
         Me.Name = "RankMaster"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Rank Master"
+        Me.Guna2CustomGradientPanel1.ResumeLayout(False)
+        Me.Guna2CustomGradientPanel2.ResumeLayout(False)
+        Me.Guna2CustomGradientPanel3.ResumeLayout(False)
+        Me.GroupBox_rtitle.ResumeLayout(False)
+        Me.Guna2CustomGradientPanel6.ResumeLayout(False)
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Guna2CustomGradientPanel1 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2CustomGradientPanel2 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Guna2HtmlLabel1 As Guna.UI2.WinForms.Guna2HtmlLabel
+    Friend WithEvents Guna2CustomGradientPanel3 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents GroupBox_rtitle As GroupBox
+    Friend WithEvents rtitle As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents save As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Guna2Button3 As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents Guna2CustomGradientPanel6 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents DataGridView1 As DataGridView
 End Class
