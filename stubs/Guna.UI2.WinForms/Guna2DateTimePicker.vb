@@ -17,6 +17,26 @@ Namespace Global.Guna.UI2.WinForms
             Format = DateTimePickerFormat.Long
         End Sub
 
+        ''' <summary>
+        ''' The shown date. Mono leaves Text empty until the window exists (the framework does not),
+        ''' so until then it is the Value in the picker's format.
+        ''' </summary>
+        Public Overrides Property Text As String
+            Get
+                If IsHandleCreated Then Return MyBase.Text
+                Dim f = Globalization.CultureInfo.CurrentCulture.DateTimeFormat
+                Select Case Format
+                    Case DateTimePickerFormat.Long : Return Value.ToString(f.LongDatePattern)
+                    Case DateTimePickerFormat.Short : Return Value.ToString(f.ShortDatePattern)
+                    Case DateTimePickerFormat.Time : Return Value.ToString(f.LongTimePattern)
+                    Case Else : Return Value.ToString(If(String.IsNullOrEmpty(CustomFormat), f.LongDatePattern, CustomFormat))
+                End Select
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         ''' <summary>The picker's background (its BackColor).</summary>
         Public Property FillColor As Color
             Get
