@@ -49,46 +49,66 @@ Public Class Api
 End Class
 
 ''' <summary>
-''' Runs a test's body on its own thread with a WinForms message loop, as the program runs, so the
-''' forms' awaits resume. Message boxes are read and answered by a timer in their modal loop.
+''' Runs a test's body on one WinForms thread with a message loop, as the program runs, so the
+''' forms' awaits resume (Mono's WinForms keeps to one UI thread). Message boxes are read and
+''' answered by a timer in their modal loop.
 ''' </summary>
 Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to the next boxes (Yes answers a confirmation).</summary>
     Public Shared Answer As DialogResult = DialogResult.Yes
 
-    Public Shared Sub Run(body As Func(Of Task), Optional seconds As Integer = 90)
-        Messages.Clear()
-        Answer = DialogResult.Yes
-        Dim err As Exception = Nothing
-        Dim th As New Thread(
+    Private Shared uiThread As Thread
+    Private Shared uiContext As SynchronizationContext
+
+    Private Shared Sub EnsureThread()
+        If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
+        Dim ready As New ManualResetEventSlim()
+        uiThread = New Thread(
             Sub()
-                Dim sc As New WindowsFormsSynchronizationContext()
-                SynchronizationContext.SetSynchronizationContext(sc)
-                Dim ctx As New ApplicationContext()
+                uiContext = New WindowsFormsSynchronizationContext()
+                SynchronizationContext.SetSynchronizationContext(uiContext)
                 Dim boxes As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler boxes.Tick, Sub() AnswerBoxes()
                 boxes.Start()
-                sc.Post(Async Sub(s)
-                            Try
-                                Await body()
-                            Catch ex As Exception
-                                err = ex
-                            Finally
-                                boxes.Stop()
-                                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                    f.Dispose()
-                                Next
-                                ctx.ExitThread()
-                            End Try
-                        End Sub, Nothing)
-                Application.Run(ctx)
+                ready.Set()
+                Application.Run()
             End Sub)
-        th.SetApartmentState(ApartmentState.STA)
-        th.IsBackground = True
-        th.Start()
-        If Not th.Join(TimeSpan.FromSeconds(seconds)) Then Throw New TimeoutException("the test's forms did not finish in " & seconds & " s; messages: " & String.Join(" | ", Messages))
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+        ready.Wait()
+    End Sub
+
+    Public Shared Sub Run(body As Func(Of Task), Optional seconds As Integer = 90)
+        EnsureThread()
+        Messages.Clear()
+        Answer = DialogResult.Yes
+        Dim err As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        uiContext.Post(Async Sub(s)
+                           Try
+                               Await body()
+                           Catch ex As Exception
+                               err = ex
+                           Finally
+                               CloseForms()
+                               done.Set()
+                           End Try
+                       End Sub, Nothing)
+        If Not done.Wait(TimeSpan.FromSeconds(seconds)) Then Throw New TimeoutException("the test's forms did not finish in " & seconds & " s; messages: " & String.Join(" | ", Messages))
         If err IsNot Nothing Then Throw New Exception(err.Message & " (messages: " & String.Join(" | ", Messages) & ")", err)
+    End Sub
+
+    ''' <summary>Closes every form and drops the default instances, so the next test starts afresh.</summary>
+    Private Shared Sub CloseForms()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Dim forms = ValdeZo.My.MyProject.Forms
+        For Each p In forms.GetType().GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) AndAlso p.CanWrite Then p.SetValue(forms, Nothing)
+        Next
     End Sub
 
     Private Shared Sub AnswerBoxes()
