@@ -24,9 +24,9 @@ Partial Public Class Dashboard
     ''' Shared by Ctrl+Alt+L, both logout menu items and Guna2Button1.
     ''' </summary>
     Sub logoutFunc()
-        ' Hides whichever form has focus, then Restart closes this instance and starts a new one,
-        ' which brings the user back to the start of the app.
-        Form.ActiveForm.Hide()
+        ' Hides this form, then Restart closes this instance and starts a new one, which brings
+        ' the user back to the start of the app.
+        Me.Hide()
         Application.Restart()
     End Sub
 

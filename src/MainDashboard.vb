@@ -13,7 +13,7 @@ Partial Public Class MainDashboard
     Sub logoutFunc()
         ' Hiding first takes the window off screen right away, before Restart closes the forms and
         ' relaunches the program at its start.
-        ActiveForm.Hide()
+        Me.Hide()
         Application.Restart()
     End Sub
 

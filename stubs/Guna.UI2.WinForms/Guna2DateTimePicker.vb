@@ -33,7 +33,12 @@ Namespace Global.Guna.UI2.WinForms
                 End Select
             End Get
             Set(value As String)
-                MyBase.Text = value
+                ' As the framework's picker: a date text sets the Value (Mono's only keeps the text).
+                If String.IsNullOrEmpty(value) Then
+                    MyBase.Text = value
+                Else
+                    Me.Value = Date.Parse(value, Globalization.CultureInfo.CurrentCulture)
+                End If
             End Set
         End Property
 

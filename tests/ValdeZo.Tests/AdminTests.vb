@@ -83,6 +83,11 @@ Public Class AdminTests
         Assert.True(finished, "the program ended its message loop; messages: " & String.Join(" | ", Ui.Messages))
     End Sub
 
+    ' The rows of a grid, less the new-row placeholder.
+    Private Shared Function Count(grid As DataGridView) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+    End Function
+
     ' Raises a control's protected On<Event> method (a grid's cell click, a link's click...).
     Private Shared Sub Raise(target As Object, method As String, arg As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, {arg})
@@ -181,7 +186,7 @@ Public Class AdminTests
             api.Rows("banks").Add(New JObject From {{"id", "1"}, {"cid", "1"}, {"ac_no", "AC1"}, {"bank_name", "First"}, {"balance", "500"}, {"branch", "Head Office"}, {"address", ""}, {"status", "Active"}})
             Run(Async Function()
                        Dim main = Await Enter("admin@valdezo.example", "admin123")
-                       Await Ui.Until(Function() main.bank_details.Rows.Count = 1 AndAlso main.staff.Text = "2")
+                       Await Ui.Until(Function() Count(main.bank_details) = 1 AndAlso main.staff.Text = "2")
                        Assert.Equal("1", main.branch.Text)
                        Assert.Equal("10", main.share_price.Text)
                        Assert.Equal("Administrator", main.useridLBL.Text)
@@ -189,7 +194,7 @@ Public Class AdminTests
                        Dim timer = CType(GetType(ValdeZo.MainDashboard).GetField("_Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), System.Windows.Forms.Timer)
                        Assert.Equal(30000, timer.Interval)
                        Raise(timer, "OnTick", EventArgs.Empty)
-                       Await Ui.Until(Function() main.bank_details.Rows.Count = 2)
+                       Await Ui.Until(Function() Count(main.bank_details) = 2)
                        Ui.Answer = DialogResult.No
                        main.ExitToolStripMenuItem.PerformClick()
                        Assert.Equal("Do you want to exit the application?", Ui.LastMessage())
@@ -219,6 +224,260 @@ Public Class AdminTests
                        Assert.Contains("You do not have any permission!", Ui.Messages)
                        Assert.True(ValdeZo.My.MyProject.Forms.Login.Visible)
                        Assert.Contains("SMS", tops(main))
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CompanyRegisterLoadsUpdatesAndChangesTheLogo()
+        Using api As New Api()
+            Run(Async Function()
+                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       main.Test2ToolStripMenuItem.PerformClick()
+                       Dim reg = Application.OpenForms.OfType(Of ValdeZo.CompanyRegister)().Single()
+                       Await Ui.Until(Function() reg.cname.Text = "ValdeZo Co-operative Bank")
+                       Assert.Equal("27AAACV0000A1Z5", reg.cgst.Text)
+                       reg.cname.Text = "ValdeZo Bank"
+                       reg.updateCompany.PerformClick()
+                       Await Said("Company details updated successfully")
+                       Assert.Equal("ValdeZo Bank", api.Rows("companies")(0)("name").ToString())
+                       Assert.Equal("Wednesday, April 1, 2020", api.Rows("companies")(0)("reg_date").ToString())
+                       reg.base64.Text = ""
+                       reg.Guna2Button1.PerformClick()
+                       Assert.Equal("Please select a valid photo", Ui.LastMessage())
+                       reg.base64.Text = Jpeg()
+                       reg.Guna2Button1.PerformClick()
+                       Await Said("Logo updated successfully")
+                       Dim logo = api.Rows("companies")(0)("logo").ToString()
+                       Assert.True(File.Exists(api.Host.Store.ImagePath(logo)))
+                       Dim again As New ValdeZo.CompanyRegister(GLobalData.uid)
+                       again.Show()
+                       Await Ui.Until(Function() again.cname.Text = "ValdeZo Bank")
+                       Assert.Equal(8, again.clogo.Image.Width)
+                       Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("Error"))
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CapitalShareAndBankScreensListAddAndDelete()
+        Using api As New Api()
+            Run(Async Function()
+                       Assert.True(Await api.LoginAs("admin@valdezo.example", "admin123"))
+                       Dim capital = ValdeZo.My.MyProject.Forms.CapitalManagement
+                       capital.Show()
+                       capital.authority.Text = "500000"
+                       capital.paidup.Text = "250000"
+                       capital.isMandatory.Checked = True
+                       capital.saveCapital.PerformClick()
+                       Await Ui.Until(Function() Count(capital.capitalLists) = 1)
+                       Assert.Equal("Capital added successfully", Ui.LastMessage())
+                       Assert.Equal("True", api.Rows("capital")(0)("mandatory").ToString())
+                       ClickDelete(capital.capitalLists, 0)
+                       Await Ui.Until(Function() Count(capital.capitalLists) = 0)
+                       Assert.Empty(api.Rows("capital"))
+
+                       Dim share = ValdeZo.My.MyProject.Forms.ShareConfiguration
+                       share.Show()
+                       Await Ui.Until(Function() Count(share.DataGridView1) = 1)
+                       share.per_share_amount.Text = "20"
+                       share.updateCompany.PerformClick()
+                       Await Ui.Until(Function() Count(share.DataGridView1) = 1 AndAlso share.DataGridView1.Rows(0).Cells("Available share").Value.ToString() = "50000")
+                       share.per_share_amount.Text = "abc"
+                       share.updateCompany.PerformClick()
+                       Await Said("Failed: enter a share price above zero")
+
+                       Dim banks = ValdeZo.My.MyProject.Forms.BankManagement
+                       banks.Show()
+                       For Each ac In {"AC-1", "AC-2"}
+                           banks.ac_no.Text = ac
+                           banks.bank_name.Text = "Bank " & ac
+                           banks.opening_dr.Text = "1000"
+                           banks.opening_cr.Text = "100"
+                           banks.close.PerformClick()
+                           Await Ui.Until(Function() Count(banks.DataGridView1) = api.Rows("banks").Count AndAlso api.Rows("banks").Any(Function(b) b("ac_no").ToString() = ac))
+                       Next
+                       Assert.Equal("900", api.Rows("banks")(0)("balance").ToString())
+                       banks.close.PerformClick()
+                       Await Said("Failed: this account number already exists")
+                       ClickDelete(banks.DataGridView1, 0)
+                       Await Ui.Until(Function() Count(banks.DataGridView1) = 1)
+                       Assert.Equal("AC-2", api.Rows("banks").Single()("ac_no").ToString())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DirectorRegisterAddsWithFourImagesAndDeletes()
+        Using api As New Api()
+            api.Rows("banks").Add(New JObject From {{"id", "1"}, {"cid", "1"}, {"ac_no", "AC1"}, {"bank_name", "First"}})
+            Run(Async Function()
+                       Assert.True(Await api.LoginAs("admin@valdezo.example", "admin123"))
+                       Dim dir = ValdeZo.My.MyProject.Forms.DirectorRegister
+                       dir.Show()
+                       Await Ui.Until(Function() dir.diposit_ac.Items.Count = 1)
+                       Assert.Equal("Head Office", dir.office_name.Items(0).ToString())
+                       For Each name In {"Ravi", "Mira"}
+                           dir.dname.Text = name
+                           dir.office_name.SelectedIndex = 0
+                           dir.diposit_ac.SelectedIndex = 0
+                           For Each box In {dir.photoImg, dir.signImg, dir.panImg, dir.aadharImg}
+                               box.Image = New System.Drawing.Bitmap(8, 8)
+                           Next
+                           dir.close.PerformClick()
+                           Await Ui.Until(Function() dir.DataGridView1.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("Name").Value) = name))
+                       Next
+                       Dim row = api.Rows("directors")(0)
+                       Assert.Equal("Head Office|AC1", row("office_name").ToString() & "|" & row("diposit_ac").ToString())
+                       For Each f In {"photo", "signature", "pan_photo", "aadhar_photo"}
+                           Assert.True(File.Exists(api.Host.Store.ImagePath(row(f).ToString())))
+                       Next
+                       ClickDelete(dir.DataGridView1, 0)
+                       Await Ui.Until(Function() Count(dir.DataGridView1) = 1)
+                       Assert.Equal("Mira", api.Rows("directors").Single()("name").ToString())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StateAndBranchMastersListAddAndDelete()
+        Using api As New Api()
+            Run(Async Function()
+                       Assert.True(Await api.LoginAs("admin@valdezo.example", "admin123"))
+                       Dim states = ValdeZo.My.MyProject.Forms.StateMaster
+                       states.Show()
+                       For Each title In {"Kerala", "Goa"}
+                           states.stitle.Text = title
+                           states.save.PerformClick()
+                           Await Ui.Until(Function() Count(states.DataGridView1) = api.Rows("states").Count AndAlso api.Rows("states").Any(Function(x) x("title").ToString() = title))
+                       Next
+                       states.stitle.Text = "Goa"
+                       states.save.PerformClick()
+                       Await Said("Failed: this state already exists")
+                       ClickDelete(states.DataGridView1, 1)
+                       Await Ui.Until(Function() Count(states.DataGridView1) = 1)
+                       Assert.Equal("Kerala", api.Rows("states").Single()("title").ToString())
+
+                       Dim branches = ValdeZo.My.MyProject.Forms.BranchMaster
+                       branches.Show()
+                       Await Ui.Until(Function() branches.mstate.Items.Count = 1 AndAlso Count(branches.DataGridView1) = 1)
+                       For Each name In {"North", "South"}
+                           branches.office_name.Text = name
+                           branches.mstate.SelectedIndex = 0
+                           branches.office_code.Text = name.Substring(0, 1)
+                           branches.save.PerformClick()
+                           Await Ui.Until(Function() branches.DataGridView1.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("Office name").Value) = name))
+                       Next
+                       Assert.Equal("Kerala", api.Rows("branches")(2)("state").ToString())
+                       branches.office_name.Text = ""
+                       branches.save.PerformClick()
+                       Await Said("Failed: enter the branch's name")
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SoftwareUsersAddEditDeleteAndTheAddedUserLogsIn()
+        Using api As New Api()
+            Run(Async Function()
+                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       main.AddNewUserToolStripMenuItem.PerformClick()
+                       Dim users = ValdeZo.My.MyProject.Forms.SoftwareUsers
+                       Await Ui.Until(Function() Count(users.DataGridView1) = 2 AndAlso users.branch.Items.Count = 1)
+                       users.uname.Text = "Clerk"
+                       users.uemail.Text = "clerk@valdezo.example"
+                       users.upassword.Text = "clerk1"
+                       users.upermission.SelectedItem = "Employee"
+                       users.branch.SelectedIndex = 0
+                       users.uadd.PerformClick()
+                       Await Ui.Until(Function() Count(users.DataGridView1) = 3)
+                       users.uadd.PerformClick()
+                       Await Said("Failed: a user with this email already exists")
+                       Raise(users.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 2))
+                       Assert.Equal("clerk@valdezo.example", users.uemail.Text)
+                       users.uname.Text = "Head Clerk"
+                       users.uupdate.PerformClick()
+                       Await Ui.Until(Function() users.DataGridView1.Rows(2).Cells("Name").Value.ToString() = "Head Clerk")
+                       Dim clerk = api.Rows("users")(2)
+                       Assert.Equal("Employee|Head Office|Active", clerk("rank").ToString() & "|" & clerk("branch").ToString() & "|" & clerk("status").ToString())
+                       Assert.True(Await api.LoginAs("clerk@valdezo.example", "clerk1"))
+                       Assert.Equal("Employee", GLobalData.rank)
+                       ClickDelete(users.DataGridView1, 2)
+                       Await Said("User deleted successfully")
+                       Assert.Equal(2, api.Rows("users").Count)
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangeSelfPasswordChangesItOnlyWhenBothBoxesMatch()
+        Using api As New Api()
+            Run(Async Function()
+                       Dim main = Await Enter("employee@valdezo.example", "employee123")
+                       main.ChangePasswordToolStripMenuItem.PerformClick()
+                       Dim change = ValdeZo.My.MyProject.Forms.ChangeSelfPassword
+                       Await Ui.Until(Function() change.mname.Text = "Employee")
+                       Assert.Equal("employee@valdezo.example", change.email.Text)
+                       change.npassword.Text = "new1"
+                       change.ncpassword.Text = "new2"
+                       change.updateAccount.PerformClick()
+                       Await Task.Delay(300)
+                       Assert.Equal("employee123", api.Rows("users")(1)("password").ToString())
+                       change.ncpassword.Text = "new1"
+                       change.updateAccount.PerformClick()
+                       Await Said("Password changed successfully")
+                       Assert.False(Await api.LoginAs("employee@valdezo.example", "employee123"))
+                       Assert.True(Await api.LoginAs("employee@valdezo.example", "new1"))
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintFormShowsTheDocumentForAnAccount()
+        Using api As New Api()
+            api.Rows("accounts").Add(New JObject From {{"id", "7"}, {"cid", "1"}, {"acc_no", "SB0007"}, {"name", "Asha"}})
+            Run(Async Function()
+                       Assert.True(Await api.LoginAs("admin@valdezo.example", "admin123"))
+                       Dim print = ValdeZo.My.MyProject.Forms.PrintForm
+                       print.print = "PASSBOOK"
+                       print.table_name = "accounts"
+                       print.type = "passbook"
+                       print.value = "SB0007"
+                       print.Show()
+                       Await Ui.Until(Function() print.document.Text.Contains("name: Asha"))
+                       Assert.StartsWith("PASSBOOK", print.document.Text)
+                       print.value = "SB9999"
+                       Await print.getDocument()
+                       Assert.Contains("Nothing matched", print.document.Text)
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APIStatusReportsTheServerAndBackupDownloadWritesTheCompanysData()
+        Using api As New Api()
+            Run(Async Function()
+                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       main.APIStatusToolStripMenuItem.PerformClick()
+                       Dim status = ValdeZo.My.MyProject.Forms.APIStatus
+                       Await Ui.Until(Function() status.statusLBL.Text = "Status : Online")
+                       Assert.Equal("Server version : 1.2.6", status.serverVersionLBL.Text)
+                       Assert.Equal("API : " & api.Root & "/api", status.apiLBL.Text)
+                       GetType(ApiServer.Actions).GetField("Version").SetValue(api.Host.Actions, "1.3.0")
+                       status.refreshBTN.PerformClick()
+                       Await Ui.Until(Function() status.serverVersionLBL.Text = "Server version : 1.3.0")
+                       main.DownloadBackupToolStripMenuItem.PerformClick()
+                       Dim backup = ValdeZo.My.MyProject.Forms.BackupDownload
+                       Assert.True(backup.Visible)
+                       Dim file = Path.Combine(api.Folder, "backup.json")
+                       Assert.True(Await backup.downloadBackup(file))
+                       Assert.Equal("Backup saved to " & file, Ui.LastMessage())
+                       Dim data = JObject.Parse(IO.File.ReadAllText(file))
+                       Assert.Equal(2, data("users").Count())
+                       Assert.Equal("ValdeZo Co-operative Bank", data("companies")(0)("name").ToString())
+                       GLobalData.APP_BACKUP_API = api.Root & "/nothing/"
+                       Assert.False(Await backup.downloadBackup(file))
+                       Assert.Equal("Error: 404", Ui.LastMessage())
                    End Function)
         End Using
     End Sub
