@@ -243,8 +243,12 @@ Partial Public Class Actions
         If Db.Rows("users").Any(Function(x) x IsNot user AndAlso String.Equals(Field(x, "email"), email, StringComparison.OrdinalIgnoreCase)) Then
             Return "Failed: a user with this email already exists"
         End If
-        For Each f In {"name", "phone", "password", "rank", "branch"}
+        For Each f In {"name", "phone", "password"}
             user(f) = r(f)
+        Next
+        ' A row click copies neither rank nor branch back into the form: an empty one keeps the user's.
+        For Each f In {"rank", "branch"}
+            If r(f) <> "" Then user(f) = r(f)
         Next
         user("email") = email
         Db.Save()
