@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class PolicyEdit
-    Inherits System.Windows.Forms.Form
+    Inherits PolicyEntry
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -21,11 +21,19 @@ Partial Class PolicyEdit
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         '
+        'titleLBL
+        '
+        Me.titleLBL.Text = "Edit Policy"
+        '
+        'saveBTN
+        '
+        Me.saveBTN.Text = "Update"
+        '
         'PolicyEdit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 450)
+        Me.ClientSize = New System.Drawing.Size(980, 520)
         Me.Name = "PolicyEdit"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Edit Policy"
