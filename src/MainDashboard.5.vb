@@ -86,12 +86,12 @@ Partial Public Class MainDashboard
 
                         ' The grid must be unbound first, because clearing the rows of a grid that
                         ' is still bound to a data source throws.
-                        businessReport.DataSource = Nothing
-                        businessReport.Rows.Clear()
-                        businessReport.DataSource = dt
+                        loanReport.DataSource = Nothing
+                        loanReport.Rows.Clear()
+                        loanReport.DataSource = dt
 
                         ' The ID stays in each row but is hidden from the user.
-                        businessReport.Columns("ID").Visible = False
+                        loanReport.Columns("ID").Visible = False
 
                     End If
                 End If
