@@ -89,7 +89,8 @@ Partial Public Class Actions
         Dim row = ByCid("accounts", r).FirstOrDefault(Function(x) Field(x, "id") = r("id"))
         If row Is Nothing Then Return "Failed: account not found"
         For Each f In AccountsEditable
-            row(f) = r(f)
+            ' The edit screen never refills its branch and type combos: keep what is stored.
+            If r(f) <> "" OrElse Not {"branch", "account_type", "access_type"}.Contains(f) Then row(f) = r(f)
         Next
         row("executive_code") = r("associate_code")
         If r("photo") <> "" Then
