@@ -271,12 +271,13 @@ Partial Public Class Actions
         Return MembersReply(ByCid("members", r).Where(Function(x) MembersIsExecutive(x)), MembersListFields, False)
     End Function
 
-    ' The members an executive introduced (intro_code = mid); Failed when none.
+    ' The members an executive introduced (intro_code = mid); Failed for an unknown code.
     <Action("GET_MEMBER_DOWNLINE")>
     Public Function MembersDownline(r As Req) As String
         Dim code = r("mid").Trim()
+        If MembersByCode(r, code).Count = 0 Then Return "Failed"
         Dim rows = ByCid("members", r).Where(Function(x) code <> "" AndAlso String.Equals(Field(x, "intro_code"), code, StringComparison.OrdinalIgnoreCase))
-        Return MembersReply(rows, MembersListFields, True)
+        Return MembersReply(rows, MembersListFields, False)
     End Function
 
     Private Shared Function MembersIsExecutive(row As JObject) As Boolean
@@ -375,9 +376,11 @@ Partial Public Class Actions
         Return Arr(MembersBusiness(r), MembersTxnFields)
     End Function
 
+    ' Failed for a code that is no member's.
     <Action("GET_EXECUTIVE_TRANSACTIONS_BY_EXC")>
     Public Function MembersExecutiveTxnsByExc(r As Req) As String
         Dim code = r("executive_code").Trim()
+        If MembersByCode(r, code).Count = 0 Then Return "Failed"
         Return Arr(MembersBusiness(r).Where(Function(x) String.Equals(Field(x, "executive_code"), code, StringComparison.OrdinalIgnoreCase)), MembersTxnFields)
     End Function
 

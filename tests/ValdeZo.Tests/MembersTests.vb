@@ -24,7 +24,11 @@ Public Class MembersTests
     End Sub
 
     Private Shared Function Cells(grid As DataGridView, column As String) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column).Value)).ToList()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(column).Value)).ToList()
+    End Function
+
+    Private Shared Function Rows(grid As DataGridView) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
     End Function
 
     Private Shared Function Member(id As String, code As String, name As String, Optional intro As String = "", Optional rank As String = "",
@@ -88,7 +92,7 @@ Public Class MembersTests
                        Dim main = Await StartMain(api)
                        main.MemberSearchToolStripMenuItem.PerformClick()
                        Dim s = Forms.MemberSearch
-                       Await Ui.Until(Function() s.DataGridView1.Rows.Count = 3)
+                       Await Ui.Until(Function() Rows(s.DataGridView1) = 3)
                        s.search_value.Text = "M0003"
                        Await s.searchmembers()
                        Assert.Equal({"Mr. Other"}, Cells(s.DataGridView1, "Name"))
@@ -120,6 +124,247 @@ Public Class MembersTests
                        ed.searchMemberText.Text = "M0404"
                        Await ed.GET_MEMBER_BY_MEMBER_CODE_HTTP()
                        Assert.Equal("Error: OK", Ui.LastMessage())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JoiningApprovalApprovesAndRejectsPendingMembers()
+        Using api As New Api()
+            Seed(api, "members", Member("1", "M0001", "Mr. One", approval:="Pending"), Member("2", "M0002", "Mr. Two", approval:="Pending"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.EmployeeToolStripMenuItem.PerformClick()
+                       Dim f = Forms.MemberJoiningReport
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
+                       ClickCell(f.DataGridView1, "Name", 0)
+                       Await f.UPDATE_USER_APPROVAL()
+                       Assert.Equal({"Mr. Two"}, Cells(f.DataGridView1, "Name"))
+                       ClickCell(f.DataGridView1, "Name", 0)
+                       Await f.UPDATE_USER_APPROVAL_REJECT()
+                       Assert.Equal(0, Rows(f.DataGridView1))
+                       Assert.Equal("Approved", api.Rows("members")(0)("approval").ToString())
+                       Assert.Equal("Rejected", api.Rows("members")(1)("approval").ToString())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemberTransferMovesBranchAndIntroducer()
+        Using api As New Api()
+            Seed(api, "branches", New JObject From {{"id", "2"}, {"cid", "1"}, {"name", "North"}})
+            Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Ms. Moved"))
+            Ui.Run(Async Function()
+                       Await StartMain(api)
+                       Dim f = Forms.MemberTransfer
+                       f.Show()
+                       Await Ui.Until(Function() f.office_name.Items.Count = 2)
+                       f.member_code.Text = "M0002"
+                       Await f.GET_SINGLE_MEMBER_WITH_CODEHttp()
+                       Assert.Equal("Ms. Moved", f.mname.Text)
+                       Assert.Equal("Head Office", f.current_branch.Text)
+                       f.office_name.SelectedItem = "North"
+                       f.intro_code.Text = "M0001"
+                       Await f.GET_INTRO_NAME_HTTP()
+                       Assert.Equal("Mr. Exec", f.intro_name.Text)
+                       Await f.TRANSFER_MEMBERHttp()
+                       Dim m = api.Rows("members")(1)
+                       Assert.Equal("North", m("office_name").ToString())
+                       Assert.Equal("M0001", m("intro_code").ToString())
+                       f.member_code.Text = "M0404"
+                       Await f.GET_SINGLE_MEMBER_WITH_CODEHttp()
+                       Assert.Equal("Member not found!", Ui.LastMessage())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ManageUsersListsMembers()
+        Using api As New Api()
+            Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.ManageUsersToolStripMenuItem.PerformClick()
+                       Dim f = Forms.ManageUsers
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
+                       Assert.Equal({"M0001", "M0002"}, Cells(f.DataGridView1, "Member code"))
+                       f.Guna2Button1.PerformClick()
+                       Assert.Equal("Under maintenance", Ui.LastMessage())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecutiveAddAndListPromoteSearchAndDelete()
+        Using api As New Api()
+            Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}, {"incentive", "2"}})
+            Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.AddExecutiveToolStripMenuItem.PerformClick()
+                       Dim a = Forms.ExecutiveAdd
+                       Await Ui.Until(Function() a.ranks.Items.Count = 1)
+                       a.memberid.Text = "M0002"
+                       a.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Rows(a.DataGridView1) = 1)
+                       a.ranks.SelectedIndex = 0
+                       Await a.UPDATE_USER_RANKHttp()
+                       Assert.Equal("Agent", api.Rows("members")(1)("rank").ToString())
+                       a.memberid.Text = "M0404"
+                       a.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
+                       main.ActiveExecutivesToolStripMenuItem.PerformClick()
+                       Dim l = Forms.ExecutiveList
+                       Await Ui.Until(Function() Rows(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 1)
+                       Assert.Equal({"", "Agent"}, Cells(l.DataGridView1, "Rank"))
+                       ClickCell(l.DataGridView1, "Name", 0)
+                       l.ranks.SelectedIndex = 0
+                       Await l.UPDATE_USER_RANKHttp()
+                       Assert.Equal({"Agent", "Agent"}, Cells(l.DataGridView1, "Rank"))
+                       l.memberid.Text = "M0001"
+                       l.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Rows(l.DataGridView1) = 1)
+                       ClickCell(l.DataGridView1, "DeleteButtonColumn", 0, content:=True)
+                       Await Ui.Until(Function() Rows(l.DataGridView1) = 1 AndAlso api.Rows("members").Count = 1)
+                       Assert.Equal("M0002", api.Rows("members")(0)("member_code").ToString())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecutiveActiveListPromotesDemotesAndPrintsIdCard()
+        Using api As New Api()
+            Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}}, New JObject From {{"id", "2"}, {"cid", "1"}, {"title", "Manager"}})
+            Seed(api, "members", Member("1", "M0001", "Mr. One", rank:="Agent"), Member("2", "M0002", "Mr. Two"), Member("3", "M0003", "Mr. Three", rank:="Agent"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.ActiveExecutiveListToolStripMenuItem.PerformClick()
+                       Dim f = Forms.ExecutiveActiveList
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2 AndAlso f.ranks.Items.Count = 2)
+                       Assert.Equal({"M0001", "M0003"}, Cells(f.DataGridView1, "Executive code"))
+                       ClickCell(f.DataGridView1, "Name", 0)
+                       f.ranks.SelectedItem = "Manager"
+                       Await f.UPDATE_USER_RANKHttp()
+                       Assert.Equal({"Manager", "Agent"}, Cells(f.DataGridView1, "Rank"))
+                       ClickCell(f.DataGridView1, "Name", 1)
+                       f.idCardPrint.PerformClick()
+                       Assert.Equal("3", Forms.PrintForm.value)
+                       ClickCell(f.DataGridView1, "DeleteButtonColumn", 1, content:=True)
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Assert.Equal("", api.Rows("members")(2)("rank").ToString())
+                       f.memberid.Text = "M0001"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Cells(f.DataGridView1, "Designation").SequenceEqual({"Manager"}))
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExecutiveTransactionsShowBusinessAndEarnings()
+        Using api As New Api()
+            Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}, {"incentive", "5"}})
+            Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Mr. Other"))
+            Seed(api, "policy_txns", New JObject From {{"id", "1"}, {"cid", "1"}, {"executive_code", "M0001"}, {"collection_amt", "1000"}, {"policy_id", "P1"}})
+            Seed(api, "loan_emis", New JObject From {{"id", "1"}, {"cid", "1"}, {"executive_code", "M0002"}, {"amount", "400"}, {"loan_id", "L1"}})
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.EmployeeTransactionsToolStripMenuItem.PerformClick()
+                       Dim f = Forms.ExecutiveTransactions
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
+                       Assert.Equal({"50", "0"}, Cells(f.DataGridView1, "Earning"))
+                       f.executive_code.Text = "M0002"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Assert.Equal({"400"}, Cells(f.DataGridView1, "Amount"))
+                       f.executive_code.Text = "M0404"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Error: OK")
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RankMasterAndIncentiveChartFeedPromoteCombosAndEarnings()
+        Using api As New Api()
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.ToolStripMenuItem4.PerformClick()
+                       Dim r = Forms.RankMaster
+                       r.rtitle.Text = "Agent"
+                       Await r.ADD_RANKHttp()
+                       r.rtitle.Text = "Temp"
+                       Await r.ADD_RANKHttp()
+                       Await Ui.Until(Function() Rows(r.DataGridView1) = 2)
+                       ClickCell(r.DataGridView1, "DeleteButtonColumn", 1, content:=True)
+                       Await Ui.Until(Function() Rows(r.DataGridView1) = 1)
+                       r.rtitle.Text = ""
+                       Await r.ADD_RANKHttp()
+                       Assert.Equal("Please enter a rank title", Ui.LastMessage())
+                       main.IncentiveChartToolStripMenuItem.PerformClick()
+                       Dim c = Forms.IncentiveChart
+                       Await Ui.Until(Function() Rows(c.DataGridView1) = 1)
+                       ClickCell(c.DataGridView1, "Rank", 0)
+                       Assert.Equal("Agent", c.rank_title.Text)
+                       c.incentive.Text = "7.5"
+                       Await c.UPDATE_RANK_INCENTIVEHttp()
+                       Assert.Equal({"7.5"}, Cells(c.DataGridView1, "Incentive %"))
+                       c.incentive.Text = "abc"
+                       Await c.UPDATE_RANK_INCENTIVEHttp()
+                       Assert.Equal("Please enter the incentive as a number", Ui.LastMessage())
+                       main.AddExecutiveToolStripMenuItem.PerformClick()
+                       Await Ui.Until(Function() Forms.ExecutiveAdd.ranks.Items.Count = 1)
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeactivatedMemberLeavesActiveListAndCanBeActivated()
+        Using api As New Api()
+            Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.ActiveEmployeeAppToolStripMenuItem.PerformClick()
+                       Dim a = Forms.ApplicationActiveUsers
+                       Await Ui.Until(Function() Rows(a.DataGridView1) = 2)
+                       ClickCell(a.DataGridView1, "Name", 0)
+                       Await a.UPDATE_USER_RANKHttp("Deactivate")
+                       Assert.Equal({"Mr. Two"}, Cells(a.DataGridView1, "Name"))
+                       main.DeactivatedEmployeeListToolStripMenuItem.PerformClick()
+                       Dim d = Forms.ApplicationDeactiveUsers
+                       Await Ui.Until(Function() Rows(d.DataGridView1) = 1)
+                       d.executive_code.Text = "M0404"
+                       d.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
+                       d.executive_code.Text = "M0001"
+                       d.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Cells(d.DataGridView1, "Status").SequenceEqual({"Deactivate"}))
+                       ClickCell(d.DataGridView1, "Name", 0)
+                       Await d.UPDATE_USER_RANKHttp("Active")
+                       Assert.Equal(0, Rows(d.DataGridView1))
+                       Assert.Equal("Active", api.Rows("members")(0)("status").ToString())
+                   End Function)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InternalMessagesSendListAndDelete()
+        Using api As New Api()
+            Seed(api, "members", Member("1", "M0001", "Mr. One"))
+            Ui.Run(Async Function()
+                       Dim main = Await StartMain(api)
+                       main.InternalMessagesToolStripMenuItem.PerformClick()
+                       Dim f = Forms.InternalMessages
+                       Await Ui.Until(Function() f.send_to.Items.Count = 1)
+                       Assert.Equal("M0001 - Mr. One", f.send_to.Items(0))
+                       f.send_to.SelectedIndex = 0
+                       f.mtitle.Text = "Meeting"
+                       f.mdescription.Text = "At ten"
+                       f.close.PerformClick()
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Assert.Equal("Message sent", Ui.LastMessage())
+                       ClickCell(f.DataGridView1, "DeleteButtonColumn", 0, content:=True)
+                       Await Ui.Until(Function() Rows(f.DataGridView1) = 0)
+                       Assert.Empty(api.Rows("messages"))
                    End Function)
         End Using
     End Sub
