@@ -155,9 +155,9 @@ Public Class MembersTests
             Seed(api, "branches", New JObject From {{"id", "2"}, {"cid", "1"}, {"name", "North"}})
             Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Ms. Moved"))
             Ui.Run(Async Function()
-                       Await StartMain(api)
+                       Dim main = Await StartMain(api)
+                       main.MemberAssociateTransferToolStripMenuItem.PerformClick()
                        Dim f = Forms.MemberTransfer
-                       f.Show()
                        Await Ui.Until(Function() f.office_name.Items.Count = 2)
                        f.member_code.Text = "M0002"
                        Await f.GET_SINGLE_MEMBER_WITH_CODEHttp()
