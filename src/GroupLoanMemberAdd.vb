@@ -75,9 +75,6 @@ Public Class GroupLoanMemberAdd
                     installment_type.Text = item("installment_type").ToString()
                     amount.Text = item("loan_amount").ToString()
                     loan_for.Text = item("loan_for").ToString()
-                    ' interest is set a second time here, so the value from loan_interest is the
-                    ' one that shows.
-                    interest.Text = item("loan_interest").ToString()
                     withAmount.Text = item("total_discloser").ToString()
                     emi.Text = item("group_emi").ToString()
                     per_user_emi.Text = item("per_user_emi").ToString()
