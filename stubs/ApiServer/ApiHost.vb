@@ -214,6 +214,8 @@ Public Class ApiHost
             Case "policy_entry" : table = "policies"
             Case "policy_transactions" : table = "policy_txns"
         End Select
+        ' AccountTransactions' money receipt names the members table with a transaction's id.
+        If printName = "MONEY_RECEIPT" Then table = "transactions"
         Dim sb As New StringBuilder()
         sb.AppendLine(If(printName = "", tableName.ToUpperInvariant(), printName))
         Dim company = _store.Rows("companies").FirstOrDefault(Function(c) Actions.Field(c, "id") = cid)

@@ -224,6 +224,7 @@ Public Class AccountsTests
                        Dim p = ValdeZo.My.MyProject.Forms.PrintForm
                        Await Ui.Until(Function() p.document.Text.StartsWith("MONEY_RECEIPT"))
                        Assert.Equal("1", p.value)
+                       Assert.Contains("txn_amount: 500", p.document.Text)
                    End Function)
         End Using
     End Sub
