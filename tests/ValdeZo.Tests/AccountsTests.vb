@@ -218,7 +218,8 @@ Public Class AccountsTests
                        f.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Count(f.DataGridView1) = 2)
                        Assert.Equal({"Withdrawl", "Diposit"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Txn type").Value.ToString()))
-                       ClickRow(f.DataGridView1, 1)
+                       ' The grid's last row is the oldest transaction, not an empty new row.
+                       ClickRow(f.DataGridView1, f.DataGridView1.Rows.Count - 1)
                        Assert.Equal("1", f.uuid.Text)
                        f.Guna2Button2.PerformClick()
                        Dim p = ValdeZo.My.MyProject.Forms.PrintForm
