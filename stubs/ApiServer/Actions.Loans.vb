@@ -81,6 +81,7 @@ Partial Public Class Actions
 
     <Action("GET_LOAN_LOAN_TXNS_BY_MID")>
     Public Function GetLoanLoanTxnsByMid(r As Req) As String
+        If LoansUnknownMember(r) Then Return "Failed"
         Return Arr(ByCid("loans", r).Where(Function(x) Field(x, "member_code") = r("member_code")).Select(AddressOf LoansWithDue), LoansListFields)
     End Function
 
@@ -92,7 +93,13 @@ Partial Public Class Actions
 
     <Action("GET_LOAN_LOAN_TXNS_BY_MID_APPROVED")>
     Public Function GetLoanLoanTxnsByMidApproved(r As Req) As String
+        If LoansUnknownMember(r) Then Return "Failed"
         Return Arr(ByCid("loans", r).Where(Function(x) Field(x, "approval") = "Approved" AndAlso Field(x, "member_code") = r("member_code")).Select(AddressOf LoansWithDue), LoansListFields)
+    End Function
+
+    ' A search for a member code no member has fails, so the screen shows its own error message.
+    Private Function LoansUnknownMember(r As Req) As Boolean
+        Return Not ByCid("members", r).Any(Function(m) Field(m, "member_code") = r("member_code").Trim())
     End Function
 
     <Action("UPDATE_LOAN_APPROVAL")>
@@ -163,6 +170,8 @@ Partial Public Class Actions
     ' The action key is the client's function name (sic).
     <Action("getloan_transactionsTableByLID")>
     Public Function GetLoanTransactionsByLid(r As Req) As String
+        ' An unknown loan id fails, so the screen shows its own error message.
+        If Not ByCid("loans", r).Concat(ByCid("loan_emis", r)).Any(Function(x) Field(x, "loan_id") = r("loan_id").Trim()) Then Return "Failed"
         Return Arr(ByCid("loan_emis", r).Where(Function(x) Field(x, "loan_id") = r("loan_id").Trim()).Reverse(), LoansLedgerFields)
     End Function
 

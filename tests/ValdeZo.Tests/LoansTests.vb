@@ -89,6 +89,9 @@ Public Class LoansTests
                        Dim f = MyProject.Forms.LoanSearch
                        f.Show()
                        Await Ui.Until(Function() Count(f.DataGridView1) = 3)
+                       f.member_code.Text = "M099"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Error")
                        f.member_code.Text = "M002"
                        f.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Count(f.DataGridView1) = 1)
@@ -182,6 +185,9 @@ Public Class LoansTests
                        f.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Count(f.DataGridView1) = 1)
                        Assert.Equal("LN00002", f.DataGridView1.Rows(0).Cells("Loan id").Value)
+                       f.loan_id.Text = "LN09999"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Error: OK")
                    End Function)
         End Using
     End Sub
