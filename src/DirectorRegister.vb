@@ -19,7 +19,7 @@ Public Class DirectorRegister
     End Sub
     Public Function reg_form_Clear() As Task
         dname.Clear()
-        dob.Dispose()
+        dob.Value = DateTime.Now
         gurdian.Clear()
         daddress.Clear()
         phone.Clear()
@@ -28,17 +28,17 @@ Public Class DirectorRegister
         aadhar.Clear()
         din.Clear()
         designation.Clear()
-        join_date.Dispose()
-        dsc.Dispose()
-        share_date.Dispose()
+        join_date.Value = DateTime.Now
+        dsc.Checked = False
+        share_date.Value = DateTime.Now
         share_amount.Clear()
-        pay_mode.Dispose()
+        pay_mode.SelectedIndex = -1
         cheque_no.Clear()
-        cheque_date.Dispose()
-        photoImg.Dispose()
-        signImg.Dispose()
-        panImg.Dispose()
-        aadharImg.Dispose()
+        cheque_date.Value = DateTime.Now
+        photoImg.Image = Nothing
+        signImg.Image = Nothing
+        panImg.Image = Nothing
+        aadharImg.Image = Nothing
     End Function
     ''' <summary>
     ''' Each upload button passes the image control whose Image is later Base64-encoded in

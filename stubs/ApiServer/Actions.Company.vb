@@ -81,6 +81,7 @@ Partial Public Class Actions
 
     <Action("ADD_CAPITAL")>
     Public Function AddCapital(r As Req) As String
+        If r("authority") = "" AndAlso r("paidup") = "" Then Return "Failed: enter the authorised and paid-up capital"
         Db.Insert("capital", NewRow(r, "authority", "paidup", "date", "mandatory"))
         Return "Capital added successfully"
     End Function

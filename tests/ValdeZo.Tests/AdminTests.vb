@@ -278,6 +278,9 @@ Public Class AdminTests
                        ClickDelete(capital.capitalLists, 0)
                        Await Ui.Until(Function() Count(capital.capitalLists) = 0)
                        Assert.Empty(api.Rows("capital"))
+                       capital.saveCapital.PerformClick()
+                       Await Said("Failed: enter the authorised and paid-up capital")
+                       Assert.Empty(api.Rows("capital"))
 
                        Dim share = ValdeZo.My.MyProject.Forms.ShareConfiguration
                        share.Show()
@@ -329,6 +332,7 @@ Public Class AdminTests
                            dir.close.PerformClick()
                            Await Ui.Until(Function() dir.DataGridView1.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("Name").Value) = name))
                        Next
+                       Assert.True(Not dir.dob.IsDisposed AndAlso dir.photoImg.Image Is Nothing)
                        Dim row = api.Rows("directors")(0)
                        Assert.Equal("Head Office|AC1", row("office_name").ToString() & "|" & row("diposit_ac").ToString())
                        For Each f In {"photo", "signature", "pan_photo", "aadhar_photo"}
