@@ -43,8 +43,11 @@ Public Class Api
         Return ok
     End Function
 
+    ''' <summary>Stops the stand-in; Mono's HttpListener may block on close, so this waits 10 s at most.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Host.Dispose()
+        Dim closing As New Thread(Sub() Host.Dispose()) With {.IsBackground = True}
+        closing.Start()
+        closing.Join(TimeSpan.FromSeconds(10))
     End Sub
 End Class
 
@@ -77,7 +80,7 @@ Public Class Ui
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
         uiThread.Start()
-        ready.Wait()
+        If Not ready.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the WinForms thread did not start")
     End Sub
 
     Public Shared Sub Run(body As Func(Of Task), Optional seconds As Integer = 90)
