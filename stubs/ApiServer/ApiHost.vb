@@ -226,9 +226,8 @@ Public Class ApiHost
         If _store.Tables.ContainsKey(table) Then
             For Each row In _store.Rows(table)
                 If Actions.Field(row, "cid") <> cid Then Continue For
-                Dim hit = Actions.Field(row, column) = value
-                ' POLICY_TXN prints the renewals of a policy: its id is kept as policy_ref.
-                If Not hit AndAlso table = "policy_txns" AndAlso column = "id" Then hit = Actions.Field(row, "policy_ref") = value
+                ' POLICY_TXN prints the renewals of a policy: the value is the policy's id, kept as policy_ref.
+                Dim hit = If(table = "policy_txns" AndAlso column = "id", Actions.Field(row, "policy_ref"), Actions.Field(row, column)) = value
                 If Not hit Then Continue For
                 found += 1
                 For Each p In row.Properties()
