@@ -53,19 +53,19 @@ Public Class AccountsTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = ValdeZo.My.MyProject.Forms.BankAccountSearch
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        f.acc_no.Text = "SB00002"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 1)
-                       ClickRow(f.DataGridView1, 0)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.acceptBTN.PerformClick()
-                       Await Ui.Until(Function() Ui.LastMessage() = "Account SB00002 approved" AndAlso Count(f.DataGridView1) = 2 AndAlso Not f.acceptBTN.Visible)
-                       ClickRow(f.DataGridView1, 0)
+                       Await Ui.Until(Function() Ui.LastMessage() = "Account SB00002 approved" AndAlso Ui.Count(f.DataGridView1) = 2 AndAlso Not f.acceptBTN.Visible)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.rejectBTN.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Account SB00001 rejected")
                        Assert.Equal({"Rejected", "Approved"}, api.Rows("accounts").Select(Function(a) a("approval").ToString()))
                        Await Ui.Until(Function() Not f.rejectBTN.Visible)
-                       ClickRow(f.DataGridView1, 1)
+                       Ui.ClickCell(f.DataGridView1, 1)
                        f.printCheque.PerformClick()
                        Dim p = ValdeZo.My.MyProject.Forms.PrintForm
                        Await Ui.Until(Function() p.document.Text.StartsWith("CHEQUE") AndAlso p.document.Text.Contains("acc_no: SB00002"))
@@ -115,7 +115,7 @@ Public Class AccountsTests
                        f.txn_mode.Text = "Offline"
                        f.txn_amount.Text = "250"
                        f.Guna2Button2.PerformClick()
-                       Await Ui.Until(Function() Ui.LastMessage() = "Deposit of 250 saved for approval" AndAlso Count(f.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.LastMessage() = "Deposit of 250 saved for approval" AndAlso Ui.Count(f.DataGridView1) = 1)
                        f.txn_type.Checked = True
                        f.txn_amount.Text = "5000"
                        f.Guna2Button2.PerformClick()
@@ -127,7 +127,7 @@ Public Class AccountsTests
                        Assert.Equal("1000", api.Rows("accounts")(0)("balance").ToString())
                        f.Guna2Button1.PerformClick()
                        Assert.Equal("", f.ac_no.Text & f.balance.Text & f.txn_amount.Text)
-                       Assert.Equal(0, Count(f.DataGridView1))
+                       Assert.Equal(0, Ui.Count(f.DataGridView1))
                    End Function)
         End Using
     End Sub
@@ -143,14 +143,14 @@ Public Class AccountsTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = ValdeZo.My.MyProject.Forms.BankAccountTransactionApproval
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 3)
                        For Each expected In {"1500", "1200"}
-                           Dim left = Count(f.DataGridView1) - 1
-                           ClickRow(f.DataGridView1, 0)
+                           Dim left = Ui.Count(f.DataGridView1) - 1
+                           Ui.ClickCell(f.DataGridView1, 0)
                            f.aprove.PerformClick()
-                           Await Ui.Until(Function() Ui.LastMessage() = "Transaction approved. Balance of SB00001: " & expected AndAlso Count(f.DataGridView1) = left)
+                           Await Ui.Until(Function() Ui.LastMessage() = "Transaction approved. Balance of SB00001: " & expected AndAlso Ui.Count(f.DataGridView1) = left)
                        Next
-                       ClickRow(f.DataGridView1, 0)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.aprove.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Failed: the withdrawal is more than the balance (1200)")
                        Dim acc = api.Rows("accounts")(0)
@@ -212,14 +212,14 @@ Public Class AccountsTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = ValdeZo.My.MyProject.Forms.AccountTransactions
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 3)
                        Assert.Equal("3", f.DataGridView1.Rows(0).Cells("ID").Value.ToString())
                        f.acc_no.Text = "SB00001"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        Assert.Equal({"Withdrawl", "Diposit"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("Txn type").Value.ToString()))
                        ' The grid's last row is the oldest transaction, not an empty new row.
-                       ClickRow(f.DataGridView1, f.DataGridView1.Rows.Count - 1)
+                       Ui.ClickCell(f.DataGridView1, f.DataGridView1.Rows.Count - 1)
                        Assert.Equal("1", f.uuid.Text)
                        f.Guna2Button2.PerformClick()
                        Dim p = ValdeZo.My.MyProject.Forms.PrintForm
@@ -239,14 +239,14 @@ Public Class AccountsTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = ValdeZo.My.MyProject.Forms.AccountAutoInterest
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        f.payBTN.PerformClick()
                        Assert.Equal("Please enter a valid interest rate!", Ui.LastMessage())
                        Assert.Empty(api.Rows("transactions"))
                        f.rate.Text = "6"
                        f.payBTN.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Interest paid to 1 accounts")
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(0).Cells("Balance").Value.ToString() = "1206")
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(0).Cells("Balance").Value.ToString() = "1206")
                        Dim t = api.Rows("transactions").Single()
                        Assert.Equal({"SB00001", "Diposit", "6", "Interest", "Approved", "1206"},
                                     {"ac_no", "txn_type", "txn_amount", "title", "approval", "current_balance"}.Select(Function(k) t(k).ToString()))
@@ -277,14 +277,6 @@ Public Class AccountsTests
 
     Private Shared Sub PressEnter(box As Control)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
-    End Sub
-
-    Private Shared Function Count(grid As DataGridView) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
-    End Function
-
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
     End Sub
 
     Private Shared Sub Member(api As Api, code As String, name As String, intro As String, Optional rank As String = "")

@@ -4,22 +4,6 @@ Imports System.Threading
 
 
 Public Class AdminTests
-    ' Logs in through Login's own button and presses Dashboard's ENTER; returns MainDashboard.
-    Private Shared Async Function Enter(email As String, password As String) As Task(Of ValdeZo.MainDashboard)
-        Dim login = ValdeZo.My.MyProject.Forms.Login
-        login.Show()
-        login.usernameLogin.Text = email
-        login.passwordLogin.Text = password
-        login.loginBTN.PerformClick()
-        Await Ui.Until(Function() Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Any())
-        Dim dash = Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Single()
-        Await Ui.Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
-        dash.gunaBTN2.PerformClick()
-        Dim main = ValdeZo.My.MyProject.Forms.MainDashboard
-        Await Ui.Until(Function() main.Visible)
-        Return main
-    End Function
-
     ' The leaf items of a menu, depth first.
     Private Shared Iterator Function Leaves(items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
         For Each item In items.OfType(Of ToolStripMenuItem)().ToList()
@@ -50,7 +34,7 @@ Public Class AdminTests
             AddHandler Application.ThreadException, onLate
             Try
                 Run(Async Function()
-                           Dim main = Await Enter("admin@valdezo.example", "admin123")
+                           Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                            Dim failed As New List(Of String)
                            For Each item In Leaves(main.MainMenu.Items).Where(Function(i) Not notScreens.Contains(i.Name)).ToList()
                                For Each f In Screens()
@@ -82,11 +66,6 @@ Public Class AdminTests
                End Function, seconds)
         Assert.True(finished, "the program ended its message loop; messages: " & String.Join(" | ", Ui.Messages))
     End Sub
-
-    ' The rows of a grid, less the new-row placeholder.
-    Private Shared Function Count(grid As DataGridView) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
-    End Function
 
     ' Raises a control's protected On<Event> method (a grid's cell click, a link's click...).
     Private Shared Sub Raise(target As Object, method As String, arg As EventArgs)
@@ -185,8 +164,8 @@ Public Class AdminTests
         Using api As New Api()
             api.Rows("banks").Add(New JObject From {{"id", "1"}, {"cid", "1"}, {"ac_no", "AC1"}, {"bank_name", "First"}, {"balance", "500"}, {"branch", "Head Office"}, {"address", ""}, {"status", "Active"}})
             Run(Async Function()
-                       Dim main = Await Enter("admin@valdezo.example", "admin123")
-                       Await Ui.Until(Function() Count(main.bank_details) = 1 AndAlso main.staff.Text = "2")
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
+                       Await Ui.Until(Function() Ui.Count(main.bank_details) = 1 AndAlso main.staff.Text = "2")
                        Assert.Equal("1", main.branch.Text)
                        Assert.Equal("10", main.share_price.Text)
                        Assert.Equal("Administrator", main.useridLBL.Text)
@@ -196,7 +175,7 @@ Public Class AdminTests
                        api.Rows("banks").Add(New JObject From {{"id", "2"}, {"cid", "1"}, {"ac_no", "AC2"}, {"bank_name", "Second"}, {"balance", "9"}, {"branch", ""}, {"address", ""}, {"status", "Active"}})
                        Assert.Equal(30000, timer.Interval)
                        Raise(timer, "OnTick", EventArgs.Empty)
-                       Await Ui.Until(Function() Count(main.bank_details) = 2)
+                       Await Ui.Until(Function() Ui.Count(main.bank_details) = 2)
                        Ui.Answer = DialogResult.No
                        main.ExitToolStripMenuItem.PerformClick()
                        Assert.Equal("Do you want to exit the application?", Ui.LastMessage())
@@ -210,11 +189,11 @@ Public Class AdminTests
         Using api As New Api()
             Dim tops = Function(m As ValdeZo.MainDashboard) String.Join(",", m.MainMenu.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
             Run(Async Function()
-                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        Assert.Equal("Admin,Master,Member,Executives,Banking,Policy,Loans,Approval,Modifications,Accounts,Incentive,Reports,HRM,Profile,Software,Help", tops(main))
                    End Function)
             Run(Async Function()
-                       Dim main = Await Enter("employee@valdezo.example", "employee123")
+                       Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        Assert.Equal("Member,Banking,Policy,Loans,Accounts,Incentive,Reports,Profile,Software,Help", tops(main))
                        ' The sub-menu items the Employee branch names are not top-level items: they stay.
                        Assert.Contains(main.ActiveSoftwareUsersToolStripMenuItem, main.MoreToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)())
@@ -222,7 +201,7 @@ Public Class AdminTests
                    End Function)
             api.Rows("users")(1)("rank") = "Agent"
             Run(Async Function()
-                       Dim main = Await Enter("employee@valdezo.example", "employee123")
+                       Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        Assert.Contains("You do not have any permission!", Ui.Messages)
                        Assert.True(ValdeZo.My.MyProject.Forms.Login.Visible)
                        Assert.Contains("SMS", tops(main))
@@ -234,7 +213,7 @@ Public Class AdminTests
     Public Sub CompanyRegisterLoadsUpdatesAndChangesTheLogo()
         Using api As New Api()
             Run(Async Function()
-                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.Test2ToolStripMenuItem.PerformClick()
                        Dim reg = Application.OpenForms.OfType(Of ValdeZo.CompanyRegister)().Single()
                        Await Ui.Until(Function() reg.cname.Text = "ValdeZo Co-operative Bank")
@@ -272,11 +251,11 @@ Public Class AdminTests
                        capital.paidup.Text = "250000"
                        capital.isMandatory.Checked = True
                        capital.saveCapital.PerformClick()
-                       Await Ui.Until(Function() Count(capital.capitalLists) = 1)
+                       Await Ui.Until(Function() Ui.Count(capital.capitalLists) = 1)
                        Assert.Equal("Capital added successfully", Ui.LastMessage())
                        Assert.Equal("True", api.Rows("capital")(0)("mandatory").ToString())
                        ClickDelete(capital.capitalLists, 0)
-                       Await Ui.Until(Function() Count(capital.capitalLists) = 0)
+                       Await Ui.Until(Function() Ui.Count(capital.capitalLists) = 0)
                        Assert.Empty(api.Rows("capital"))
                        capital.saveCapital.PerformClick()
                        Await Said("Failed: enter the authorised and paid-up capital")
@@ -284,10 +263,10 @@ Public Class AdminTests
 
                        Dim share = ValdeZo.My.MyProject.Forms.ShareConfiguration
                        share.Show()
-                       Await Ui.Until(Function() Count(share.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(share.DataGridView1) = 1)
                        share.per_share_amount.Text = "20"
                        share.updateCompany.PerformClick()
-                       Await Ui.Until(Function() Count(share.DataGridView1) = 1 AndAlso share.DataGridView1.Rows(0).Cells("Available share").Value.ToString() = "50000")
+                       Await Ui.Until(Function() Ui.Count(share.DataGridView1) = 1 AndAlso share.DataGridView1.Rows(0).Cells("Available share").Value.ToString() = "50000")
                        share.per_share_amount.Text = "abc"
                        share.updateCompany.PerformClick()
                        Await Said("Failed: enter a share price above zero")
@@ -300,13 +279,13 @@ Public Class AdminTests
                            banks.opening_dr.Text = "1000"
                            banks.opening_cr.Text = "100"
                            banks.close.PerformClick()
-                           Await Ui.Until(Function() Count(banks.DataGridView1) = api.Rows("banks").Count AndAlso api.Rows("banks").Any(Function(b) b("ac_no").ToString() = ac))
+                           Await Ui.Until(Function() Ui.Count(banks.DataGridView1) = api.Rows("banks").Count AndAlso api.Rows("banks").Any(Function(b) b("ac_no").ToString() = ac))
                        Next
                        Assert.Equal("900", api.Rows("banks")(0)("balance").ToString())
                        banks.close.PerformClick()
                        Await Said("Failed: this account number already exists")
                        ClickDelete(banks.DataGridView1, 0)
-                       Await Ui.Until(Function() Count(banks.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(banks.DataGridView1) = 1)
                        Assert.Equal("AC-2", api.Rows("banks").Single()("ac_no").ToString())
                    End Function)
         End Using
@@ -339,7 +318,7 @@ Public Class AdminTests
                            Assert.True(File.Exists(api.Host.Store.ImagePath(row(f).ToString())))
                        Next
                        ClickDelete(dir.DataGridView1, 0)
-                       Await Ui.Until(Function() Count(dir.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(dir.DataGridView1) = 1)
                        Assert.Equal("Mira", api.Rows("directors").Single()("name").ToString())
                    End Function)
         End Using
@@ -355,18 +334,18 @@ Public Class AdminTests
                        For Each title In {"Kerala", "Goa"}
                            states.stitle.Text = title
                            states.save.PerformClick()
-                           Await Ui.Until(Function() Count(states.DataGridView1) = api.Rows("states").Count AndAlso api.Rows("states").Any(Function(x) x("title").ToString() = title))
+                           Await Ui.Until(Function() Ui.Count(states.DataGridView1) = api.Rows("states").Count AndAlso api.Rows("states").Any(Function(x) x("title").ToString() = title))
                        Next
                        states.stitle.Text = "Goa"
                        states.save.PerformClick()
                        Await Said("Failed: this state already exists")
                        ClickDelete(states.DataGridView1, 1)
-                       Await Ui.Until(Function() Count(states.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(states.DataGridView1) = 1)
                        Assert.Equal("Kerala", api.Rows("states").Single()("title").ToString())
 
                        Dim branches = ValdeZo.My.MyProject.Forms.BranchMaster
                        branches.Show()
-                       Await Ui.Until(Function() branches.mstate.Items.Count = 1 AndAlso Count(branches.DataGridView1) = 1)
+                       Await Ui.Until(Function() branches.mstate.Items.Count = 1 AndAlso Ui.Count(branches.DataGridView1) = 1)
                        For Each name In {"North", "South"}
                            branches.office_name.Text = name
                            branches.mstate.SelectedIndex = 0
@@ -386,17 +365,17 @@ Public Class AdminTests
     Public Sub SoftwareUsersAddEditDeleteAndTheAddedUserLogsIn()
         Using api As New Api()
             Run(Async Function()
-                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.AddNewUserToolStripMenuItem.PerformClick()
                        Dim users = ValdeZo.My.MyProject.Forms.SoftwareUsers
-                       Await Ui.Until(Function() Count(users.DataGridView1) = 2 AndAlso users.branch.Items.Count = 1)
+                       Await Ui.Until(Function() Ui.Count(users.DataGridView1) = 2 AndAlso users.branch.Items.Count = 1)
                        users.uname.Text = "Clerk"
                        users.uemail.Text = "clerk@valdezo.example"
                        users.upassword.Text = "clerk1"
                        users.upermission.SelectedItem = "Employee"
                        users.branch.SelectedIndex = 0
                        users.uadd.PerformClick()
-                       Await Ui.Until(Function() Count(users.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(users.DataGridView1) = 3)
                        users.uadd.PerformClick()
                        Await Said("Failed: a user with this email already exists")
                        Raise(users.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 2))
@@ -419,7 +398,7 @@ Public Class AdminTests
     Public Sub ChangeSelfPasswordChangesItOnlyWhenBothBoxesMatch()
         Using api As New Api()
             Run(Async Function()
-                       Dim main = Await Enter("employee@valdezo.example", "employee123")
+                       Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        main.ChangePasswordToolStripMenuItem.PerformClick()
                        Dim change = ValdeZo.My.MyProject.Forms.ChangeSelfPassword
                        Await Ui.Until(Function() change.mname.Text = "Employee")
@@ -463,7 +442,7 @@ Public Class AdminTests
     Public Sub APIStatusReportsTheServerAndBackupDownloadWritesTheCompanysData()
         Using api As New Api()
             Run(Async Function()
-                       Dim main = Await Enter("admin@valdezo.example", "admin123")
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.APIStatusToolStripMenuItem.PerformClick()
                        Dim status = ValdeZo.My.MyProject.Forms.APIStatus
                        Await Ui.Until(Function() status.statusLBL.Text = "Status : Online")

@@ -60,12 +60,16 @@ Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to the next boxes (Yes answers a confirmation).</summary>
     Public Shared Answer As DialogResult = DialogResult.Yes
+    ''' <summary>Exceptions the forms' handlers let escape.</summary>
+    Public Shared ReadOnly Errors As New List(Of String)
 
     Private Shared uiThread As Thread
     Private Shared uiContext As SynchronizationContext
 
     Private Shared Sub EnsureThread()
         If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then Return
+        ' An exception a handler lets escape is noted instead of opening Mono's modal error dialog.
+        AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception.Message)
         Dim ready As New ManualResetEventSlim()
         uiThread = New Thread(
             Sub()
@@ -75,7 +79,10 @@ Public Class Ui
                 AddHandler boxes.Tick, Sub() AnswerBoxes()
                 boxes.Start()
                 ready.Set()
-                Application.Run()
+                ' The loop runs again after a form's Application.Exit, so later tests still have it.
+                Do
+                    Application.Run()
+                Loop
             End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
@@ -86,6 +93,7 @@ Public Class Ui
     Public Shared Sub Run(body As Func(Of Task), Optional seconds As Integer = 90)
         EnsureThread()
         Messages.Clear()
+        Errors.Clear()
         Answer = DialogResult.Yes
         Dim err As Exception = Nothing
         Dim done As New ManualResetEventSlim()
@@ -99,7 +107,7 @@ Public Class Ui
                                done.Set()
                            End Try
                        End Sub, Nothing)
-        If Not done.Wait(TimeSpan.FromSeconds(seconds)) Then Throw New TimeoutException("the test's forms did not finish in " & seconds & " s; messages: " & String.Join(" | ", Messages))
+        If Not done.Wait(TimeSpan.FromSeconds(seconds)) Then Throw New TimeoutException("the test's forms did not finish in " & seconds & " s; messages: " & String.Join(" | ", Messages) & "; errors: " & String.Join(" | ", Errors))
         If err IsNot Nothing Then Throw New Exception(err.Message & " (messages: " & String.Join(" | ", Messages) & ")", err)
     End Sub
 
@@ -137,4 +145,30 @@ Public Class Ui
     Public Shared Function LastMessage() As String
         Return If(Messages.Count = 0, Nothing, Messages(Messages.Count - 1))
     End Function
+    ''' <summary>Logs in through Login's own button, presses Dashboard's ENTER and returns MainDashboard.</summary>
+    Public Shared Async Function EnterMain(email As String, password As String) As Task(Of ValdeZo.MainDashboard)
+        Dim login = ValdeZo.My.MyProject.Forms.Login
+        login.Show()
+        login.usernameLogin.Text = email
+        login.passwordLogin.Text = password
+        login.loginBTN.PerformClick()
+        Await Until(Function() Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Any())
+        Dim dash = Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Single()
+        Await Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
+        dash.gunaBTN2.PerformClick()
+        Dim main = ValdeZo.My.MyProject.Forms.MainDashboard
+        Await Until(Function() main.Visible)
+        Return main
+    End Function
+
+    ''' <summary>The rows of a grid, less the new-row placeholder.</summary>
+    Public Shared Function Count(grid As DataGridView) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+    End Function
+
+    ''' <summary>A click on a grid cell as a user's click raises it (content: a button cell's click).</summary>
+    Public Shared Sub ClickCell(grid As DataGridView, row As Integer, Optional col As Integer = 1, Optional content As Boolean = False)
+        Dim m = GetType(DataGridView).GetMethod(If(content, "OnCellContentClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance)
+        m.Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+    End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class LoansTests
                        Dim one = MyProject.Forms.LoanMaster
                        one.title.Text = "Personal" : one.interest.Text = "12"
                        one.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(one.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(one.DataGridView1) = 1)
                        Assert.Equal("Loan type saved.", Ui.LastMessage())
                        one.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Please enter the loan type's title.")
@@ -30,10 +30,10 @@ Public Class LoansTests
                        MyProject.Forms.MainDashboard.GroupLoanMasterToolStripMenuItem1.PerformClick()
                        Dim group = MyProject.Forms.GroupLoanMaster
                        Await Ui.Until(Function() group.DataGridView1.DataSource IsNot Nothing)
-                       Assert.Equal(0, Count(group.DataGridView1))
+                       Assert.Equal(0, Ui.Count(group.DataGridView1))
                        group.title.Text = "Self Help" : group.interest.Text = "14"
                        group.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(group.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(group.DataGridView1) = 1)
                        Assert.Equal("Self Help", group.DataGridView1.Rows(0).Cells("Title").Value)
                        Assert.Equal({"Single", "Group"}, api.Rows("loan_types").Select(Function(t) t("type").ToString()))
                    End Function)
@@ -88,26 +88,26 @@ Public Class LoansTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = MyProject.Forms.LoanSearch
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 3)
                        f.member_code.Text = "M099"
                        f.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Error")
                        f.member_code.Text = "M002"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 1)
-                       ClickCell(f.DataGridView1, 0)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.deleteBTN.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        Assert.Equal("Loan LN00003 deleted.", Ui.LastMessage())
-                       ClickCell(f.DataGridView1, 0)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.approve_btn.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Loan approved.")
                        Await Ui.Until(Function() f.DataGridView1.Rows(0).Cells("Approval").Value.ToString() = "Approved")
-                       ClickCell(f.DataGridView1, 1)
+                       Ui.ClickCell(f.DataGridView1, 1)
                        f.reject_btn.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(1).Cells("Approval").Value.ToString() = "Reject")
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(1).Cells("Approval").Value.ToString() = "Reject")
 
-                       ClickCell(f.DataGridView1, 0)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.edtBTN.PerformClick()
                        Dim edit = MyProject.Forms.PersonalLoanEdit
                        Await Ui.Until(Function() edit.amount.Text = "10000" AndAlso edit.interest.Text = "12")
@@ -137,13 +137,13 @@ Public Class LoansTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = MyProject.Forms.LoanApproval
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        f.member_code.Text = "M001"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 1)
-                       ClickCell(f.DataGridView1, 0)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.loanDistributed.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(0).Cells("Disbursement").Value.ToString() = "Distributed")
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(0).Cells("Disbursement").Value.ToString() = "Distributed")
                        Assert.Equal("Loan distributed.", Ui.Messages(0))
 
                        f.payEMI.PerformClick()
@@ -179,11 +179,11 @@ Public Class LoansTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = MyProject.Forms.LoanAccountLedger
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 3)
                        Assert.Equal("2000", f.DataGridView1.Rows(0).Cells("Total paid").Value)
                        f.loan_id.Text = "LN00002"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
                        Assert.Equal("LN00002", f.DataGridView1.Rows(0).Cells("Loan id").Value)
                        f.loan_id.Text = "LN09999"
                        f.Guna2Button1.PerformClick()
@@ -230,15 +230,15 @@ Public Class LoansTests
                        Await api.LoginAs("admin@valdezo.example", "admin123")
                        Dim f = MyProject.Forms.GroupLoanList
                        f.Show()
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 2)
-                       ClickCell(f.DataGridView1, 1)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
+                       Ui.ClickCell(f.DataGridView1, 1)
                        f.reject_btn.PerformClick()
                        Await Ui.Until(Function() f.DataGridView1.Rows(1).Cells("Approval").Value.ToString() = "Reject")
                        f.distBTN.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Only an approved group loan can be distributed.")
-                       ClickCell(f.DataGridView1, 1, f.DataGridView1.Columns("DeleteButtonColumn").Index, content:=True)
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 1)
-                       ClickCell(f.DataGridView1, 0)
+                       Ui.ClickCell(f.DataGridView1, 1, f.DataGridView1.Columns("DeleteButtonColumn").Index, content:=True)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
+                       Ui.ClickCell(f.DataGridView1, 0)
                        f.approve_btn.PerformClick()
                        Await Ui.Until(Function() f.DataGridView1.Rows(0).Cells("Approval").Value.ToString() = "Approved")
                        f.distBTN.PerformClick()
@@ -268,7 +268,7 @@ Public Class LoansTests
                        f.group_code.Text = "GL00001"
                        Await f.GET_GROUP_LOAN_INFO_HTTP()
                        Assert.Equal({"G1", "Weavers", "2", "14"}, {f.group_code.Text, f.group_name.Text, f.group_capacity.Text, f.interest.Text})
-                       Assert.Equal(0, Count(f.DataGridView1))
+                       Assert.Equal(0, Ui.Count(f.DataGridView1))
                        For Each code In {"M001", "M001"}
                            f.member_code.Text = code
                            Await f.GET_USER_INFO_WITH_M_CODE_HTTP()
@@ -278,8 +278,8 @@ Public Class LoansTests
                        Next
                        Assert.Equal({"Member M001 added to group G1.", "Member M001 is already in this group."}, Ui.Messages)
                        Assert.Equal("Asha Rao", f.DataGridView1.Rows(0).Cells("Name").Value)
-                       ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("DeleteButtonColumn").Index, content:=True)
-                       Await Ui.Until(Function() Count(f.DataGridView1) = 0)
+                       Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("DeleteButtonColumn").Index, content:=True)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 0)
                        Assert.Empty(api.Rows("group_members"))
                    End Function)
         End Using
@@ -295,7 +295,7 @@ Public Class LoansTests
                        Dim list = MyProject.Forms.LoanApproval
                        list.Show()
                        Await Ui.Until(Function() list.DataGridView1.DataSource IsNot Nothing)
-                       Assert.Equal(0, Count(list.DataGridView1))
+                       Assert.Equal(0, Ui.Count(list.DataGridView1))
                        Dim pay = MyProject.Forms.LoanEMiPayment
                        pay.Show()
                        For Each id In {"LN00001", "LN09999"}
@@ -346,14 +346,4 @@ Public Class LoansTests
         api.Host.Store.Save()
     End Sub
 
-    ' The grid's data rows (without the new-row line).
-    Private Shared Function Count(grid As DataGridView) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow)
-    End Function
-
-    ' A click on a grid cell, raised through the grid as a user's click is (content: a button cell's click).
-    Private Shared Sub ClickCell(grid As DataGridView, row As Integer, Optional col As Integer = 1, Optional content As Boolean = False)
-        Dim m = GetType(DataGridView).GetMethod(If(content, "OnCellContentClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance)
-        m.Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
-    End Sub
 End Class

@@ -7,28 +7,8 @@ Public Class MembersTests
         End Get
     End Property
 
-    ' Logs in through Login, presses Dashboard's ENTER and returns MainDashboard.
-    Private Shared Async Function StartMain(api As Api) As Task(Of MainDashboard)
-        Dim login As New Login()
-        login.Show()
-        Assert.True(Await login.LoginAsync(GLobalData.APP_API, "admin@valdezo.example", "admin123"))
-        Dim dash = Application.OpenForms.OfType(Of Dashboard)().Single()
-        dash.gunaBTN2.PerformClick()
-        Return Forms.MainDashboard
-    End Function
-
-    ' Raises a grid's CellClick (or CellContentClick) the way a mouse click does.
-    Private Shared Sub ClickCell(grid As DataGridView, column As String, row As Integer, Optional content As Boolean = False)
-        Dim m = GetType(DataGridView).GetMethod(If(content, "OnCellContentClick", "OnCellClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        m.Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
-    End Sub
-
     Private Shared Function Cells(grid As DataGridView, column As String) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(column).Value)).ToList()
-    End Function
-
-    Private Shared Function Rows(grid As DataGridView) As Integer
-        Return grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
     End Function
 
     Private Shared Function Member(id As String, code As String, name As String, Optional intro As String = "", Optional rank As String = "",
@@ -49,7 +29,7 @@ Public Class MembersTests
             Seed(api, "banks", New JObject From {{"id", "1"}, {"cid", "1"}, {"ac_no", "111"}, {"bank_name", "SBI"}})
             Seed(api, "members", New JObject From {{"id", "1"}, {"cid", "1"}, {"member_code", "M0001"}, {"name", "Mr. Intro"}, {"rank", "Agent"}})
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.MemberEntryToolStripMenuItem.PerformClick()
                        Dim f = Forms.MemberEntry
                        Await Ui.Until(Function() f.office_name.Items.Count = 1 AndAlso f.mstate.Items.Count = 1 AndAlso f.diposit_ac.Items.Count = 1)
@@ -89,10 +69,10 @@ Public Class MembersTests
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Ms. Down", "M0001"), Member("3", "M0003", "Mr. Other"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.MemberSearchToolStripMenuItem.PerformClick()
                        Dim s = Forms.MemberSearch
-                       Await Ui.Until(Function() Rows(s.DataGridView1) = 3)
+                       Await Ui.Until(Function() Ui.Count(s.DataGridView1) = 3)
                        s.search_value.Text = "M0003"
                        Await s.searchmembers()
                        Assert.Equal({"Mr. Other"}, Cells(s.DataGridView1, "Name"))
@@ -103,7 +83,7 @@ Public Class MembersTests
                        s.search_value.Text = "M0404"
                        Await s.searchmembers()
                        Assert.Equal("Member not found!", Ui.LastMessage())
-                       ClickCell(s.DataGridView1, "Name", 0)
+                       Ui.ClickCell(s.DataGridView1, 0, s.DataGridView1.Columns("Name").Index)
                        s.receiptBTN.PerformClick()
                        Assert.Equal("JOINING_RECEIPT", Forms.PrintForm.print)
                        Assert.Equal("2", Forms.PrintForm.value)
@@ -133,16 +113,16 @@ Public Class MembersTests
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. One", approval:="Pending"), Member("2", "M0002", "Mr. Two", approval:="Pending"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.EmployeeToolStripMenuItem.PerformClick()
                        Dim f = Forms.MemberJoiningReport
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
-                       ClickCell(f.DataGridView1, "Name", 0)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
+                       Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("Name").Index)
                        Await f.UPDATE_USER_APPROVAL()
                        Assert.Equal({"Mr. Two"}, Cells(f.DataGridView1, "Name"))
-                       ClickCell(f.DataGridView1, "Name", 0)
+                       Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("Name").Index)
                        Await f.UPDATE_USER_APPROVAL_REJECT()
-                       Assert.Equal(0, Rows(f.DataGridView1))
+                       Assert.Equal(0, Ui.Count(f.DataGridView1))
                        Assert.Equal("Approved", api.Rows("members")(0)("approval").ToString())
                        Assert.Equal("Rejected", api.Rows("members")(1)("approval").ToString())
                    End Function)
@@ -155,7 +135,7 @@ Public Class MembersTests
             Seed(api, "branches", New JObject From {{"id", "2"}, {"cid", "1"}, {"name", "North"}})
             Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Ms. Moved"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.MemberAssociateTransferToolStripMenuItem.PerformClick()
                        Dim f = Forms.MemberTransfer
                        Await Ui.Until(Function() f.office_name.Items.Count = 2)
@@ -183,10 +163,10 @@ Public Class MembersTests
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.ManageUsersToolStripMenuItem.PerformClick()
                        Dim f = Forms.ManageUsers
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        Assert.Equal({"M0001", "M0002"}, Cells(f.DataGridView1, "Member code"))
                        f.Guna2Button1.PerformClick()
                        Assert.Equal("Under maintenance", Ui.LastMessage())
@@ -200,13 +180,13 @@ Public Class MembersTests
             Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}, {"incentive", "2"}})
             Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.AddExecutiveToolStripMenuItem.PerformClick()
                        Dim a = Forms.ExecutiveAdd
                        Await Ui.Until(Function() a.ranks.Items.Count = 1)
                        a.memberid.Text = "M0002"
                        a.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Rows(a.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(a.DataGridView1) = 1)
                        a.ranks.SelectedIndex = 0
                        Await a.UPDATE_USER_RANKHttp()
                        Assert.Equal("Agent", api.Rows("members")(1)("rank").ToString())
@@ -215,17 +195,17 @@ Public Class MembersTests
                        Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
                        main.ActiveExecutivesToolStripMenuItem.PerformClick()
                        Dim l = Forms.ExecutiveList
-                       Await Ui.Until(Function() Rows(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 1)
+                       Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 1)
                        Assert.Equal({"", "Agent"}, Cells(l.DataGridView1, "Rank"))
-                       ClickCell(l.DataGridView1, "Name", 0)
+                       Ui.ClickCell(l.DataGridView1, 0, l.DataGridView1.Columns("Name").Index)
                        l.ranks.SelectedIndex = 0
                        Await l.UPDATE_USER_RANKHttp()
                        Assert.Equal({"Agent", "Agent"}, Cells(l.DataGridView1, "Rank"))
                        l.memberid.Text = "M0001"
                        l.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Rows(l.DataGridView1) = 1)
-                       ClickCell(l.DataGridView1, "DeleteButtonColumn", 0, content:=True)
-                       Await Ui.Until(Function() Rows(l.DataGridView1) = 1 AndAlso api.Rows("members").Count = 1)
+                       Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 1)
+                       Ui.ClickCell(l.DataGridView1, 0, l.DataGridView1.Columns("DeleteButtonColumn").Index, True)
+                       Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 1 AndAlso api.Rows("members").Count = 1)
                        Assert.Equal("M0002", api.Rows("members")(0)("member_code").ToString())
                    End Function)
         End Using
@@ -237,20 +217,20 @@ Public Class MembersTests
             Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}}, New JObject From {{"id", "2"}, {"cid", "1"}, {"title", "Manager"}})
             Seed(api, "members", Member("1", "M0001", "Mr. One", rank:="Agent"), Member("2", "M0002", "Mr. Two"), Member("3", "M0003", "Mr. Three", rank:="Agent"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.ActiveExecutiveListToolStripMenuItem.PerformClick()
                        Dim f = Forms.ExecutiveActiveList
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2 AndAlso f.ranks.Items.Count = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.ranks.Items.Count = 2)
                        Assert.Equal({"M0001", "M0003"}, Cells(f.DataGridView1, "Executive code"))
-                       ClickCell(f.DataGridView1, "Name", 0)
+                       Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("Name").Index)
                        f.ranks.SelectedItem = "Manager"
                        Await f.UPDATE_USER_RANKHttp()
                        Assert.Equal({"Manager", "Agent"}, Cells(f.DataGridView1, "Rank"))
-                       ClickCell(f.DataGridView1, "Name", 1)
+                       Ui.ClickCell(f.DataGridView1, 1, f.DataGridView1.Columns("Name").Index)
                        f.idCardPrint.PerformClick()
                        Assert.Equal("3", Forms.PrintForm.value)
-                       ClickCell(f.DataGridView1, "DeleteButtonColumn", 1, content:=True)
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Ui.ClickCell(f.DataGridView1, 1, f.DataGridView1.Columns("DeleteButtonColumn").Index, True)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
                        Assert.Equal("", api.Rows("members")(2)("rank").ToString())
                        f.memberid.Text = "M0001"
                        f.Guna2Button1.PerformClick()
@@ -267,14 +247,14 @@ Public Class MembersTests
             Seed(api, "policy_txns", New JObject From {{"id", "1"}, {"cid", "1"}, {"executive_code", "M0001"}, {"collection_amt", "1000"}, {"policy_id", "P1"}})
             Seed(api, "loan_emis", New JObject From {{"id", "1"}, {"cid", "1"}, {"executive_code", "M0002"}, {"amount", "400"}, {"loan_id", "L1"}})
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.EmployeeTransactionsToolStripMenuItem.PerformClick()
                        Dim f = Forms.ExecutiveTransactions
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 2)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2)
                        Assert.Equal({"50", "0"}, Cells(f.DataGridView1, "Earning"))
                        f.executive_code.Text = "M0002"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
                        Assert.Equal({"400"}, Cells(f.DataGridView1, "Amount"))
                        f.executive_code.Text = "M0404"
                        f.Guna2Button1.PerformClick()
@@ -287,23 +267,23 @@ Public Class MembersTests
     Public Sub RankMasterAndIncentiveChartFeedPromoteCombosAndEarnings()
         Using api As New Api()
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.ToolStripMenuItem4.PerformClick()
                        Dim r = Forms.RankMaster
                        r.rtitle.Text = "Agent"
                        Await r.ADD_RANKHttp()
                        r.rtitle.Text = "Temp"
                        Await r.ADD_RANKHttp()
-                       Await Ui.Until(Function() Rows(r.DataGridView1) = 2)
-                       ClickCell(r.DataGridView1, "DeleteButtonColumn", 1, content:=True)
-                       Await Ui.Until(Function() Rows(r.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(r.DataGridView1) = 2)
+                       Ui.ClickCell(r.DataGridView1, 1, r.DataGridView1.Columns("DeleteButtonColumn").Index, True)
+                       Await Ui.Until(Function() Ui.Count(r.DataGridView1) = 1)
                        r.rtitle.Text = ""
                        Await r.ADD_RANKHttp()
                        Assert.Equal("Please enter a rank title", Ui.LastMessage())
                        main.IncentiveChartToolStripMenuItem.PerformClick()
                        Dim c = Forms.IncentiveChart
-                       Await Ui.Until(Function() Rows(c.DataGridView1) = 1)
-                       ClickCell(c.DataGridView1, "Rank", 0)
+                       Await Ui.Until(Function() Ui.Count(c.DataGridView1) = 1)
+                       Ui.ClickCell(c.DataGridView1, 0, c.DataGridView1.Columns("Rank").Index)
                        Assert.Equal("Agent", c.rank_title.Text)
                        c.incentive.Text = "7.5"
                        Await c.UPDATE_RANK_INCENTIVEHttp()
@@ -322,25 +302,25 @@ Public Class MembersTests
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.ActiveEmployeeAppToolStripMenuItem.PerformClick()
                        Dim a = Forms.ApplicationActiveUsers
-                       Await Ui.Until(Function() Rows(a.DataGridView1) = 2)
-                       ClickCell(a.DataGridView1, "Name", 0)
+                       Await Ui.Until(Function() Ui.Count(a.DataGridView1) = 2)
+                       Ui.ClickCell(a.DataGridView1, 0, a.DataGridView1.Columns("Name").Index)
                        Await a.UPDATE_USER_RANKHttp("Deactivate")
                        Assert.Equal({"Mr. Two"}, Cells(a.DataGridView1, "Name"))
                        main.DeactivatedEmployeeListToolStripMenuItem.PerformClick()
                        Dim d = Forms.ApplicationDeactiveUsers
-                       Await Ui.Until(Function() Rows(d.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(d.DataGridView1) = 1)
                        d.executive_code.Text = "M0404"
                        d.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
                        d.executive_code.Text = "M0001"
                        d.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Cells(d.DataGridView1, "Status").SequenceEqual({"Deactivate"}))
-                       ClickCell(d.DataGridView1, "Name", 0)
+                       Ui.ClickCell(d.DataGridView1, 0, d.DataGridView1.Columns("Name").Index)
                        Await d.UPDATE_USER_RANKHttp("Active")
-                       Assert.Equal(0, Rows(d.DataGridView1))
+                       Assert.Equal(0, Ui.Count(d.DataGridView1))
                        Assert.Equal("Active", api.Rows("members")(0)("status").ToString())
                    End Function)
         End Using
@@ -351,7 +331,7 @@ Public Class MembersTests
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. One"))
             Ui.Run(Async Function()
-                       Dim main = Await StartMain(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.InternalMessagesToolStripMenuItem.PerformClick()
                        Dim f = Forms.InternalMessages
                        Await Ui.Until(Function() f.send_to.Items.Count = 1)
@@ -360,10 +340,10 @@ Public Class MembersTests
                        f.mtitle.Text = "Meeting"
                        f.mdescription.Text = "At ten"
                        f.close.PerformClick()
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 1)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
                        Assert.Equal("Message sent", Ui.LastMessage())
-                       ClickCell(f.DataGridView1, "DeleteButtonColumn", 0, content:=True)
-                       Await Ui.Until(Function() Rows(f.DataGridView1) = 0)
+                       Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("DeleteButtonColumn").Index, True)
+                       Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 0)
                        Assert.Empty(api.Rows("messages"))
                    End Function)
         End Using

@@ -4,14 +4,6 @@ Imports ValdeZo
 Public Class PoliciesTests
     ' ---- helpers ----
 
-    ''' <summary>Logs in through Login and presses Dashboard's ENTER: the main dashboard the program shows.</summary>
-    Private Shared Async Function Start(api As Api, Optional email As String = "admin@valdezo.example", Optional password As String = "admin123") As Task(Of MainDashboard)
-        Assert.True(Await api.LoginAs(email, password))
-        Dim dash = Application.OpenForms.OfType(Of Dashboard)().Last()
-        dash.gunaBTN2.PerformClick()
-        Return ValdeZo.My.MyProject.Forms.MainDashboard
-    End Function
-
     ''' <summary>A policy row as the stand-in keeps it (what PolicyEntry saves), with the given fields changed.</summary>
     Private Shared Function Seed(api As Api, id As String, ParamArray pairs As String()) As JObject
         Dim row As New JObject From {
@@ -40,11 +32,6 @@ Public Class PoliciesTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).Value)).ToList()
     End Function
 
-    ''' <summary>A click on a grid row, as the operator's click raises it.</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, index As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, index)})
-    End Sub
-
     ''' <summary>Clicks and waits until the handler's message box has been answered and closed.</summary>
     Private Shared Async Function Clicked(button As Button, message As String) As Task
         Dim count = Ui.Messages.Count
@@ -66,7 +53,7 @@ Public Class PoliciesTests
             api.Rows("members").Add(New JObject From {{"id", "2"}, {"cid", "1"}, {"member_code", "E7"}, {"name", "Vik Agent"}, {"rank", "Manager"}})
             api.Host.Store.Save()
             Ui.Run(Async Function()
-                       Dim main = Await Start(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.AddNewPolicyToolStripMenuItem.PerformClick()
                        Dim entry = ValdeZo.My.MyProject.Forms.PolicyEntry
                        Assert.True(entry.Visible)
@@ -111,7 +98,7 @@ Public Class PoliciesTests
             Seed(api, "1", "approval", "Pending")
             Seed(api, "2", "approval", "Pending")
             Ui.Run(Async Function()
-                       Dim main = Await Start(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.PolicyRenewalToolStripMenuItem1.PerformClick()
                        Dim list = ValdeZo.My.MyProject.Forms.PolicyList
                        Dim grid = list.DataGridView1
@@ -120,7 +107,7 @@ Public Class PoliciesTests
                        list.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() grid.Rows.Count = 1)
                        Assert.Equal("POL00002", Column(grid, "Policy id")(0))
-                       ClickRow(grid, 0)
+                       Ui.ClickCell(grid, 0)
                        Assert.True(list.approve_btn.Visible AndAlso list.deleteBTN.Visible AndAlso list.renewBTN.Visible)
                        Await Clicked(list.approve_btn, "Policy Approved")
                        Assert.Equal("Approved", Stored(api, "2")("approval").ToString())
@@ -147,11 +134,11 @@ Public Class PoliciesTests
         Using api As New Api()
             Seed(api, "1")
             Ui.Run(Async Function()
-                       Dim main = Await Start(api, "employee@valdezo.example", "employee123")
+                       Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        main.ManagePolicyToolStripMenuItem.PerformClick()
                        Dim list = ValdeZo.My.MyProject.Forms.PolicyList
                        Await Ui.Until(Function() list.DataGridView1.Rows.Count = 1)
-                       ClickRow(list.DataGridView1, 0)
+                       Ui.ClickCell(list.DataGridView1, 0)
                        Assert.True(list.renewBTN.Visible AndAlso list.edtBTN.Visible)
                        Assert.False(list.approve_btn.Visible OrElse list.reject_btn.Visible OrElse list.deleteBTN.Visible)
                    End Function)
@@ -168,7 +155,7 @@ Public Class PoliciesTests
                        Dim list As New PolicyList()
                        list.Show()
                        Await Ui.Until(Function() list.DataGridView1.Rows.Count = 2)
-                       ClickRow(list.DataGridView1, 1)
+                       Ui.ClickCell(list.DataGridView1, 1)
                        list.edtBTN.PerformClick()
                        Dim edit = ValdeZo.My.MyProject.Forms.PolicyEdit
                        Await Ui.Until(Function() edit.member_code.Text = "M2")
@@ -197,7 +184,7 @@ Public Class PoliciesTests
                        Dim list As New PolicyList()
                        list.Show()
                        Await Ui.Until(Function() list.DataGridView1.Rows.Count = 2)
-                       ClickRow(list.DataGridView1, 0)
+                       Ui.ClickCell(list.DataGridView1, 0)
                        list.renewBTN.PerformClick()
                        Dim renew = ValdeZo.My.MyProject.Forms.PolicyRenew
                        Await Ui.Until(Function() renew.policy_id.Text = "POL00001" AndAlso renew.bank_ac.Items.Count = 1)
@@ -227,7 +214,7 @@ Public Class PoliciesTests
                        Assert.Equal("2000", api.Rows("banks")(0)("balance").ToString())
 
                        ' Opened again: 1 still due; Print shows this policy's renewals.
-                       ClickRow(list.DataGridView1, 0)
+                       Ui.ClickCell(list.DataGridView1, 0)
                        list.renewBTN.PerformClick()
                        renew = ValdeZo.My.MyProject.Forms.PolicyRenew
                        Await Ui.Until(Function() renew.policy_id.Text = "POL00001")
@@ -250,7 +237,7 @@ Public Class PoliciesTests
             Next
             api.Host.Store.Save()
             Ui.Run(Async Function()
-                       Dim main = Await Start(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.PolicyRenewalTransactionsToolStripMenuItem.PerformClick()
                        Dim form = ValdeZo.My.MyProject.Forms.PolicyRenewalTransactions
                        Await Ui.Until(Function() form.DataGridView1.Rows.Count = 2)
@@ -267,7 +254,7 @@ Public Class PoliciesTests
             Seed(api, "2", "date", Date.Today.ToString("yyyy-MM-dd"), "maturity_duration", "5Y")
             Seed(api, "3", "date", "2020-03-01", "maturity_duration", "1Y", "approval", "Pending")
             Ui.Run(Async Function()
-                       Dim main = Await Start(api)
+                       Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.MaturityMasterToolStripMenuItem.PerformClick()
                        Dim form = ValdeZo.My.MyProject.Forms.MaturityList
                        Await Ui.Until(Function() form.DataGridView1.Rows.Count > 0)
