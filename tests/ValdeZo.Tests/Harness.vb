@@ -102,8 +102,12 @@ Public Class Ui
                                Await body()
                            Catch ex As Exception
                                err = ex
-                           Finally
+                           End Try
+                           ' Lets a handler's request still in flight answer here, not in the next test.
+                           Await Task.Delay(300)
+                           Try
                                CloseForms()
+                           Finally
                                done.Set()
                            End Try
                        End Sub, Nothing)
