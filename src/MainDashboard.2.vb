@@ -40,12 +40,12 @@ Partial Public Class MainDashboard
             MainMenu.Items.Remove(ModificationsToolStripMenuItem)
             MainMenu.Items.Remove(HRMToolStripMenuItem)
             MainMenu.Items.Remove(SMSToolStripMenuItem)
-            MainMenu.Items.Remove(ActiveSoftwareUsersToolStripMenuItem)
-            MainMenu.Items.Remove(AddNewUserToolStripMenuItem)
-            MainMenu.Items.Remove(MemberAssociateRankPromotionToolStripMenuItem)
-            MainMenu.Items.Remove(IncentiveChartToolStripMenuItem)
-            MainMenu.Items.Remove(IncentiveMasterToolStripMenuItem)
-            MainMenu.Items.Remove(DownloadBackupToolStripMenuItem)
+            ActiveSoftwareUsersToolStripMenuItem.Owner.Items.Remove(ActiveSoftwareUsersToolStripMenuItem)
+            AddNewUserToolStripMenuItem.Owner.Items.Remove(AddNewUserToolStripMenuItem)
+            MemberAssociateRankPromotionToolStripMenuItem.Owner.Items.Remove(MemberAssociateRankPromotionToolStripMenuItem)
+            IncentiveChartToolStripMenuItem.Owner.Items.Remove(IncentiveChartToolStripMenuItem)
+            IncentiveMasterToolStripMenuItem.Owner.Items.Remove(IncentiveMasterToolStripMenuItem)
+            DownloadBackupToolStripMenuItem.Owner.Items.Remove(DownloadBackupToolStripMenuItem)
         ElseIf MyConfig.GLobalData.rank = "Admin" Then
             ' Admins keep every menu except SMS.
             MainMenu.Items.Remove(SMSToolStripMenuItem)

@@ -188,16 +188,33 @@ Public Class AdminTests
     Public Sub MenusAreTrimmedByRank()
         Using api As New Api()
             Dim tops = Function(m As ValdeZo.MainDashboard) String.Join(",", m.MainMenu.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+            ' The six sub-menu items the Employee branch takes away, each with the menu that holds it.
+            Dim adminOnly = Function(m As ValdeZo.MainDashboard) New Dictionary(Of ToolStripMenuItem, ToolStripMenuItem) From {
+                {m.ActiveSoftwareUsersToolStripMenuItem, m.MoreToolStripMenuItem}, {m.AddNewUserToolStripMenuItem, m.MoreToolStripMenuItem},
+                {m.MemberAssociateRankPromotionToolStripMenuItem, m.MemberToolStripMenuItem}, {m.IncentiveChartToolStripMenuItem, m.IncentiveToolStripMenuItem},
+                {m.IncentiveMasterToolStripMenuItem, m.MasterToolStripMenuItem}, {m.DownloadBackupToolStripMenuItem, m.SoftwareToolStripMenuItem}}
             Run(Async Function()
                        Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        Assert.Equal("Admin,Master,Member,Executives,Banking,Policy,Loans,Approval,Modifications,Accounts,Incentive,Reports,HRM,Profile,Software,Help", tops(main))
+                       Assert.Subset(New HashSet(Of ToolStripMenuItem)(Leaves(main.MainMenu.Items)), New HashSet(Of ToolStripMenuItem)(adminOnly(main).Keys))
                    End Function)
             Run(Async Function()
                        Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        Assert.Equal("Member,Banking,Policy,Loans,Accounts,Incentive,Reports,Profile,Software,Help", tops(main))
-                       ' The sub-menu items the Employee branch names are not top-level items: they stay.
-                       Assert.Contains(main.ActiveSoftwareUsersToolStripMenuItem, main.MoreToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)())
-                       Assert.Contains(main.DownloadBackupToolStripMenuItem, main.SoftwareToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)())
+                       Dim reachable = Leaves(main.MainMenu.Items).ToList()
+                       For Each pair In adminOnly(main)
+                           Assert.DoesNotContain(pair.Key, reachable)
+                           Assert.DoesNotContain(pair.Key, pair.Value.DropDownItems.Cast(Of ToolStripItem)())
+                       Next
+                       ' Their neighbours stay and still open their screens.
+                       For Each kept In {main.ChangePasswordToolStripMenuItem, main.MemberClosureToolStripMenuItem, main.ExecutiveIncentivesToolStripMenuItem, main.APIStatusToolStripMenuItem}
+                           Assert.Contains(kept, reachable)
+                           For Each f In Screens()
+                               f.Dispose()
+                           Next
+                           kept.PerformClick()
+                           Assert.NotEmpty(Screens())
+                       Next
                    End Function)
             api.Rows("users")(1)("rank") = "Agent"
             Run(Async Function()
