@@ -152,13 +152,23 @@ Public Class AccountToAccountTransfer
     Private Async Sub acc_no_KeyPress(sender As Object, e As KeyPressEventArgs) Handles acc_no.KeyPress
         ' ChrW(13) is the Enter key, so the lookup runs only when Enter is pressed.
         If e.KeyChar = ChrW(13) Then
-            Await GET_SENDER_AC_INFO_HTTP()
+            Try
+                Await GET_SENDER_AC_INFO_HTTP()
+            Catch ex As Exception
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " + ex.Message)
+            End Try
         End If
     End Sub
 
     Private Async Sub racc_no_KeyPress(sender As Object, e As KeyPressEventArgs) Handles racc_no.KeyPress
         If e.KeyChar = ChrW(13) Then
-            Await GET_RECEIVER_AC_INFO()
+            Try
+                Await GET_RECEIVER_AC_INFO()
+            Catch ex As Exception
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " + ex.Message)
+            End Try
         End If
     End Sub
 
