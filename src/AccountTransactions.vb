@@ -12,8 +12,11 @@ Public Class AccountTransactions
     Private Sub Guna2Button2_Click(sender As Object, e As EventArgs) Handles Guna2Button2.Click
         PrintForm.print = "MONEY_RECEIPT"
         PrintForm.table_name = "members"
-        ' Prints whatever ID the last clicked row left here; reloading the grid does not clear
-        ' this box.
+        ' Prints the ID of the row last clicked since the grid was last loaded.
+        If uuid.Text = "" Then
+            MessageBox.Show("Select a transaction first.")
+            Return
+        End If
         PrintForm.value = uuid.Text
         PrintForm.type = "id"
         PrintForm.Show()
@@ -57,7 +60,14 @@ Public Class AccountTransactions
             CircularProgressBar.Show()
             Dim json As String = Newtonsoft.Json.JsonConvert.SerializeObject(urls)
             Dim content As StringContent = New StringContent(json, System.Text.Encoding.UTF8, "application/text")
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage = Nothing
+            Try
+                response = Await httpClient.PutAsync(GLobalData.APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " + ex.Message)
+                Return Nothing
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
 
@@ -90,12 +100,13 @@ Public Class AccountTransactions
                 ' DataSource must be cleared first, because Rows.Clear throws while the grid is
                 ' bound.
                 Me.DataGridView1.DataSource = Nothing
+                uuid.Text = ""
                 Me.DataGridView1.Rows.Clear()
                 Me.DataGridView1.DataSource = dtAmc
                 ' ID is hidden rather than left out, because the click handler needs it.
                 Me.DataGridView1.Columns("ID").Visible = False
             Else
-                MessageBox.Show("Error: " + response.StatusCode.ToString())
+                MessageBox.Show("Error: " + If(response.IsSuccessStatusCode, responseContent, response.StatusCode.ToString()))
             End If
         End Using
     End Function
@@ -112,7 +123,14 @@ Public Class AccountTransactions
             CircularProgressBar.Show()
             Dim json As String = Newtonsoft.Json.JsonConvert.SerializeObject(urls)
             Dim content As StringContent = New StringContent(json, System.Text.Encoding.UTF8, "application/text")
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage = Nothing
+            Try
+                response = Await httpClient.PutAsync(GLobalData.APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " + ex.Message)
+                Return Nothing
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
 
@@ -142,11 +160,12 @@ Public Class AccountTransactions
                 Next
 
                 Me.DataGridView1.DataSource = Nothing
+                uuid.Text = ""
                 Me.DataGridView1.Rows.Clear()
                 Me.DataGridView1.DataSource = dtAmc
                 Me.DataGridView1.Columns("ID").Visible = False
             Else
-                MessageBox.Show("Error: " + response.StatusCode.ToString())
+                MessageBox.Show("Error: " + If(response.IsSuccessStatusCode, responseContent, response.StatusCode.ToString()))
             End If
         End Using
     End Function
