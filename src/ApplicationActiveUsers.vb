@@ -45,6 +45,7 @@ Public Class ApplicationActiveUsers
     End Sub
 
     Private Async Function getallmemberswithrank() As Task(Of String)
+        Try
         Using client = New HttpClient()
             ' The flag key tells the shared APP_API endpoint which operation to run; cid scopes it
             ' to the current society.
@@ -106,11 +107,17 @@ Public Class ApplicationActiveUsers
                 DataGridView1.DataSource = dataTable
                 ' ID stays in the table because CellClick reads it by name.
                 DataGridView1.Columns("ID").Visible = False
+                uuid.Text = String.Empty
+                diactivateBTN.Hide()
                 ' Hide the "ID" column
             Else
                 MessageBox.Show("Member not found!")
             End If
         End Using
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show(ex.Message)
+        End Try
     End Function
     ''' <summary>
     ''' Sets status st on the user whose ID is in uuid. On success it shows the server's reply and
