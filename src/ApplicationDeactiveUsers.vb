@@ -1,5 +1,7 @@
 Imports System.Net.Http
 Imports System.Text
+Imports System.Threading
+Imports System.Threading.Tasks
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
@@ -8,7 +10,7 @@ Public Class ApplicationDeactiveUsers
         InitializeComponent()
         ' Not awaited, so the request starts here and the grid fills when the response arrives,
         ' which may be after Load has run.
-        getallmemberswithrank()
+        getallmemberswithrank().ContinueWith(Sub(t) MessageBox.Show(t.Exception.GetBaseException().Message), CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
     End Sub
 
     Private Sub Guna2Button3_Click(sender As Object, e As EventArgs) Handles Guna2Button3.Click
@@ -98,14 +100,16 @@ Public Class ApplicationDeactiveUsers
                     ' column.
                     Dim designation As String = jsonObject("rank").ToString()
                     Dim status As String = jsonObject("status").ToString()
-                    ' Overwritten for each row, so after a load uuid holds the last row's id; the
-                    ' activate button stays hidden until a row is clicked.
+                    ' Overwritten for each row, then cleared after the loop, so activation needs a
+                    ' row click after every load.
                     uuid.Text = jsonObject("id").ToString()
 
 
                     ' Add row to the DataTable
                     dataTable.Rows.Add(id, member_code, name, rank, office_name, join_date, gurdian, reg_amount, intro_name, intro_code, designation, status)
                 Next
+                uuid.Text = String.Empty
+                activateBTN.Hide()
                 ' Clear existing rows from DataGridView
                 DataGridView1.DataSource = Nothing
                 ' Rows.Clear must come after unbinding, because clearing the rows of a bound grid
@@ -177,7 +181,7 @@ Public Class ApplicationDeactiveUsers
                     Dim intro_code As String = jsonObject("intro_code").ToString()
                     Dim designation As String = jsonObject("rank").ToString()
                     Dim status As String = jsonObject("status").ToString()
-                    ' As in the full list, uuid ends on the last row's id, and activation still
+                    ' As in the full list, uuid is cleared after the loop, and activation still
                     ' needs a row click first.
                     uuid.Text = jsonObject("id").ToString()
 
@@ -185,6 +189,8 @@ Public Class ApplicationDeactiveUsers
                     ' Add row to the DataTable
                     dataTable.Rows.Add(id, member_code, name, office_name, join_date, gurdian, reg_amount, intro_name, intro_code, designation, status)
                 Next
+                uuid.Text = String.Empty
+                activateBTN.Hide()
                 ' Clear existing rows from DataGridView
                 DataGridView1.DataSource = Nothing
                 DataGridView1.Rows.Clear()
@@ -201,7 +207,7 @@ Public Class ApplicationDeactiveUsers
     Public Async Function UPDATE_USER_RANKHttp(ByVal status As String) As Task
         Using client As New HttpClient
             Dim dataObject = New Dictionary(Of String, String)
-            ' Sends whichever id the last row click or the last load left in uuid.
+            ' Sends the id the last row click left in uuid.
             dataObject.Add("id", uuid.Text)
             dataObject.Add("cid", MyConfig.GLobalData.cid)
             dataObject.Add("status", status)
