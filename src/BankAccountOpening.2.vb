@@ -128,7 +128,14 @@ Partial Public Class BankAccountOpening
     ''' </summary>
     Private Sub Guna2Button5_Click(sender As Object, e As EventArgs) Handles Guna2Button5.Click
         uid = Nothing
+        photo.Image?.Dispose()
+        sign.Image?.Dispose()
+        Dim oldControls(Controls.Count - 1) As Control
+        Controls.CopyTo(oldControls, 0)
         Controls.Clear()
+        For Each oldControl As Control In oldControls
+            oldControl.Dispose()
+        Next
         InitializeComponent()
         BankAccountOpening_Load(e, e)
 
@@ -212,9 +219,11 @@ Partial Public Class BankAccountOpening
                     open_date.Value = user.Item("open_date").ToString
                     frc.Text = user.Item("frc").ToString
                     ' Image names are relative to APP_ROOT, e.g. image "a.jpg" loads APP_ROOT +
-                    ' "/img/a.jpg". The signature is loaded under the same check as the photo.
-                    If user.Item("image").ToString IsNot Nothing Then
+                    ' "/img/a.jpg". The photo and signature are each loaded only when their name is present.
+                    If user.Item("image") IsNot Nothing AndAlso user.Item("image").ToString <> "" Then
                         SetImageFromUrl(MyConfig.GLobalData.APP_ROOT + "/img/" + user.Item("image").ToString, photo)
+                    End If
+                    If user.Item("signature") IsNot Nothing AndAlso user.Item("signature").ToString <> "" Then
                         SetImageFromUrl(MyConfig.GLobalData.APP_ROOT + "/img/" + user.Item("signature").ToString, sign)
                     End If
 
