@@ -118,7 +118,7 @@ Partial Public Class BankAccountOpening
                     executive_code.Text = jsonObj("intro_code").ToString()
                     mstate.Text = jsonObj("state").ToString()
                     remarks.Text = jsonObj("remarks").ToString()
-                    If (jsonObj("photo").ToString() IsNot Nothing) Then
+                    If (jsonObj("photo") IsNot Nothing AndAlso jsonObj("photo").Type <> JTokenType.Null) Then
 
 
                         ' Images load from APP_ROOT plus "/img/" plus the stored file name. For
