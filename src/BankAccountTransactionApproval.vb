@@ -19,7 +19,7 @@ Public Class BankAccountTransactionApproval
         InitializeComponent()
         ' This call is not awaited, so the constructor returns at the first Await and the grid
         ' fills once the reply arrives.
-        getaccount_transactionsTable()
+        LoadPendingTransactions()
         ' Add any initialization after the InitializeComponent() call.
         uuid.Hide()
         ' uuid stays empty until a row is clicked, so approve is hidden until then.
@@ -45,6 +45,14 @@ Public Class BankAccountTransactionApproval
 
     Private Sub BankAccountTransactionApproval_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+    End Sub
+
+    Private Async Sub LoadPendingTransactions()
+        Try
+            Await getaccount_transactionsTable()
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -142,6 +150,8 @@ Public Class BankAccountTransactionApproval
             ' This screen only ever sends "Approved".
             loginData.Add("approval", "Approved")
             loginData.Add("UPDATE_TXN_STATUS_BY_ADMIN", "true")
+            ' Hidden while the request is pending so the same id cannot be sent twice.
+            aprove.Hide()
             CircularProgressBar.Show()
 
             ' Serialize the request data to JSON
@@ -169,6 +179,7 @@ Public Class BankAccountTransactionApproval
 
             Else
                 MessageBox.Show("Error: " & response.StatusCode.ToString())
+                aprove.Show()
             End If
         End Using
     End Function
