@@ -99,13 +99,22 @@ Public Class BankAccountTransactionEntry
             Dim jsonString As String = JsonConvert.SerializeObject(JSON_Data)
             ' Convert JSON string to StringContent with proper encoding and media type
             Dim content As New StringContent(jsonString, Encoding.UTF8, "application/text")
-            Dim response As HttpResponseMessage = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Catch ex As HttpRequestException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
             ' Fields are cleared after the reply arrives and before parsing, so a failed lookup
             ' leaves the form empty rather than showing the previous account.
             CLEAR_GET_ACC_DETAILS_SINGLE()
             INSERT_BANK_TRANSACTION_clear()
+            photo.Image = Nothing
+            sign.Image = Nothing
             Dim Data As String = Await response.Content.ReadAsStringAsync()
             If response.IsSuccessStatusCode AndAlso Data.ToString IsNot Nothing AndAlso Data.ToString <> "Failed" Then
                 Dim jsonObject As JArray = JArray.Parse(Data)
