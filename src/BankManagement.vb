@@ -31,6 +31,7 @@ Public Class BankManagement
         opening_dr.Clear()
     End Sub
     Private Async Function getbanksTable() As Task(Of String)
+        Try
         Using client = New HttpClient()
             Dim body = New Dictionary(Of String, String) From {
             {"cid", MyConfig.GLobalData.cid},
@@ -110,6 +111,10 @@ Public Class BankManagement
 
 
         End Using
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Function
 
     Private Async Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -122,6 +127,7 @@ Public Class BankManagement
             Dim confirmation As DialogResult = MessageBox.Show("Are you sure you want to delete this item?", "Confirm Deletion", MessageBoxButtons.YesNo)
 
             If confirmation = DialogResult.Yes Then
+                Try
 
                 Using client = New HttpClient()
                     Dim body = New Dictionary(Of String, String) From {
@@ -150,6 +156,10 @@ Public Class BankManagement
                         MessageBox.Show("Error: " & response.StatusCode.ToString())
                     End If
                 End Using
+                Catch ex As Exception
+                    CircularProgressBar.Hide()
+                    MessageBox.Show("Error: " & ex.Message)
+                End Try
 
 
             End If
@@ -162,6 +172,7 @@ Public Class BankManagement
     ''' so the date string follows the current culture.
     ''' </summary>
     Private Async Sub close_Click(sender As Object, e As EventArgs) Handles close.Click
+        Try
         Using client = New HttpClient()
             Dim body = New Dictionary(Of String, String) From {
                     {"cid", MyConfig.GLobalData.cid},
@@ -196,5 +207,9 @@ Public Class BankManagement
                 MessageBox.Show("Error: " & response.StatusCode.ToString())
             End If
         End Using
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
 End Class
