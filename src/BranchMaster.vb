@@ -12,9 +12,17 @@ Public Class BranchMaster
         Me.InitializeComponent()
         ' Neither request is awaited, so the constructor returns before the grid and state list
         ' are filled; both fill in later on the UI thread.
-        getbranchTable()
-        GET_STATE_NAMEHttp()
+        ObserveLoad(getbranchTable())
+        ObserveLoad(GET_STATE_NAMEHttp())
         office_type.Items.AddRange(New Object() {"Permanent", "Temporary", "Others"})
+    End Sub
+
+    Private Async Sub ObserveLoad(work As Task)
+        Try
+            Await work
+        Catch ex As Exception
+            MessageBox.Show("Error: " + ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -184,7 +192,11 @@ Public Class BranchMaster
 
     Private Async Sub save_Click(sender As Object, e As EventArgs) Handles save.Click
         ' Call your async method here
-        Await INSERT_NEW_BRANCHHttp()
+        Try
+            Await INSERT_NEW_BRANCHHttp()
+        Catch ex As Exception
+            MessageBox.Show("Error: " + ex.Message)
+        End Try
     End Sub
 
 End Class
