@@ -6,7 +6,15 @@ Public Class CapitalManagement
     Public Sub New()
         InitializeComponent()
         ' This call is not awaited, so the form is built before the list arrives.
-        getCapitals()
+        loadCapitals()
+    End Sub
+
+    Private Async Sub loadCapitals()
+        Try
+            Await getCapitals()
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
     Private Sub close_Click(sender As Object, e As EventArgs) Handles close.Click
         Me.Dispose()
@@ -155,7 +163,14 @@ Public Class CapitalManagement
             CircularProgressBar.Show()
             Dim jsonData As String = JsonConvert.SerializeObject(data)
             Dim content As StringContent = New StringContent(jsonData, Encoding.UTF8, "application/text")
-            Dim response As HttpResponseMessage = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Catch ex As Exception
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
 
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
