@@ -60,8 +60,8 @@ Public Class ChangePassword
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
             ' Handle the response
-            If response.IsSuccessStatusCode Then
-                Dim responseContent As String = Await response.Content.ReadAsStringAsync()
+            Dim responseContent As String = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode AndAlso Not responseContent = "Failed" Then
                 MessageBox.Show(responseContent)
                 Me.Dispose()
                 Me.Hide()
