@@ -74,7 +74,18 @@ Public Class CompanyRegister
             CircularProgressBar.Show()
             Dim jsonData As String = JsonConvert.SerializeObject(data)
             Dim content As New StringContent(jsonData, Encoding.UTF8, "application/text")
-            Dim response As HttpResponseMessage = Await client.PutAsync(GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await client.PutAsync(GLobalData.APP_API, content)
+            Catch ex As HttpRequestException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            Catch ex As System.Threading.Tasks.TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
 
