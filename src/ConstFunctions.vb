@@ -45,7 +45,7 @@ Module ConstFunctions
 
     Function selectImage(place As Guna.UI2.WinForms.Guna2ImageButton) As String
         Dim fileDialog As New OpenFileDialog()
-        fileDialog.Filter = "Image Files (*.jpg; *.jpeg; *.png; *.bmp)|*.jpg; *.jpeg; *.png;"
+        fileDialog.Filter = "Image Files (*.jpg; *.jpeg; *.png; *.bmp)|*.jpg; *.jpeg; *.png; *.bmp"
 
         If fileDialog.ShowDialog() = DialogResult.OK Then
             Try
@@ -71,7 +71,9 @@ Module ConstFunctions
                 ' Create a memory stream from the image bytes
                 Using ms As New IO.MemoryStream(imageBytes)
                     ' Load the image into the image button
-                    imageBox.Image = Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        imageBox.Image = New Bitmap(img)
+                    End Using
 
                 End Using
             End Using
@@ -85,9 +87,8 @@ Module ConstFunctions
     End Function
 
     Function getAgeFromDate(datebox As Guna2DateTimePicker, agebox As Guna2TextBox) As String
-        ' The picker's Text must match this English long-date pattern exactly, or ParseExact
-        ' throws a FormatException that is not caught here.
-        Dim inputDate As DateTime = DateTime.ParseExact(datebox.Text(), "dddd, MMMM d, yyyy", CultureInfo.InvariantCulture)
+        ' Read the picked date straight from the picker, whatever its display format.
+        Dim inputDate As DateTime = datebox.Value.Date
 
         ' Get the current date
         Dim currentDate As DateTime = DateTime.Now
@@ -109,19 +110,21 @@ Module ConstFunctions
     '=> => => => => => => => => => => => properties functions 
 
     Function DownloadImageAndReturn(imageUrl As String) As Drawing.Image
-        Dim downloader As New WebClient()
+        Dim imageData() As Byte
+        Using downloader As New WebClient()
 
-        ' Download the image data into a byte array
-        Dim imageData() As Byte = downloader.DownloadData(GLobalData.APP_IMGS & imageUrl)
-
-        ' Convert the byte array into an Image object
-        Dim sourceImage As Drawing.Image = Drawing.Image.FromStream(New IO.MemoryStream(imageData))
+            ' Download the image data into a byte array
+            imageData = downloader.DownloadData(GLobalData.APP_IMGS & imageUrl)
+        End Using
 
         ' Always 150x150 whatever the source shape, so a 300x150 picture is squeezed to half its
         ' width.
         Dim resizedBitmap As New Drawing.Bitmap(150, 150)
-        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(resizedBitmap)
-            g.DrawImage(sourceImage, 0, 0, 150, 150)
+        ' Convert the byte array into an Image object
+        Using ms As New IO.MemoryStream(imageData), sourceImage As Drawing.Image = Drawing.Image.FromStream(ms)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromImage(resizedBitmap)
+                g.DrawImage(sourceImage, 0, 0, 150, 150)
+            End Using
         End Using
         ' Return the resized Bitmap
         Return resizedBitmap
@@ -247,11 +250,14 @@ Module ConstFunctions
             Dim jsonData As String = JsonConvert.SerializeObject(postData)
             Dim content As New StringContent(jsonData, Encoding.UTF8, "application/text")
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await client.PutAsync(GLobalData.APP_API, content)
-            ' These lines run only after PutAsync returns. If the request throws, there is no Try
-            ' here, so the exception leaves this function first.
-            CircularProgressBar.Dispose()
-            CircularProgressBar.Hide()
+            Dim response As HttpResponseMessage = Nothing
+            Try
+                response = Await client.PutAsync(GLobalData.APP_API, content)
+            Finally
+                ' These lines run whether PutAsync returns or throws.
+                CircularProgressBar.Dispose()
+                CircularProgressBar.Hide()
+            End Try
             If response.IsSuccessStatusCode = True Then
                 Dim responseData As String = Await response.Content.ReadAsStringAsync()
 
