@@ -946,7 +946,7 @@ Partial Class Dashboard
         'ChequeBusinessApprovalToolStripMenuItem
         '
         Me.ChequeBusinessApprovalToolStripMenuItem.Name = "ChequeBusinessApprovalToolStripMenuItem"
-        Me.ChequeBusinessApprovalToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.ChequeBusinessApprovalToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
         Me.ChequeBusinessApprovalToolStripMenuItem.Size = New System.Drawing.Size(292, 22)
         Me.ChequeBusinessApprovalToolStripMenuItem.Text = "Cheque Business Approval"
         '
