@@ -19,13 +19,21 @@ Partial Public Class Dashboard
         Using client As New HttpClient
             Dim response As String
             CircularProgressBar.Show()
-            Dim rspo As HttpResponseMessage = Await client.GetAsync(API & "?uid=" & uid & "&getuinfo=true")
-            If rspo.IsSuccessStatusCode Then
-                response = Await rspo.Content.ReadAsStringAsync()
-            Else
+            Try
+                Dim rspo As HttpResponseMessage = Await client.GetAsync(API & "?uid=" & uid & "&getuinfo=true")
+                If rspo.IsSuccessStatusCode Then
+                    response = Await rspo.Content.ReadAsStringAsync()
+                Else
+                    blocked()
+                    Return
+                End If
+            Catch ex As HttpRequestException
                 blocked()
                 Return
-            End If
+            Catch ex As System.Threading.Tasks.TaskCanceledException
+                blocked()
+                Return
+            End Try
             CircularProgressBar.Hide()
             CircularProgressBar.Dispose()
             ' The service answers a failed lookup with the plain text "Failed" rather than an
