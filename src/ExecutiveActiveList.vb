@@ -14,8 +14,8 @@ Public Class ExecutiveActiveList
         InitializeComponent()
         ' Neither call is awaited, so both requests finish after the constructor returns, and the
         ' rank list and the grid fill in whenever each reply arrives, in either order.
-        GET_RANK_NAMEHttp()
-        getallmemberswithrank()
+        ReportLoadFailure(GET_RANK_NAMEHttp())
+        ReportLoadFailure(getallmemberswithrank())
         uuid.Hide()
         ' The ID card button stays hidden until a grid row is clicked, because that click is what
         ' puts the row's ID into uuid.
@@ -28,6 +28,13 @@ Public Class ExecutiveActiveList
         memberid.Clear()
         Return Nothing
     End Function
+    Private Async Sub ReportLoadFailure(load As Task)
+        Try
+            Await load
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
+    End Sub
     Private Sub ExecutiveList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -143,6 +150,8 @@ Public Class ExecutiveActiveList
                 DT.Columns.Add("Intro code")
                 DT.Columns.Add("Designation")
                 DT.Columns.Add("Approval")
+                uuid.Clear()
+                idCardPrint.Hide()
                 For Each member As JObject In members
                     Dim id As String = member("id").ToString()
                     Dim executive_code As String = member("executive_code").ToString()
@@ -158,9 +167,6 @@ Public Class ExecutiveActiveList
                     ' always show the same value.
                     Dim designation As String = member("rank").ToString()
                     Dim approval As String = member("approval").ToString()
-                    ' This is overwritten on every row, so after the loop uuid holds the last
-                    ' row's id until a row is clicked.
-                    uuid.Text = member("id").ToString()
                     DT.Rows.Add(id, executive_code, name, rank, office_name, join_date, gurdian, reg_amount, intro_name, intro_code, designation, approval)
                 Next
 
