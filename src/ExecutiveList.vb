@@ -11,11 +11,18 @@ Public Class ExecutiveList
     Sub New()
         InitializeComponent()
         ' Both calls start without Await, so the form can show before the rank list and the grid
-        ' fill in. Their continuations run on the UI thread. An exception in either stays in its
-        ' unobserved Task and shows no message.
-        GET_RANK_NAMEHttp()
-        getallmemberswithrank()
+        ' fill in. Their continuations run on the UI thread. An exception in either is shown in a
+        ' message.
+        ShowTaskError(GET_RANK_NAMEHttp())
+        ShowTaskError(getallmemberswithrank())
         uuid.Hide()
+    End Sub
+    Private Async Sub ShowTaskError(work As Task)
+        Try
+            Await work
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
     Private Sub ExecutiveList_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
@@ -116,9 +123,6 @@ Public Class ExecutiveList
                     Dim intro_name As String = item("gurdian").ToString()
                     Dim approval As String = item("approval").ToString()
 
-                    ' This runs for every row, so after the loop uuid holds the last row's id. A
-                    ' promote before any row click sends that id.
-                    uuid.Text = item("id").ToString()
                     ' Rows.Add fills by position, so the values must follow the column order added
                     ' above.
                     datatable.Rows.Add(id, member_code, name, ranks, office_name, join_date, intro_name, approval)
@@ -129,6 +133,7 @@ Public Class ExecutiveList
                 ' but an added column such as DeleteButtonColumn stays.
                 DataGridView1.Rows.Clear()
                 DataGridView1.DataSource = datatable
+                uuid.Clear()
                 ' ID stays in the grid, hidden, because row clicks and deletes read it.
                 DataGridView1.Columns("ID").Visible = False
                 ' Add delete button column if not exists
@@ -323,7 +328,7 @@ Public Class ExecutiveList
         Using _client As New HttpClient()
             Dim data = New Dictionary(Of String, String)
             ' This value comes from the hidden uuid box: the ID cell of the last clicked row, or
-            ' the last row's id after a load. ranks.Text is empty while no rank is picked, since
+            ' the last row's id after a search. ranks.Text is empty while no rank is picked, since
             ' the list is DropDownList.
             data.Add("member_code", uuid.Text)
             data.Add("cid", GLobalData.cid)
