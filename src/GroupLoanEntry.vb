@@ -16,7 +16,7 @@ Public Class GroupLoanEntry
     Public Function calculateMe()
         Try
             ' Text converts implicitly to Double. An empty or non-numeric field throws, and the
-            ' empty Catch leaves the previous results on screen.
+            ' Catch clears the previous results.
             Dim int As Double = interest.Text
             Dim amt As Double = amount.Text
             ' loan_for values are years with a "Y" suffix, e.g. "2Y" becomes 2.
@@ -57,7 +57,11 @@ Public Class GroupLoanEntry
             per_user_loan.Text = per_loan
 
         Catch ex As Exception
-
+            with_interest.Text = ""
+            withAmount.Text = ""
+            Me.emi.Text = ""
+            per_user_emi.Text = ""
+            per_user_loan.Text = ""
         End Try
     End Function
 
@@ -133,11 +137,12 @@ Public Class GroupLoanEntry
     End Function
 
     ''' <summary>
-    ''' interest has no TextChanged handler here. A new rate shows in the totals only after one of
-    ''' the four handled inputs changes.
+    ''' interest has no TextChanged handler here, so the totals are recomputed after the rate
+    ''' is fetched.
     ''' </summary>
     Private Async Sub loan_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles loan_type.SelectedIndexChanged
         Await GET_SINGLE_LOAN_INFO_HTTP()
+        Me.calculateMe()
     End Sub
 
     Private Async Sub GroupLoanEntry_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -179,7 +184,14 @@ Public Class GroupLoanEntry
             CircularProgressBar.Show()
             Dim json = JsonConvert.SerializeObject(data)
             Dim content As New StringContent(json, System.Text.Encoding.UTF8, "application/text")
-            Dim response = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Dim response As HttpResponseMessage = Nothing
+            Try
+                response = Await client.PutAsync(MyConfig.GLobalData.APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Sorry! we can not proceed! ")
+                Exit Function
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
             If response.IsSuccessStatusCode Then
