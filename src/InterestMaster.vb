@@ -168,8 +168,8 @@ Public Class InterestMaster
 
             Dim JsonData = JsonConvert.SerializeObject(data)
             Dim call_api = New StringContent(JsonData, Encoding.UTF8, "application/text")
-            ' If the request throws, the lines below are skipped, and Finally only disposes the
-            ' client.
+            ' If the request throws, the lines below are skipped, and Catch hides the spinner and
+            ' shows the error.
             Dim postResponse As HttpResponseMessage = Await client.PutAsync(GLobalData.APP_API, call_api)
 
 
@@ -183,6 +183,9 @@ Public Class InterestMaster
                 MessageBox.Show("Error: " & postResponse.StatusCode.ToString)
             End If
 
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
         Finally
             client.Dispose()
         End Try
@@ -248,6 +251,9 @@ Public Class InterestMaster
                 MessageBox.Show("Error: " & postResponse.StatusCode.ToString)
             End If
 
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
         Finally
             client.Dispose()
         End Try
