@@ -54,8 +54,16 @@ Public Class InternalMessages
     Private Async Sub close_Click(sender As Object, e As EventArgs) Handles close.Click
 
 
-        Await ADD_NEW_MESSAGEHttp()
-        Await getinternal_messagesTable()
+        Try
+            Await ADD_NEW_MESSAGEHttp()
+            Await getinternal_messagesTable()
+        Catch ex As HttpRequestException
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        Catch ex As TaskCanceledException
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
 
     End Sub
     Private Async Function getinternal_messagesTable() As Task(Of String)
@@ -147,8 +155,16 @@ Public Class InternalMessages
     ''' Messages load first, so the Send to list stays empty until the member codes arrive.
     ''' </summary>
     Private Async Sub InternalMessages_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Await getinternal_messagesTable()
-        Await GET_ALL_MEMBER_CODESHttp()
+        Try
+            Await getinternal_messagesTable()
+            Await GET_ALL_MEMBER_CODESHttp()
+        Catch ex As HttpRequestException
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        Catch ex As TaskCanceledException
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
 
     End Sub
 
@@ -204,6 +220,7 @@ Public Class InternalMessages
 
             If result = DialogResult.Yes Then
                 ' Perform the deletion operation if the user clicked "Yes"
+                Try
                 Using httpClient As New HttpClient()
 
                     Dim request As New Dictionary(Of String, String)
@@ -228,6 +245,13 @@ Public Class InternalMessages
                         MessageBox.Show("Error: " & response.StatusCode.ToString())
                     End If
                 End Using
+                Catch ex As HttpRequestException
+                    CircularProgressBar.Hide()
+                    MessageBox.Show("Error: " & ex.Message)
+                Catch ex As TaskCanceledException
+                    CircularProgressBar.Hide()
+                    MessageBox.Show("Error: " & ex.Message)
+                End Try
             End If
         End If
     End Sub
