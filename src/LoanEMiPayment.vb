@@ -219,9 +219,9 @@ Public Class LoanEMiPayment
             If response.IsSuccessStatusCode Then
                 Dim result As String = Await response.Content.ReadAsStringAsync()
                 MessageBox.Show(result)
-                ' The fields are refreshed from the loan given by id, not from the searched loan
-                ' ID.
-                Await GET_SINGLE_EMI_HTTP()
+                ' The fields are refreshed from the loan that was just paid.
+                Me.policy_id_search.Text = Me.policy_id.Text
+                Await GET_SINGLE_EMI_HTTP_BY_LOAN_ID()
             Else
                 MessageBox.Show("Error: " & response.StatusCode.ToString())
             End If
