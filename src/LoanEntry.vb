@@ -9,7 +9,7 @@ Public Class LoanEntry
         InitializeComponent()
         ' This call is not awaited, so loan types fill in only after the form is already built and
         ' shown.
-        GET_LOAN_TYEPESHttp()
+        GET_LOAN_TYEPESHttp().ContinueWith(Sub(t) MessageBox.Show("Error: " & t.Exception.GetBaseException().Message), System.Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
         loan_for.Items.AddRange(MyConfig.GLobalData.loan_for)
         installment_type.Items.AddRange(MyConfig.GLobalData.collection_type)
     End Sub
@@ -80,6 +80,7 @@ Public Class LoanEntry
     Function generateEMI()
 
         If loan_for.Text.Length > 0 Then
+            Try
             Dim year As Double = loan_for.Text.Replace("Y", "")
             Dim principalAmount As Double = amount.Text
             ' The rate may arrive with a "%" sign, which must go before the text converts to
@@ -111,6 +112,9 @@ Public Class LoanEntry
                     debugme(ex.Message)
                 End Try
             End If
+            Catch ex As Exception
+                debugme(ex.Message)
+            End Try
         End If
 
     End Function
