@@ -61,8 +61,8 @@ Public Class Login
             If response.IsSuccessStatusCode Then
                 Dim jsonResponse As String = Await response.Content.ReadAsStringAsync()
                 Dim v As String = jsonResponse
-                Dim current_v = v.Replace(".", "")
-                Dim latest_v As String = MyConfig.GLobalData.APP_VER.Replace(".", "")
+                Dim current_v = New Version(v)
+                Dim latest_v = New Version(MyConfig.GLobalData.APP_VER)
                 If current_v > latest_v Then
                     MessageBox.Show("New Software update available! v" & v.ToString(), "Software Update", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Me.Hide()
@@ -155,7 +155,13 @@ Public Class Login
     Private Async Sub loginBTN_Click(sender As Object, e As EventArgs) Handles loginBTN.Click
         Dim username As String = usernameLogin.Text
         Dim password As String = passwordLogin.Text
-        Dim result = Await LoginAsync(APP_API, username, password)
+        Dim result As Boolean = False
+        Try
+            result = Await LoginAsync(APP_API, username, password)
+        Catch ex As Exception
+            Console.WriteLine("Login error: " & ex.Message)
+            CircularProgressBar.Hide()
+        End Try
         If result = False Then MessageBox.Show("Please check credentials", "Login failed!", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
