@@ -53,6 +53,7 @@ Partial Public Class MainDashboard
             ' The constructor does not return early here. The login-time label, both data loads
             ' and the network check below still run for a rejected rank.
             MessageBox.Show("You do not have any permission!", "Invalid User", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MainMenu.Items.Clear()
             Me.Hide()
             Login.Show()
         End If
@@ -66,7 +67,7 @@ Partial Public Class MainDashboard
             ' with ties going to even. For example, 1,572,864 / 1024 / 1024 = 1.5 becomes 2, and
             ' 2,621,440 / 1024 / 1024 = 2.5 also becomes 2.
             Dim speed As Long = GetNetworkSpeed() / 1024 / 1024
-            networklbl.Text = "Network : Available " & speed.ToString & " KB/S"
+            networklbl.Text = "Network : Available " & speed.ToString & " MB/S"
         Else
             networklbl.Text = "Network Availibility : Offline"
             MessageBox.Show("You are offline! you can not proceed...", "No Internet", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -221,7 +221,7 @@ Public Class AdminTests
                        Dim main = Await Ui.EnterMain("employee@valdezo.example", "employee123")
                        Assert.Contains("You do not have any permission!", Ui.Messages)
                        Assert.True(ValdeZo.My.MyProject.Forms.Login.Visible)
-                       Assert.Contains("SMS", tops(main))
+                       Assert.Equal("", tops(main))
                    End Function)
         End Using
     End Sub
