@@ -37,9 +37,9 @@ Partial Public Class MainDashboard
 
             ' Loop through network interfaces to find one that is up
             For Each adapter As NetworkInterface In networkInterfaces
-                ' Any adapter that reports Up counts, so this tells only that a link is up, not
+                ' Any non-loopback adapter that reports Up counts, so this tells only that a link is up, not
                 ' that a remote host can be reached.
-                If adapter.OperationalStatus = OperationalStatus.Up Then
+                If adapter.OperationalStatus = OperationalStatus.Up AndAlso adapter.NetworkInterfaceType <> NetworkInterfaceType.Loopback Then
                     Return True ' Network is available (up)
                 End If
             Next
@@ -59,9 +59,9 @@ Partial Public Class MainDashboard
 
             ' Loop through network interfaces to find one that is up
             For Each adapter As NetworkInterface In networkInterfaces
-                ' The first Up adapter in enumeration order decides. Speed is in bits per second,
+                ' The first Up adapter other than loopback or tunnel in enumeration order decides. Speed is in bits per second,
                 ' e.g. a 100 Mbit/s link gives 100000000.
-                If adapter.OperationalStatus = OperationalStatus.Up Then
+                If adapter.OperationalStatus = OperationalStatus.Up AndAlso adapter.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso adapter.NetworkInterfaceType <> NetworkInterfaceType.Tunnel Then
                     ' Return the network speed (in bits per second) of the first active adapter
                     Return adapter.Speed
                 End If
