@@ -110,6 +110,9 @@ Public Class ManageUsers
                 ' A success status with body "Failed" also lands here, showing "Error: OK".
                 MessageBox.Show("Error: " & response.StatusCode.ToString())
             End If
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
         Finally
             ' Each call creates its own client and releases it here, even when parsing throws.
             client.Dispose()
