@@ -8,8 +8,8 @@ Partial Public Class MemberEntry
 
 
     ''' <summary>
-    ''' Only text boxes are reset. Date pickers, the gst and same_address checkboxes, the images,
-    ''' nominee_age and gst_amount keep their values.
+    ''' Only text boxes are reset. Date pickers, the gst and same_address checkboxes, the images
+    ''' and nominee_age keep their values; gst_amount is emptied when reg_amount is cleared.
     ''' </summary>
     Function clearForm()
         member_code.Clear()
@@ -25,7 +25,7 @@ Partial Public Class MemberEntry
         pan_no.Clear()
         occupation.Clear()
         ' Clearing raises reg_amount_TextChanged, and the empty text fails conversion there, so
-        ' gst_amount is not cleared by it.
+        ' gst_amount and share_no are emptied by it.
         reg_amount.Clear()
         share_amount.Clear()
         share_no.Clear()
@@ -91,7 +91,7 @@ Partial Public Class MemberEntry
     Private Sub reg_amount_TextChanged(sender As Object, e As EventArgs) Handles reg_amount.TextChanged
         Try
             ' The text converts implicitly to Decimal, so empty or non-numeric input throws. The
-            ' empty Catch swallows it and the derived boxes keep their previous values.
+            ' Catch then empties gst_amount and share_no so no previous values remain.
             Dim regAmount As Decimal = reg_amount.Text
             ' Setting this raises share_amount_TextChanged, which fills share_no from the same
             ' amount before the cap below sets it again to the same value.
@@ -121,7 +121,8 @@ Partial Public Class MemberEntry
 
 
         Catch ex As Exception
-
+            gst_amount.Clear()
+            share_no.Clear()
         End Try
     End Sub
 
