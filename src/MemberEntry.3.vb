@@ -69,7 +69,14 @@ Partial Public Class MemberEntry
             Dim Jsondata = JsonConvert.SerializeObject(formData)
             Dim stringContent = New StringContent(Jsondata, Encoding.UTF8, "application/text")
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, stringContent)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, stringContent)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
             ' Check the response status
