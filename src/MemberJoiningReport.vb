@@ -11,9 +11,9 @@ Public Class MemberJoiningReport
 
         ' This call is required by the designer.
         InitializeComponent()
-        ' The returned Task is not awaited, so the constructor finishes before the request does,
+        ' The load is started without waiting, so the constructor finishes before the request does,
         ' and the grid fills in later.
-        getallmemberswithrank()
+        LoadMembersOnOpen()
         ' The hidden box holds the selected row's ID. The Approve and Reject buttons stay hidden
         ' until a row is clicked, so neither can send an empty ID.
         uuid.Hide()
@@ -21,6 +21,14 @@ Public Class MemberJoiningReport
         rejectBTN.Hide()
         ' Add any initialization after the InitializeComponent() call.
 
+    End Sub
+    Private Async Sub LoadMembersOnOpen()
+        Try
+            Await getallmemberswithrank()
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
