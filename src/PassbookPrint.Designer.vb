@@ -667,7 +667,7 @@ Partial Class PassbookPrint
         ' Guna2HtmlLabel2
         ' 
         Guna2HtmlLabel2.BackColor = Color.Transparent
-        Guna2HtmlLabel2.Font = New Font("Segoe UI", 1F, FontStyle.Bold, GraphicsUnit.Point)
+        Guna2HtmlLabel2.Font = New Font("Segoe UI", 12F, FontStyle.Bold, GraphicsUnit.Point)
         Guna2HtmlLabel2.ForeColor = Color.White
         Guna2HtmlLabel2.Location = New Point(134, 4)
         Guna2HtmlLabel2.Margin = New Padding(1, 2, 1, 2)
