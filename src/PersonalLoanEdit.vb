@@ -7,6 +7,7 @@ Imports Newtonsoft.Json.Linq
 Imports ValdeZo.MyConfig
 Public Class PersonalLoanEdit
     Public Property id
+    Private loadingRecord As Boolean
     Public Function CLEAR_GET_USER_INFO_WITH_M_CODE() As Task
         mname.Clear()
         gurdian.Clear()
@@ -20,8 +21,8 @@ Public Class PersonalLoanEdit
         nominee_id_proof.Clear()
     End Function
     Function getRestInstallments()
-        ' Empty or non-numeric counts make CDbl throw; the failure is ignored and installment_rest
-        ' keeps its old value.
+        ' Empty or non-numeric counts make CDbl throw; the user is alerted and installment_rest
+        ' is cleared.
         Try
             Dim total = CDbl(installment_total.Text)
             Dim paid = CDbl(installment_paid.Text)
@@ -36,6 +37,8 @@ Public Class PersonalLoanEdit
                 installment_paid.Text = 0
             End If
         Catch ex As Exception
+            alert("Please enter a valid range", "Error!")
+            installment_rest.Clear()
         End Try
     End Function
     Private Function CalculateInstallments()
@@ -345,6 +348,7 @@ Public Class PersonalLoanEdit
     End Sub
 
     Private Async Sub loan_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles loan_type.SelectedIndexChanged
+        If loadingRecord Then Return
         Await GET_SINGLE_LOAN_INFO_HTTP()
     End Sub
 
@@ -371,14 +375,17 @@ Public Class PersonalLoanEdit
                 Dim jResults As JArray = JArray.Parse(check_live)
                 ' With several rows each one overwrites the fields, so the last row wins.
                 For Each jResult As JObject In jResults
-                    ' Selecting the loan type raises SelectedIndexChanged, which starts a separate
-                    ' request that also writes interest.Text when it completes.
+                    ' Selecting the loan type raises SelectedIndexChanged; the loadingRecord flag
+                    ' keeps it from requesting the default interest over the stored one.
+                    loadingRecord = True
                     loan_type.SelectedItem = jResult("loan_type").ToString
+                    loadingRecord = False
                     installment_type.SelectedItem = jResult("installment_type").ToString
                     interest.Text = jResult("interest").ToString
                     start_date.Text = jResult("start_date").ToString
                     loan_for.SelectedItem = jResult("duration").ToString
                     amount.Text = jResult("amount").ToString
+                    total_collection.Text = jResult("total_collection").ToString
                     emi.Text = jResult("installment_amount").ToString
                     installment_total.Text = jResult("installment_total").ToString
                     installment_paid.Text = jResult("installment_paid").ToString

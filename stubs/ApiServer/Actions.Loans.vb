@@ -71,7 +71,7 @@ Partial Public Class Actions
     Public Function GetSingleELoanInfo(r As Req) As String
         Dim row = LoansById("loans", r)
         If row Is Nothing Then Return "Failed"
-        Return Arr({row}, LoansListFields)
+        Return Arr({row}, LoansListFields.Concat({"total_collection"}).ToArray())
     End Function
 
     <Action("GET_LOAN_LOAN_TXNS")>
