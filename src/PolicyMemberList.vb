@@ -23,9 +23,10 @@ Public Class PolicyMemberList
     End Sub
     ''' <summary>
     ''' Asks the service for the policy list and rebinds the grid. On failure it shows the HTTP
-    ''' status code.
+    ''' status code, the failure body or the error message.
     ''' </summary>
     Private Async Function getpolicy_entryTable() As Task(Of String)
+        Try
         Using client As New HttpClient
             Dim data As New Dictionary(Of String, String) From {
         {"cid", MyConfig.GLobalData.cid},
@@ -133,8 +134,13 @@ Public Class PolicyMemberList
                     DataGridView1.Columns.Add(deleteButtonColumn)
                 End If
             Else
-                MessageBox.Show("Error: " & response.StatusCode.ToString())
+                MessageBox.Show("Error: " & If(response.IsSuccessStatusCode, result, response.StatusCode.ToString()))
             End If
         End Using
+        Catch ex As Exception
+            CircularProgressBar.Dispose()
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Function
 End Class
