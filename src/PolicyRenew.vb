@@ -10,18 +10,25 @@ Public Class PolicyRenew
     Property value As String
 
 
-    Private Sub PolicyRenew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub PolicyRenew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.uuid.Hide()
         Me.renewBTN.Hide()
-        ' Not awaited, so the load continues once the request is sent. The uuid text set below is
+        ' Awaited only at the end, so the load continues once the request is sent. The uuid text set below is
         ' later replaced by the row id when the response arrives.
-        GET_SINGLE_POLICY_INFO_BY_ID_HTTP()
+        Dim policyLookup As Task = GET_SINGLE_POLICY_INFO_BY_ID_HTTP()
         Me.paymentMode.Items.AddRange(MyConfig.GLobalData.payMode)
 
         Me.uuid.Text = value
         ' Runs alongside the policy lookup; the two requests may finish in either order.
         GET_BANK_NAMEHttp()
+
+        Try
+            Await policyLookup
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
 
     End Sub
     Public Function CLEAR_GET_SINGLE_POLICY_INFO_BY_ID() As Task
@@ -36,6 +43,11 @@ Public Class PolicyRenew
         Me.due_amount.Clear()
         Me.latefee.Clear()
         Me.interest.Clear()
+        Me.member_name.Clear()
+        Me.uuid.Clear()
+        Me.installments.Clear()
+        Me.totalPaybale.Clear()
+        Me.renewBTN.Hide()
 
 
     End Function
@@ -72,8 +84,8 @@ Public Class PolicyRenew
 
     ''' <summary>
     ''' Recomputes the payable as installment count times EMI, so 3 installments at 500 give 1500.
-    ''' Renew is hidden only when both parse and the product is 0. If either text fails to parse,
-    ''' the button keeps its state and the payable shows 0.
+    ''' Renew is hidden when the product is 0. If either text fails to parse,
+    ''' the button is hidden and the payable shows 0.
     ''' </summary>
     Private Sub installments_TextChanged(sender As Object, e As EventArgs) Handles installments.TextChanged
         Dim total As Double = 0
@@ -87,7 +99,7 @@ Public Class PolicyRenew
                 Me.renewBTN.Show()
             End If
         Catch ex As Exception
-
+            Me.renewBTN.Hide()
         End Try
         Me.totalPaybale.Text = total
     End Sub
