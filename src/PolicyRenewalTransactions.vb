@@ -21,6 +21,7 @@ Public Class PolicyRenewalTransactions
 
     Private Async Function getpolicy_transactionsTable() As Task(Of String)
         Using client As New HttpClient()
+            Try
             Dim requestData = New Dictionary(Of String, String) From {
         {"cid", MyConfig.GLobalData.cid},
         {"GET_POLICY_TRANSACTIONS", "true"}
@@ -87,6 +88,10 @@ Public Class PolicyRenewalTransactions
                 ' For a "Failed" body with status 200, this shows "Error: OK".
                 MessageBox.Show("Error: " & response.StatusCode.ToString())
             End If
+            Catch ex As Exception
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+            End Try
         End Using
     End Function
 
