@@ -46,7 +46,14 @@ Public Class SoftwareUsers
                     Dim content As New StringContent(jsonPayload, Encoding.UTF8, "application/text")
 
                     ' Send the PUT request
-                    Dim response1 As HttpResponseMessage = Await httpClient.PutAsync(APP_API, content)
+                    Dim response1 As HttpResponseMessage
+                    Try
+                        response1 = Await httpClient.PutAsync(APP_API, content)
+                    Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                        CircularProgressBar.Hide()
+                        MessageBox.Show("Error: " & ex.Message)
+                        Return
+                    End Try
 
                     CircularProgressBar.Dispose()
                     CircularProgressBar.Hide()
@@ -76,7 +83,14 @@ Public Class SoftwareUsers
             Dim content As New StringContent(jsonPayload, Encoding.UTF8, "application/text")
 
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await httpClient.PutAsync(APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
 
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
@@ -108,7 +122,14 @@ Public Class SoftwareUsers
             Dim content As New StringContent(jsonPayload, Encoding.UTF8, "application/text")
 
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await httpClient.PutAsync(APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return Nothing
+            End Try
 
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
@@ -184,7 +205,14 @@ Public Class SoftwareUsers
             Dim content As New StringContent(jsonPayload, Encoding.UTF8, "application/text")
 
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await httpClient.PutAsync(APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
 
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
@@ -220,7 +248,14 @@ Public Class SoftwareUsers
             Dim content As New StringContent(jsonPayload, Encoding.UTF8, "application/text")
 
             ' Send the PUT request
-            Dim response As HttpResponseMessage = Await httpClient.PutAsync(APP_API, content)
+            Dim response As HttpResponseMessage
+            Try
+                response = Await httpClient.PutAsync(APP_API, content)
+            Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException
+                CircularProgressBar.Hide()
+                MessageBox.Show("Error: " & ex.Message)
+                Return
+            End Try
 
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
