@@ -9,7 +9,16 @@ Public Class StateMaster
     Public Sub New()
         InitializeComponent()
         ' The load is not awaited, so the form can appear before the grid has any rows.
-        getstatesTable()
+        LoadStatesGrid()
+    End Sub
+
+    Private Async Sub LoadStatesGrid()
+        Try
+            Await getstatesTable()
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
     End Sub
 
     Public Function INSERT_NEW_STATE_clear() As Task
