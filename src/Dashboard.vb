@@ -44,7 +44,7 @@ Partial Public Class Dashboard
     End Sub
 
     ''' <summary>
-    ''' Returns True for the first interface whose status is Up, and False when there is none or
+    ''' Returns True for the first interface other than loopback whose status is Up, and False when there is none or
     ''' enumeration throws.
     ''' </summary>
     Public Shared Function IsNetworkAvailable() As Boolean
@@ -53,7 +53,7 @@ Partial Public Class Dashboard
 
             ' Check the status of all network interfaces
             For Each netInterface In interfaces
-                If netInterface.OperationalStatus = OperationalStatus.Up Then
+                If netInterface.OperationalStatus = OperationalStatus.Up AndAlso netInterface.NetworkInterfaceType <> NetworkInterfaceType.Loopback Then
                     Return True
                 End If
             Next
@@ -65,7 +65,7 @@ Partial Public Class Dashboard
     End Function
 
     ''' <summary>
-    ''' Returns the speed of the first Up interface in enumeration order, not the fastest, or 0 when
+    ''' Returns the speed of the first Up interface other than loopback or tunnel in enumeration order, not the fastest, or 0 when
     ''' none is Up or enumeration throws.
     ''' </summary>
     Public Shared Function GetNetworkSpeed() As Long
@@ -74,7 +74,7 @@ Partial Public Class Dashboard
 
             ' Check the status and speed of all network interfaces
             For Each netInterface In interfaces
-                If netInterface.OperationalStatus = OperationalStatus.Up Then
+                If netInterface.OperationalStatus = OperationalStatus.Up AndAlso netInterface.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso netInterface.NetworkInterfaceType <> NetworkInterfaceType.Tunnel Then
                     Return netInterface.Speed
                 End If
             Next
@@ -108,13 +108,13 @@ Partial Public Class Dashboard
         End If
         gunaBTN2.Text = "Enter " + MyConfig.GLobalData.company
         logintime.Text = "Login time : " + MyConfig.GLobalData.logintime
-        ' Any single interface reporting Up counts as online, whatever its type, so this does not
+        ' Any interface other than loopback reporting Up counts as online, so this does not
         ' prove the internet can be reached.
         If IsNetworkAvailable() Then
             ' GetNetworkSpeed reports bits per second, so dividing twice by 1024 gives about 95
             ' for a 100,000,000 link; CLng rounds half to even.
             Dim netSpeed As Long = CLng(GetNetworkSpeed() / 1024 / 1024)
-            networklbl.Text = "Network : Available " + netSpeed.ToString() + " KB/S"
+            networklbl.Text = "Network : Available " + netSpeed.ToString() + " MB/S"
         Else
             networklbl.Text = "Network Availibility : Offline"
             MessageBox.Show("You are offline! you can not proceed...", "No Internet", MessageBoxButtons.OK, MessageBoxIcon.Warning)
