@@ -107,10 +107,13 @@ Public Class LoansTests
                        f.reject_btn.PerformClick()
                        Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.DataGridView1.Rows(1).Cells("Approval").Value.ToString() = "Reject")
 
+                       ' The loan keeps its own rate and total when its type's rate has changed since.
+                       api.Rows("loan_types")(0)("interest") = "15"
                        Ui.ClickCell(f.DataGridView1, 0)
                        f.edtBTN.PerformClick()
                        Dim edit = MyProject.Forms.PersonalLoanEdit
                        Await Ui.Until(Function() edit.amount.Text = "10000" AndAlso edit.interest.Text = "12")
+                       Assert.Equal("11200", edit.total_collection.Text)
                        Assert.Equal({"Personal", "Monthly", "1Y", "M001"}, {edit.loan_type.Text, edit.installment_type.Text, edit.loan_for.Text, edit.member_code.Text})
                        Await edit.GET_USER_INFO_WITH_M_CODE_HTTP()
                        edit.amount.Text = "20000"

@@ -197,6 +197,7 @@ Public Class MembersTests
                        Dim l = Forms.ExecutiveList
                        Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 1)
                        Assert.Equal({"", "Agent"}, Cells(l.DataGridView1, "Rank"))
+                       Assert.Equal("", l.uuid.Text)
                        Ui.ClickCell(l.DataGridView1, 0, l.DataGridView1.Columns("Name").Index)
                        l.ranks.SelectedIndex = 0
                        Await l.UPDATE_USER_RANKHttp()
@@ -222,6 +223,7 @@ Public Class MembersTests
                        Dim f = Forms.ExecutiveActiveList
                        Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 2 AndAlso f.ranks.Items.Count = 2)
                        Assert.Equal({"M0001", "M0003"}, Cells(f.DataGridView1, "Executive code"))
+                       Assert.Equal("", f.uuid.Text)
                        Ui.ClickCell(f.DataGridView1, 0, f.DataGridView1.Columns("Name").Index)
                        f.ranks.SelectedItem = "Manager"
                        Await f.UPDATE_USER_RANKHttp()
@@ -309,9 +311,12 @@ Public Class MembersTests
                        Ui.ClickCell(a.DataGridView1, 0, a.DataGridView1.Columns("Name").Index)
                        Await a.UPDATE_USER_RANKHttp("Deactivate")
                        Assert.Equal({"Mr. Two"}, Cells(a.DataGridView1, "Name"))
+                       ' A reload leaves no member picked: the next status change needs a row click.
+                       Assert.Equal("", a.uuid.Text)
                        main.DeactivatedEmployeeListToolStripMenuItem.PerformClick()
                        Dim d = Forms.ApplicationDeactiveUsers
                        Await Ui.Until(Function() Ui.Count(d.DataGridView1) = 1)
+                       Assert.Equal("", d.uuid.Text)
                        d.executive_code.Text = "M0404"
                        d.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
