@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports ValdeZo
 
-''' <summary>Savings accounts, their transactions, transfers, interest (issue 6; AccountAutoInterest of issue 4).</summary>
+''' <summary>Savings accounts, their transactions, transfers, interest and AccountAutoInterest.</summary>
 Public Class AccountsTests
 
     <Fact>

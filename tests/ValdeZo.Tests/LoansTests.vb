@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Reflection
 Imports ValdeZo.My
 
-' The loan screens (issue 7) against the API stand-in: loan types, personal loans, their EMIs and
+' The loan screens against the API stand-in: loan types, personal loans, their EMIs and
 ' ledger, group loans, their members and EMIs.
 Public Class LoansTests
     Private Shared ReadOnly Today As String = DateTime.Today.ToString("dddd, MMMM d, yyyy", CultureInfo.GetCultureInfo("en-US"))
