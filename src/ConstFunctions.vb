@@ -186,8 +186,8 @@ Module ConstFunctions
     End Function
 
     '=> => => => => => => => => => => => dsi functions
-    Function alert(title As String, desc As String)
-        MessageBox.Show(title, desc, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    Function alert(message As String, caption As String)
+        MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Function
 
     Function confirmation(message As String)
