@@ -1,4 +1,0 @@
-Partial Class Dashboard
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class MainDashboard
-    Inherits System.Windows.Forms.Form
-
-End Class

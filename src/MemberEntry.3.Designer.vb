@@ -1,4 +1,0 @@
-Partial Class MemberEntry
-    Inherits System.Windows.Forms.Form
-
-End Class
