@@ -152,20 +152,18 @@ Public Class PersonalLoanEdit
                     {"GET_LOAN_TYEPES", "true"}
                 }
             CircularProgressBar.Show()
-            Dim k1 = Newtonsoft.Json.JsonConvert.SerializeObject(data)
+            Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(data)
             ' The body is JSON but is labelled "application/text"; the requests go out as PUT to
             ' the single APP_API endpoint, and the flag key selects the action.
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
-            Dim rtv = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
-            Dim rwtv = rtv
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
+            Dim response = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim responseValue = Await rtv.Content.ReadAsStringAsync()
-            Dim check_live = responseValue
+            Dim responseValue = Await response.Content.ReadAsStringAsync()
             ' The service reports failure with the literal body "Failed", which must be checked
             ' before parsing as a JSON array.
-            If rwtv.IsSuccessStatusCode AndAlso check_live.ToString IsNot Nothing AndAlso check_live.ToString <> "Failed" Then
-                Dim jResults As JArray = JArray.Parse(check_live)
+            If response.IsSuccessStatusCode AndAlso responseValue.ToString IsNot Nothing AndAlso responseValue.ToString <> "Failed" Then
+                Dim jResults As JArray = JArray.Parse(responseValue)
                 ' Titles are appended, not replaced; calling this more than once duplicates the
                 ' list. It runs once, from Load.
                 For Each jResult As JObject In jResults
@@ -186,16 +184,14 @@ Public Class PersonalLoanEdit
                     {"GET_SINGLE_LOAN_INFO", "true"}
                 }
             CircularProgressBar.Show()
-            Dim k1 = Newtonsoft.Json.JsonConvert.SerializeObject(data)
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
-            Dim rtv = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
-            Dim rwtv = rtv
+            Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(data)
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
+            Dim response = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim responseValue = Await rtv.Content.ReadAsStringAsync()
-            Dim check_live = responseValue
-            If rwtv.IsSuccessStatusCode AndAlso check_live.ToString IsNot Nothing AndAlso check_live.ToString <> "Failed" Then
-                Dim jResults As JArray = JArray.Parse(check_live)
+            Dim responseValue = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode AndAlso responseValue.ToString IsNot Nothing AndAlso responseValue.ToString <> "Failed" Then
+                Dim jResults As JArray = JArray.Parse(responseValue)
                 For Each jResult As JObject In jResults
                     interest.Text = jResult("interest").ToString
                 Next
@@ -214,19 +210,17 @@ Public Class PersonalLoanEdit
             }
 
             CircularProgressBar.Show()
-            Dim k1 = JsonConvert.SerializeObject(data)
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
-            Dim rtv = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
-            Dim rwtv = rtv
+            Dim json = JsonConvert.SerializeObject(data)
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
+            Dim response = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim responseValue = Await rtv.Content.ReadAsStringAsync()
-            Dim check_live = responseValue
-            If rwtv.IsSuccessStatusCode AndAlso check_live.ToString IsNot Nothing AndAlso check_live.ToString <> "Failed" Then
+            Dim responseValue = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode AndAlso responseValue.ToString IsNot Nothing AndAlso responseValue.ToString <> "Failed" Then
                 ' The previous member's details and nominee are wiped before filling, so an empty
                 ' array leaves them blank.
                 CLEAR_GET_USER_INFO_WITH_M_CODE()
-                Dim jResults As JArray = JArray.Parse(check_live)
+                Dim jResults As JArray = JArray.Parse(responseValue)
                 For Each jResult As JObject In jResults
                     mname.Text = jResult("name").ToString
                     gurdian.Text = jResult("gurdian").ToString
@@ -245,7 +239,7 @@ Public Class PersonalLoanEdit
                     End If
                 Next
             Else
-                MessageBox.Show("Error: " + rwtv.StatusCode.ToString)
+                MessageBox.Show("Error: " + response.StatusCode.ToString)
             End If
         End Using
     End Function
@@ -271,22 +265,20 @@ Public Class PersonalLoanEdit
             }
 
             CircularProgressBar.Show()
-            Dim k1 = JsonConvert.SerializeObject(data)
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
-            Dim rtv = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
-            Dim rwtv = rtv
+            Dim json = JsonConvert.SerializeObject(data)
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
+            Dim response = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim responseValue = Await rtv.Content.ReadAsStringAsync()
-            Dim check_live = responseValue
-            If rwtv.IsSuccessStatusCode AndAlso check_live.ToString IsNot Nothing AndAlso check_live.ToString <> "Failed" Then
-                Dim jResults As JArray = JArray.Parse(check_live)
+            Dim responseValue = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode AndAlso responseValue.ToString IsNot Nothing AndAlso responseValue.ToString <> "Failed" Then
+                Dim jResults As JArray = JArray.Parse(responseValue)
                 For Each jResult As JObject In jResults
                     agent_name.Text = jResult("name").ToString
                     agent_rank.Text = jResult("rank").ToString
                 Next
             Else
-                MessageBox.Show("Error: " + rwtv.StatusCode.ToString)
+                MessageBox.Show("Error: " + response.StatusCode.ToString)
             End If
         End Using
     End Function
@@ -321,8 +313,8 @@ Public Class PersonalLoanEdit
                 {"UPDATE_LOAN_ENTRY", "true"}
             }
             CircularProgressBar.Show()
-            Dim k1 = Newtonsoft.Json.JsonConvert.SerializeObject(data)
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
+            Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(data)
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
             Dim rp As HttpResponseMessage = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
@@ -360,19 +352,17 @@ Public Class PersonalLoanEdit
                 {"GET_SINGLE_E_LOAN_INFO", "true"}
             }
             CircularProgressBar.Show()
-            Dim k1 = Newtonsoft.Json.JsonConvert.SerializeObject(data)
-            Dim stringContent As New StringContent(k1, Encoding.UTF8, "application/text")
-            Dim rtv = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
-            Dim rwtv = rtv
+            Dim json = Newtonsoft.Json.JsonConvert.SerializeObject(data)
+            Dim stringContent As New StringContent(json, Encoding.UTF8, "application/text")
+            Dim response = Await httpClient.PutAsync(GLobalData.APP_API, stringContent)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim responseValue = Await rtv.Content.ReadAsStringAsync()
-            Dim check_live = responseValue
-            If rwtv.IsSuccessStatusCode AndAlso check_live.ToString IsNot Nothing AndAlso check_live.ToString <> "Failed" Then
+            Dim responseValue = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode AndAlso responseValue.ToString IsNot Nothing AndAlso responseValue.ToString <> "Failed" Then
                 ' Fields are cleared first so an empty result array leaves them blank rather than
                 ' holding another loan's values.
                 CLEAR_GET_SINGLE_E_LOAN_INFO()
-                Dim jResults As JArray = JArray.Parse(check_live)
+                Dim jResults As JArray = JArray.Parse(responseValue)
                 ' With several rows each one overwrites the fields, so the last row wins.
                 For Each jResult As JObject In jResults
                     ' Selecting the loan type raises SelectedIndexChanged; the loadingRecord flag
