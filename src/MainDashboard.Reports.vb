@@ -25,13 +25,11 @@ Partial Public Class MainDashboard
             Dim data As New StringContent(json, Encoding.UTF8, "application/text")
 
             ' returns a string
-            Dim ResponseReRege As HttpResponseMessage = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
+            Dim response As HttpResponseMessage = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim ContentReRege = Await ResponseReRege.Content.ReadAsStringAsync()
-
-            Dim rtn As String = ContentReRege
-            If ResponseReRege.IsSuccessStatusCode Then
+            Dim rtn As String = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode Then
                 If rtn.ToString() IsNot Nothing AndAlso rtn.ToString() <> "Failed" Then
                     ' Any body other than the exact text "Failed" must be a JSON array, or
                     ' JArray.Parse throws.
@@ -83,12 +81,10 @@ Partial Public Class MainDashboard
             Dim json As String = JsonConvert.SerializeObject(jsonObject)
             Dim data As New StringContent(json, Encoding.UTF8, "application/json")
 
-            Dim responseReRege As HttpResponseMessage = Await httpClient.GetAsync(API & "?uid=" & MyConfig.GLobalData.uid.ToString() & "&getuinfo=true")
+            Dim response As HttpResponseMessage = Await httpClient.GetAsync(API & "?uid=" & MyConfig.GLobalData.uid.ToString() & "&getuinfo=true")
 
-            If responseReRege.IsSuccessStatusCode Then
-                Dim contentReRege = Await responseReRege.Content.ReadAsStringAsync()
-
-                Dim rtn As String = contentReRege
+            If response.IsSuccessStatusCode Then
+                Dim rtn As String = Await response.Content.ReadAsStringAsync()
                 ' A "Failed" body, a non-success status, an empty list and a status other than
                 ' "Active" all end in blocked().
                 If rtn = "Failed" Then
@@ -137,12 +133,10 @@ Partial Public Class MainDashboard
             Dim json As String = JsonConvert.SerializeObject(_json)
             Dim data As New StringContent(json, Encoding.UTF8, "application/text")
 
-            Dim responsecall = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
+            Dim response = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
 
-            Dim contentcall = Await responsecall.Content.ReadAsStringAsync()
-
-            Dim rtn As String = contentcall
-            If responsecall.IsSuccessStatusCode Then
+            Dim rtn As String = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode Then
                 If rtn.ToString() IsNot Nothing AndAlso rtn.ToString() <> "Failed" Then
                     Dim dt As JArray = JArray.Parse(rtn)
                     ' Each element overwrites the labels, so the last one wins, and an empty array
@@ -176,13 +170,11 @@ Partial Public Class MainDashboard
             Dim data As New StringContent(json, Encoding.UTF8, "application/text")
 
             ' returns a string
-            Dim ResponseReRege As HttpResponseMessage = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
+            Dim response As HttpResponseMessage = Await httpClient.PutAsync(MyConfig.GLobalData.APP_API, data)
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
-            Dim ContentReRege = Await ResponseReRege.Content.ReadAsStringAsync()
-
-            Dim rtn As String = ContentReRege
-            If ResponseReRege.IsSuccessStatusCode Then
+            Dim rtn As String = Await response.Content.ReadAsStringAsync()
+            If response.IsSuccessStatusCode Then
                 If rtn.ToString() IsNot Nothing AndAlso rtn.ToString() <> "Failed" Then
                     Dim result As JArray = JArray.Parse(rtn)
 
