@@ -79,10 +79,10 @@ Public Class LoanSearch
             postData.Add("GET_LOAN_LOAN_TXNS", "true")
             CircularProgressBar.Show()
 
-            Dim jsonContent_reg_pr_pdt = JsonConvert.SerializeObject(postData)
+            Dim jsonContent = JsonConvert.SerializeObject(postData)
 
-            Dim data_reg_pr_pdt = New StringContent(jsonContent_reg_pr_pdt, Encoding.UTF8, "application/text")
-            Dim response = Await client.PutAsync(GLobalData.APP_API, data_reg_pr_pdt)
+            Dim data = New StringContent(jsonContent, Encoding.UTF8, "application/text")
+            Dim response = Await client.PutAsync(GLobalData.APP_API, data)
             CircularProgressBar.Dispose() : CircularProgressBar.Hide()
 
             Dim json = Await response.Content.ReadAsStringAsync()
@@ -92,29 +92,29 @@ Public Class LoanSearch
             ' empty grid with headers.
             If (response.IsSuccessStatusCode = True) AndAlso (json.ToString() IsNot Nothing AndAlso json.ToString() <> "Failed") Then
 
-                Dim jsonArray_reg_pr_pdt = JArray.Parse(json)
-                Dim dataTable_reg_pr_pdt As New DataTable()
+                Dim jsonArray = JArray.Parse(json)
+                Dim dataTable As New DataTable()
 
-                dataTable_reg_pr_pdt.Columns.Add("ID")
-                dataTable_reg_pr_pdt.Columns.Add("Loan id")
-                dataTable_reg_pr_pdt.Columns.Add("Member code")
-                dataTable_reg_pr_pdt.Columns.Add("Member name")
-                dataTable_reg_pr_pdt.Columns.Add("Loan Amount")
-                dataTable_reg_pr_pdt.Columns.Add("Emi")
-                dataTable_reg_pr_pdt.Columns.Add("Emi Start Date")
-                dataTable_reg_pr_pdt.Columns.Add("Total EMI")
-                dataTable_reg_pr_pdt.Columns.Add("EMI Paid")
-                dataTable_reg_pr_pdt.Columns.Add("Executive code")
-                dataTable_reg_pr_pdt.Columns.Add("End date")
-                dataTable_reg_pr_pdt.Columns.Add("Duration")
-                dataTable_reg_pr_pdt.Columns.Add("Loan type")
-                dataTable_reg_pr_pdt.Columns.Add("Installment type")
-                dataTable_reg_pr_pdt.Columns.Add("Approval")
+                dataTable.Columns.Add("ID")
+                dataTable.Columns.Add("Loan id")
+                dataTable.Columns.Add("Member code")
+                dataTable.Columns.Add("Member name")
+                dataTable.Columns.Add("Loan Amount")
+                dataTable.Columns.Add("Emi")
+                dataTable.Columns.Add("Emi Start Date")
+                dataTable.Columns.Add("Total EMI")
+                dataTable.Columns.Add("EMI Paid")
+                dataTable.Columns.Add("Executive code")
+                dataTable.Columns.Add("End date")
+                dataTable.Columns.Add("Duration")
+                dataTable.Columns.Add("Loan type")
+                dataTable.Columns.Add("Installment type")
+                dataTable.Columns.Add("Approval")
 
 
                 ' Every element must have all fifteen keys. A missing key gives Nothing, and
                 ' ToString then throws; a JSON null becomes "".
-                For Each pdt As JObject In jsonArray_reg_pr_pdt
+                For Each pdt As JObject In jsonArray
                     Dim id = pdt("id").ToString()
                     Dim loan_id = pdt("loan_id").ToString()
                     Dim member_code = pdt("member_code").ToString()
@@ -132,13 +132,13 @@ Public Class LoanSearch
                     Dim approval = pdt("approval").ToString()
 
                     ' These values must stay in the same order as the columns added above.
-                    dataTable_reg_pr_pdt.Rows.Add(New Object() {id, loan_id, member_code, member_name, amount, installment_amount, start_date, installment_total, installment_paid, executive_code, end_date, duration, loan_type, installment_type, approval})
+                    dataTable.Rows.Add(New Object() {id, loan_id, member_code, member_name, amount, installment_amount, start_date, installment_total, installment_paid, executive_code, end_date, duration, loan_type, installment_type, approval})
 
                 Next
 
 
                 ' DataSource is cleared first because Rows.Clear throws on a data-bound grid.
-                Me.DataGridView1.DataSource = Nothing : Me.DataGridView1.Rows.Clear() : Me.DataGridView1.DataSource = dataTable_reg_pr_pdt
+                Me.DataGridView1.DataSource = Nothing : Me.DataGridView1.Rows.Clear() : Me.DataGridView1.DataSource = dataTable
                 ' The ID column is hidden but kept, because the cell click handler reads it.
                 Me.DataGridView1.Columns("ID").Visible = False
             Else
@@ -166,37 +166,37 @@ Public Class LoanSearch
             postData.Add("GET_LOAN_LOAN_TXNS_BY_MID", "true")
             CircularProgressBar.Show()
 
-            Dim jsonContent_reg_pr_pdt = JsonConvert.SerializeObject(postData)
+            Dim jsonContent = JsonConvert.SerializeObject(postData)
 
-            Dim data_reg_pr_pdt = New StringContent(jsonContent_reg_pr_pdt, Encoding.UTF8, "application/text")
-            Dim response = Await client.PutAsync(GLobalData.APP_API, data_reg_pr_pdt)
+            Dim data = New StringContent(jsonContent, Encoding.UTF8, "application/text")
+            Dim response = Await client.PutAsync(GLobalData.APP_API, data)
             CircularProgressBar.Dispose() : CircularProgressBar.Hide()
 
             Dim json = Await response.Content.ReadAsStringAsync()
             Debug.WriteLine(json)
             If (response.IsSuccessStatusCode = True) AndAlso (json.ToString() IsNot Nothing AndAlso json.ToString() <> "Failed") Then
 
-                Dim jsonArray_reg_pr_pdt = JArray.Parse(json)
-                Dim dataTable_reg_pr_pdt As New DataTable()
+                Dim jsonArray = JArray.Parse(json)
+                Dim dataTable As New DataTable()
 
-                dataTable_reg_pr_pdt.Columns.Add("ID")
-                dataTable_reg_pr_pdt.Columns.Add("Loan id")
-                dataTable_reg_pr_pdt.Columns.Add("Member code")
-                dataTable_reg_pr_pdt.Columns.Add("Member name")
-                dataTable_reg_pr_pdt.Columns.Add("Loan Amount")
-                dataTable_reg_pr_pdt.Columns.Add("Emi")
-                dataTable_reg_pr_pdt.Columns.Add("Emi Start Date")
-                dataTable_reg_pr_pdt.Columns.Add("Total EMI")
-                dataTable_reg_pr_pdt.Columns.Add("EMI Paid")
-                dataTable_reg_pr_pdt.Columns.Add("Executive code")
-                dataTable_reg_pr_pdt.Columns.Add("End date")
-                dataTable_reg_pr_pdt.Columns.Add("Duration")
-                dataTable_reg_pr_pdt.Columns.Add("Loan type")
-                dataTable_reg_pr_pdt.Columns.Add("Installment type")
-                dataTable_reg_pr_pdt.Columns.Add("Approval")
+                dataTable.Columns.Add("ID")
+                dataTable.Columns.Add("Loan id")
+                dataTable.Columns.Add("Member code")
+                dataTable.Columns.Add("Member name")
+                dataTable.Columns.Add("Loan Amount")
+                dataTable.Columns.Add("Emi")
+                dataTable.Columns.Add("Emi Start Date")
+                dataTable.Columns.Add("Total EMI")
+                dataTable.Columns.Add("EMI Paid")
+                dataTable.Columns.Add("Executive code")
+                dataTable.Columns.Add("End date")
+                dataTable.Columns.Add("Duration")
+                dataTable.Columns.Add("Loan type")
+                dataTable.Columns.Add("Installment type")
+                dataTable.Columns.Add("Approval")
 
 
-                For Each pdt As JObject In jsonArray_reg_pr_pdt
+                For Each pdt As JObject In jsonArray
                     Dim id = pdt("id").ToString()
                     Dim loan_id = pdt("loan_id").ToString()
                     Dim member_code = pdt("member_code").ToString()
@@ -213,11 +213,11 @@ Public Class LoanSearch
                     Dim installment_type = pdt("installment_type").ToString()
                     Dim approval = pdt("approval").ToString()
 
-                    dataTable_reg_pr_pdt.Rows.Add(New Object() {id, loan_id, member_code, member_name, amount, installment_amount, start_date, installment_total, installment_paid, executive_code, end_date, duration, loan_type, installment_type, approval})
+                    dataTable.Rows.Add(New Object() {id, loan_id, member_code, member_name, amount, installment_amount, start_date, installment_total, installment_paid, executive_code, end_date, duration, loan_type, installment_type, approval})
 
                 Next
 
-                Me.DataGridView1.DataSource = Nothing : Me.DataGridView1.Rows.Clear() : Me.DataGridView1.DataSource = dataTable_reg_pr_pdt
+                Me.DataGridView1.DataSource = Nothing : Me.DataGridView1.Rows.Clear() : Me.DataGridView1.DataSource = dataTable
                 Me.DataGridView1.Columns("ID").Visible = False
             Else
 
