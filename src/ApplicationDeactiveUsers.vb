@@ -1,7 +1,5 @@
 Imports System.Net.Http
 Imports System.Text
-Imports System.Threading
-Imports System.Threading.Tasks
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
@@ -10,7 +8,7 @@ Public Class ApplicationDeactiveUsers
         InitializeComponent()
         ' Not awaited, so the request starts here and the grid fills when the response arrives,
         ' which may be after Load has run.
-        getallmemberswithrank().ContinueWith(Sub(t) MessageBox.Show(t.Exception.GetBaseException().Message), CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        showLoadError(getallmemberswithrank())
     End Sub
 
     Private Sub Guna2Button3_Click(sender As Object, e As EventArgs) Handles Guna2Button3.Click

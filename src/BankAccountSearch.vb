@@ -22,15 +22,7 @@ Public Class BankAccountSearch
 
         ' Not awaited, so the constructor returns once the request is sent, and the grid fills
         ' later on the UI thread.
-        LoadAccounts()
-    End Sub
-
-    Private Async Sub LoadAccounts()
-        Try
-            Await getaccountsTable()
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
+        showLoadError(getaccountsTable())
     End Sub
 
     Private Sub Guna2Button3_Click(sender As Object, e As EventArgs) Handles Guna2Button3.Click

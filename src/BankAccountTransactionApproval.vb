@@ -19,7 +19,7 @@ Public Class BankAccountTransactionApproval
         InitializeComponent()
         ' This call is not awaited, so the constructor returns at the first Await and the grid
         ' fills once the reply arrives.
-        LoadPendingTransactions()
+        showLoadError(getaccount_transactionsTable())
         ' Add any initialization after the InitializeComponent() call.
         uuid.Hide()
         ' uuid stays empty until a row is clicked, so approve is hidden until then.
@@ -45,14 +45,6 @@ Public Class BankAccountTransactionApproval
 
     Private Sub BankAccountTransactionApproval_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-    End Sub
-
-    Private Async Sub LoadPendingTransactions()
-        Try
-            Await getaccount_transactionsTable()
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
     End Sub
 
     ''' <summary>

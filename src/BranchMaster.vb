@@ -12,17 +12,9 @@ Public Class BranchMaster
         Me.InitializeComponent()
         ' Neither request is awaited, so the constructor returns before the grid and state list
         ' are filled; both fill in later on the UI thread.
-        ObserveLoad(getbranchTable())
-        ObserveLoad(GET_STATE_NAMEHttp())
+        showLoadError(getbranchTable())
+        showLoadError(GET_STATE_NAMEHttp())
         office_type.Items.AddRange(New Object() {"Permanent", "Temporary", "Others"})
-    End Sub
-
-    Private Async Sub ObserveLoad(work As Task)
-        Try
-            Await work
-        Catch ex As Exception
-            MessageBox.Show("Error: " + ex.Message)
-        End Try
     End Sub
 
     ''' <summary>

@@ -6,15 +6,7 @@ Public Class CapitalManagement
     Public Sub New()
         InitializeComponent()
         ' This call is not awaited, so the form is built before the list arrives.
-        loadCapitals()
-    End Sub
-
-    Private Async Sub loadCapitals()
-        Try
-            Await getCapitals()
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
+        showLoadError(getCapitals())
     End Sub
     Private Sub close_Click(sender As Object, e As EventArgs) Handles close.Click
         Me.Dispose()

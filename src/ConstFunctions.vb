@@ -186,6 +186,18 @@ Module ConstFunctions
     End Function
 
     '=> => => => => => => => => => => => dsi functions
+    ''' <summary>
+    ''' Awaits a load that a constructor starts without Await, so a failed request hides the
+    ''' spinner and shows its error instead of vanishing with the task.
+    ''' </summary>
+    Async Sub showLoadError(load As Task)
+        Try
+            Await load
+        Catch ex As Exception
+            CircularProgressBar.Hide()
+            MessageBox.Show("Error: " & ex.Message)
+        End Try
+    End Sub
     Function alert(message As String, caption As String)
         MessageBox.Show(message, caption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Function

@@ -14,8 +14,8 @@ Public Class ExecutiveActiveList
         InitializeComponent()
         ' Neither call is awaited, so both requests finish after the constructor returns, and the
         ' rank list and the grid fill in whenever each reply arrives, in either order.
-        ReportLoadFailure(GET_RANK_NAMEHttp())
-        ReportLoadFailure(getallmemberswithrank())
+        showLoadError(GET_RANK_NAMEHttp())
+        showLoadError(getallmemberswithrank())
         uuid.Hide()
         ' The ID card button stays hidden until a grid row is clicked, because that click is what
         ' puts the row's ID into uuid.
@@ -28,13 +28,6 @@ Public Class ExecutiveActiveList
         memberid.Clear()
         Return Nothing
     End Function
-    Private Async Sub ReportLoadFailure(load As Task)
-        Try
-            Await load
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
-    End Sub
     Private Sub ExecutiveList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub

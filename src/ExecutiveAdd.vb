@@ -1,7 +1,5 @@
 Imports System.Net.Http
 Imports System.Text
-Imports System.Threading
-Imports System.Threading.Tasks
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
@@ -21,7 +19,7 @@ Public Class ExecutiveAdd
         InitializeComponent()
         ' This is not awaited, so the constructor carries on at the first Await and the rank list
         ' fills in later on the UI thread.
-        Call GET_RANK_NAMEHttp().ContinueWith(Sub(t) MessageBox.Show("Error: " & t.Exception.GetBaseException().Message), CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        showLoadError(GET_RANK_NAMEHttp())
         ' This box holds the id of the last member found and is kept out of sight.
         uuid.Hide()
         ' Add any initialization after the InitializeComponent() call.

@@ -13,16 +13,9 @@ Public Class ExecutiveList
         ' Both calls start without Await, so the form can show before the rank list and the grid
         ' fill in. Their continuations run on the UI thread. An exception in either is shown in a
         ' message.
-        ShowTaskError(GET_RANK_NAMEHttp())
-        ShowTaskError(getallmemberswithrank())
+        showLoadError(GET_RANK_NAMEHttp())
+        showLoadError(getallmemberswithrank())
         uuid.Hide()
-    End Sub
-    Private Async Sub ShowTaskError(work As Task)
-        Try
-            Await work
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
     End Sub
     Private Sub ExecutiveList_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub

@@ -9,7 +9,7 @@ Public Class LoanEntry
         InitializeComponent()
         ' This call is not awaited, so loan types fill in only after the form is already built and
         ' shown.
-        GET_LOAN_TYEPESHttp().ContinueWith(Sub(t) MessageBox.Show("Error: " & t.Exception.GetBaseException().Message), System.Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
+        showLoadError(GET_LOAN_TYEPESHttp())
         loan_for.Items.AddRange(MyConfig.GLobalData.loan_for)
         installment_type.Items.AddRange(MyConfig.GLobalData.collection_type)
     End Sub

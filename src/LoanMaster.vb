@@ -7,15 +7,7 @@ Public Class LoanMaster
     Sub New()
         InitializeComponent()
         ' Not awaited, so the constructor returns before the grid is filled.
-        LoadLoanTypes()
-    End Sub
-
-    Private Async Sub LoadLoanTypes()
-        Try
-            Await getloan_typeTable()
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
+        showLoadError(getloan_typeTable())
     End Sub
 
     Private Sub Guna2Button3_Click(sender As Object, e As EventArgs) Handles Guna2Button3.Click

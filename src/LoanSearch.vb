@@ -19,19 +19,12 @@ Public Class LoanSearch
         deleteBTN.Hide()
         ' Not awaited, so the load runs only up to its first Await here and the grid fills after
         ' the constructor returns.
-        Call LoadLoanTransactions()
+        showLoadError(getloan_transactionsTable())
         uuid.Hide()
         edtBTN.Hide()
 
         reject_btn.Hide()
         approve_btn.Hide()
-    End Sub
-    Private Async Sub LoadLoanTransactions()
-        Try
-            Await getloan_transactionsTable()
-        Catch ex As Exception
-            MessageBox.Show("Error")
-        End Try
     End Sub
     Private Sub dataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         If e.RowIndex >= 0 Then

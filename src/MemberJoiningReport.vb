@@ -13,7 +13,7 @@ Public Class MemberJoiningReport
         InitializeComponent()
         ' The load is started without waiting, so the constructor finishes before the request does,
         ' and the grid fills in later.
-        LoadMembersOnOpen()
+        showLoadError(getallmemberswithrank())
         ' The hidden box holds the selected row's ID. The Approve and Reject buttons stay hidden
         ' until a row is clicked, so neither can send an empty ID.
         uuid.Hide()
@@ -21,14 +21,6 @@ Public Class MemberJoiningReport
         rejectBTN.Hide()
         ' Add any initialization after the InitializeComponent() call.
 
-    End Sub
-    Private Async Sub LoadMembersOnOpen()
-        Try
-            Await getallmemberswithrank()
-        Catch ex As Exception
-            CircularProgressBar.Hide()
-            MessageBox.Show(ex.Message)
-        End Try
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 

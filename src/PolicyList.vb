@@ -25,17 +25,8 @@ Public Class PolicyList
 
         ' This call is not awaited, so the constructor returns before the list arrives. The grid
         ' fills in later, once the PUT completes.
-        LoadPolicies()
+        showLoadError(getpolicy_entryTable())
 
-    End Sub
-
-    Private Async Sub LoadPolicies()
-        Try
-            Await getpolicy_entryTable()
-        Catch ex As Exception
-            CircularProgressBar.Hide()
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
     End Sub
 
     ''' <summary>

@@ -9,16 +9,7 @@ Public Class StateMaster
     Public Sub New()
         InitializeComponent()
         ' The load is not awaited, so the form can appear before the grid has any rows.
-        LoadStatesGrid()
-    End Sub
-
-    Private Async Sub LoadStatesGrid()
-        Try
-            Await getstatesTable()
-        Catch ex As Exception
-            CircularProgressBar.Hide()
-            MessageBox.Show("Error: " & ex.Message)
-        End Try
+        showLoadError(getstatesTable())
     End Sub
 
     Public Function INSERT_NEW_STATE_clear() As Task
