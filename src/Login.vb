@@ -95,11 +95,14 @@ Public Class Login
 
         Using httpClient As New HttpClient()
             Dim postData As New Dictionary(Of String, String)()
+            postData.Add("email", If(username, ""))
+            postData.Add("password", If(password, ""))
+            postData.Add("login", "true")
             Dim jsonPostData As String = JsonConvert.SerializeObject(postData)
             Dim content As HttpContent = New StringContent(jsonPostData, Encoding.UTF8, "application/json")
 
             CircularProgressBar.Show()
-            Dim response As HttpResponseMessage = Await httpClient.GetAsync(endpointUrl & "?email=" & Uri.EscapeDataString(If(username, "")) & "&password=" & Uri.EscapeDataString(If(password, "")) & "&login=true")
+            Dim response As HttpResponseMessage = Await httpClient.PostAsync(endpointUrl, content)
             CircularProgressBar.Hide()
             CircularProgressBar.Dispose()
 

@@ -145,12 +145,13 @@ Public Class ApiHost
             Return "Failed: the body is not JSON"
         End Try
         If obj Is Nothing Then Return "Failed: the body is not a JSON object"
+        ' §3.1: the login carries its email and password in the body, never in the URL.
+        If obj.Value(Of String)("login") = "true" Then Return Login(If(obj.Value(Of String)("email"), ""), If(obj.Value(Of String)("password"), ""))
         Return _actions.Dispatch(New Req(obj))
     End Function
 
     ' The GET forms of §3.
     Private Function QueryForm(q As NameValueCollection) As String
-        If q("login") = "true" Then Return Login(If(q("email"), ""), If(q("password"), ""))
         If q("version") = "true" Then Return _actions.Version
         If q("getuinfo") = "true" Then Return UserInfo(If(q("uid"), ""))
         Return "Unknown action"
