@@ -167,8 +167,8 @@ Public Class BranchMaster
                 Dim contents As String = Await response.Content.ReadAsStringAsync()
                 Dim rs = contents
                 MessageBox.Show(rs)
-                'clear by function 
-                INSERT_NEW_BRANCH_clear()
+                'clear by function, unless the service refused the branch
+                If Not rs.StartsWith("Failed") Then INSERT_NEW_BRANCH_clear()
 
 
                 ' Awaited so the grid reload finishes before the save handler returns.

@@ -97,6 +97,8 @@ Partial Class CompanyInvestmentDiposit
         Me.Guna2HtmlLabel5 = New Guna.UI2.WinForms.Guna2HtmlLabel()
         Me.Guna2CustomGradientPanel2 = New Guna.UI2.WinForms.Guna2CustomGradientPanel()
         Me.Guna2HtmlLabel1 = New Guna.UI2.WinForms.Guna2HtmlLabel()
+        Me.Guna2TextBox1 = New Guna.UI2.WinForms.Guna2TextBox()
+        Me.Guna2DateTimePicker1 = New Guna.UI2.WinForms.Guna2DateTimePicker()
         Me.term = New Guna.UI2.WinForms.Guna2ComboBox()
         Me.RadioButton3 = New System.Windows.Forms.RadioButton()
         Me.Guna2CustomGradientPanel1.SuspendLayout()
@@ -368,6 +370,8 @@ Partial Class CompanyInvestmentDiposit
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2TextBox7)
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2TextBox6)
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2TextBox5)
+        Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2TextBox1)
+        Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2DateTimePicker1)
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.term)
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.paymentMode)
         Me.Guna2CustomGradientPanel3.Controls.Add(Me.Guna2HtmlLabel4)
@@ -475,6 +479,27 @@ Partial Class CompanyInvestmentDiposit
         Me.Guna2TextBox5.ShadowDecoration.CustomizableEdges = CustomizableEdges30
         Me.Guna2TextBox5.Size = New System.Drawing.Size(158, 23)
         Me.Guna2TextBox5.TabIndex = 9
+        '
+        'Guna2TextBox1
+        '
+        Me.Guna2TextBox1.DefaultText = ""
+        Me.Guna2TextBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.Guna2TextBox1.Location = New System.Drawing.Point(105, 14)
+        Me.Guna2TextBox1.Name = "Guna2TextBox1"
+        Me.Guna2TextBox1.PlaceholderText = ""
+        Me.Guna2TextBox1.SelectedText = ""
+        Me.Guna2TextBox1.Size = New System.Drawing.Size(158, 23)
+        Me.Guna2TextBox1.TabIndex = 7
+        '
+        'Guna2DateTimePicker1
+        '
+        Me.Guna2DateTimePicker1.Checked = True
+        Me.Guna2DateTimePicker1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.Guna2DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Long]
+        Me.Guna2DateTimePicker1.Location = New System.Drawing.Point(105, 44)
+        Me.Guna2DateTimePicker1.Name = "Guna2DateTimePicker1"
+        Me.Guna2DateTimePicker1.Size = New System.Drawing.Size(158, 25)
+        Me.Guna2DateTimePicker1.TabIndex = 8
         '
         'paymentMode
         '

@@ -311,10 +311,10 @@ Public Class DirectorRegister
 
                 ' Convert the response content to a string
                 Dim responseString As String = responseContent
-                ' The server's reply text is shown as is. The form is reset and the grid reloaded
-                ' only when the status code is a success.
+                ' The server's reply text is shown as is. The form is reset only when the service
+                ' did not refuse the director; the grid is reloaded on any success status.
                 MessageBox.Show(responseString)
-                reg_form_Clear()
+                If Not responseString.StartsWith("Failed") Then reg_form_Clear()
                 Await getdirectorsTable()
 
             Else

@@ -337,7 +337,7 @@ Partial Class SoftwareUsers
         Me.upassword.HoverState.BorderColor = System.Drawing.Color.FromArgb(CType(CType(94, Byte), Integer), CType(CType(148, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.upassword.Location = New System.Drawing.Point(581, 56)
         Me.upassword.Name = "upassword"
-        Me.upassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.upassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(9679)
         Me.upassword.PlaceholderText = ""
         Me.upassword.SelectedText = ""
         Me.upassword.ShadowDecoration.CustomizableEdges = CustomizableEdges20

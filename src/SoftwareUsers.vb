@@ -161,6 +161,7 @@ Public Class SoftwareUsers
                 DataGridView1.DataSource = dataTable
 
                 DataGridView1.Columns("ID").Visible = False
+                DataGridView1.Columns("Password").Visible = False
                 If Not DataGridView1.Columns.Contains("DeleteButtonColumn") AndAlso DataGridView1.ColumnCount > 0 Then
                     Dim deleteButtonColumn As New DataGridViewButtonColumn()
                     deleteButtonColumn.Name = "DeleteButtonColumn"

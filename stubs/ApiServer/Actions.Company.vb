@@ -128,6 +128,7 @@ Partial Public Class Actions
 
     <Action("ADD_C_DIRECTOR")>
     Public Function AddCDirector(r As Req) As String
+        If r("name").Trim() = "" Then Return "Failed: enter the director's name"
         Dim row = NewRow(r, {"uid"}.Concat(AdminDirectorFields).ToArray())
         For Each f In {"photo", "signature", "pan_photo", "aadhar_photo"}
             row(f) = Db.SaveImage(r(f))

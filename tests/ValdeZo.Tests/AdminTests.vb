@@ -50,6 +50,10 @@ Public Class AdminTests
                            Next
                            Console.WriteLine("Menu items failing: " & String.Join(vbLf, failed) & vbLf & "Later errors: " & String.Join(" | ", late))
                            Assert.Empty(failed)
+                           main.CompanyInvestmentDipositToolStripMenuItem.PerformClick()
+                           Dim inv = ValdeZo.My.MyProject.Forms.CompanyInvestmentDiposit
+                           Assert.Same(inv.Guna2CustomGradientPanel3, inv.Guna2TextBox1.Parent)
+                           Assert.Same(inv.Guna2CustomGradientPanel3, inv.Guna2DateTimePicker1.Parent)
                        End Function, 240)
             Finally
                 RemoveHandler Application.ThreadException, onLate
@@ -329,6 +333,12 @@ Public Class AdminTests
                            Await Ui.Until(Function() dir.DataGridView1.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("Name").Value) = name))
                        Next
                        Assert.True(Not dir.dob.IsDisposed AndAlso dir.photoImg.Image Is Nothing)
+                       For Each box In {dir.photoImg, dir.signImg, dir.panImg, dir.aadharImg}
+                           box.Image = New System.Drawing.Bitmap(8, 8)
+                       Next
+                       dir.close.PerformClick()
+                       Await Said("Failed: enter the director's name")
+                       Assert.NotNull(dir.photoImg.Image)
                        Dim row = api.Rows("directors")(0)
                        Assert.Equal("Head Office|AC1", row("office_name").ToString() & "|" & row("diposit_ac").ToString())
                        For Each f In {"photo", "signature", "pan_photo", "aadhar_photo"}
@@ -371,6 +381,11 @@ Public Class AdminTests
                            Await Ui.Until(Function() branches.DataGridView1.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("Office name").Value) = name))
                        Next
                        Assert.Equal("Kerala", api.Rows("branches")(2)("state").ToString())
+                       branches.office_name.Text = "North"
+                       branches.office_code.Text = "N2"
+                       branches.save.PerformClick()
+                       Await Said("Failed: this branch already exists")
+                       Assert.Equal("North|N2", branches.office_name.Text & "|" & branches.office_code.Text)
                        branches.office_name.Text = ""
                        branches.save.PerformClick()
                        Await Said("Failed: enter the branch's name")
@@ -397,6 +412,8 @@ Public Class AdminTests
                        Await Said("Failed: a user with this email already exists")
                        Raise(users.DataGridView1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 2))
                        Assert.Equal("clerk@valdezo.example", users.uemail.Text)
+                       Assert.False(users.DataGridView1.Columns("Password").Visible)
+                       Assert.NotEqual(ChrW(0), users.upassword.PasswordChar)
                        users.uname.Text = "Head Clerk"
                        users.uupdate.PerformClick()
                        Await Ui.Until(Function() users.DataGridView1.Rows(2).Cells("Name").Value.ToString() = "Head Clerk")
