@@ -255,6 +255,8 @@ Public Class ExecutiveActiveList
             values.Add("mid", memberid.Text)
             values.Add("GET_MEMBER_USERS_WITH_MEM_ID_EXC", "true")
 
+            ' A search that finds nobody leaves no earlier member to promote.
+            uuid.Clear()
             CircularProgressBar.Show()
             Dim jsonMembers = JsonConvert.SerializeObject(values)
             Dim content As HttpContent = New StringContent(jsonMembers, System.Text.Encoding.UTF8, "application/text")

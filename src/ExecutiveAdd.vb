@@ -70,6 +70,9 @@ Public Class ExecutiveAdd
             data.Add("cid", MyConfig.GLobalData.cid)
             data.Add("mid", memberid.Text)
             data.Add("GET_MEMBER_USERS_WITH_MEM_ID", "true")
+            ' A new search forgets the member of the last one, so a search that finds nobody leaves
+            ' nothing to promote.
+            uuid.Clear()
             CircularProgressBar.Show()
 
             Dim json As String = Newtonsoft.Json.JsonConvert.SerializeObject(data)
@@ -135,7 +138,7 @@ Public Class ExecutiveAdd
             Dim data = New Dictionary(Of String, String)
 
             ' This sends the hidden id from the last search, not the typed member ID; it is empty
-            ' if no search has run yet.
+            ' if no search has run yet or the last one found nobody.
             data.Add("member_code", uuid.Text)
             data.Add("cid", MyConfig.GLobalData.cid)
             ' The list is DropDownList, so this is either a loaded title or empty when nothing is

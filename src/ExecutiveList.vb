@@ -194,6 +194,8 @@ Public Class ExecutiveList
             ' The text is sent as typed, including when empty.
             data.Add("mid", memberid.Text)
             data.Add("GET_MEMBER_USERS_WITH_MEM_ID_EXC", "true")
+            ' A search that finds nobody leaves no earlier member to promote.
+            uuid.Clear()
             CircularProgressBar.Show()
             Dim json = JsonConvert.SerializeObject(data)
             Dim content = New StringContent(json, System.Text.Encoding.UTF8, "application/text")

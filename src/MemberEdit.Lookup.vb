@@ -97,8 +97,7 @@ Partial Public Class MemberEdit
 
     ''' <summary>
     ''' Same request shape as the id lookup, keyed on the code typed in the search box. Unlike that
-    ''' lookup, this one also fills gst, but not date, the nominee phone, mobile and proof fields,
-    ''' or the images.
+    ''' lookup, this one also fills gst, but not date.
     ''' </summary>
     Public Async Function GET_MEMBER_BY_MEMBER_CODE_HTTP() As Task
         Using client As New HttpClient()
@@ -147,6 +146,10 @@ Partial Public Class MemberEdit
                     nominee_address.Text = item("nominee_address").ToString
                     nominee_dob.Text = item("nominee_dob").ToString
                     nominee_relation.Text = item("nominee_relation").ToString
+                    nominee_phone.Text = item("nominee_phone").ToString
+                    nominee_mobile.Text = item("nominee_mobile").ToString
+                    nominee_id_proof.Text = item("nominee_id_proof").ToString
+                    nominee_id_no.Text = item("nominee_id_proof_no").ToString
                     reg_amount.Text = item("reg_amount").ToString
                     gst.Text = item("gst").ToString
                     share_amount.Text = item("share_amount").ToString
@@ -156,6 +159,10 @@ Partial Public Class MemberEdit
                     remarks.Text = item("remarks").ToString
                     mobile.Text = item("mobile").ToString
                     phone.Text = item("phone").ToString
+                    SetImageFromUrl(GLobalData.APP_ROOT + "/img/" + item("photo").ToString, mphoto)
+                    SetImageFromUrl(GLobalData.APP_ROOT + "/img/" + item("signature").ToString, msignature)
+                    SetImageFromUrl(GLobalData.APP_ROOT + "/img/" + item("doc1").ToString, mdoc1)
+                    SetImageFromUrl(GLobalData.APP_ROOT + "/img/" + item("doc2").ToString, mdoc2)
                 Next
             Else
                 MessageBox.Show("Error: " + response.StatusCode.ToString)

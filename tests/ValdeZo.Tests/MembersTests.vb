@@ -68,6 +68,7 @@ Public Class MembersTests
     Public Sub MemberSearchListsSearchesAndOpensEdit()
         Using api As New Api()
             Seed(api, "members", Member("1", "M0001", "Mr. Exec", rank:="Agent"), Member("2", "M0002", "Ms. Down", "M0001"), Member("3", "M0003", "Mr. Other"))
+            api.Rows("members")(1)("nominee_phone") = "98450"
             Ui.Run(Async Function()
                        Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.MemberSearchToolStripMenuItem.PerformClick()
@@ -93,14 +94,14 @@ Public Class MembersTests
                        s.editBTN.PerformClick()
                        Dim ed = Forms.MemberEdit
                        Await Ui.Until(Function() ed.mname.Text = "Ms. Down")
-                       Assert.Equal("M0002", ed.member_code.Text)
+                       Assert.Equal("M0002|98450", ed.member_code.Text & "|" & ed.nominee_phone.Text)
                        ed.mname.Text = "Ms. Down Renamed"
                        ed.saveBTN.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Member updated")
                        Assert.Equal("Ms. Down Renamed", api.Rows("members")(1)("name").ToString())
                        ed.searchMemberText.Text = "M0003"
                        Await ed.GET_MEMBER_BY_MEMBER_CODE_HTTP()
-                       Assert.Equal("Mr. Other", ed.mname.Text)
+                       Assert.Equal("Mr. Other|", ed.mname.Text & "|" & ed.nominee_phone.Text)
                        ed.searchMemberText.Text = "M0404"
                        Await ed.GET_MEMBER_BY_MEMBER_CODE_HTTP()
                        Assert.Equal("Error: OK", Ui.LastMessage())
@@ -177,13 +178,14 @@ Public Class MembersTests
     <Fact>
     Public Sub ExecutiveAddAndListPromoteSearchAndDelete()
         Using api As New Api()
-            Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}, {"incentive", "2"}})
+            Seed(api, "ranks", New JObject From {{"id", "1"}, {"cid", "1"}, {"title", "Agent"}, {"incentive", "2"}},
+                 New JObject From {{"id", "2"}, {"cid", "1"}, {"title", "Manager"}, {"incentive", "3"}})
             Seed(api, "members", Member("1", "M0001", "Mr. One"), Member("2", "M0002", "Mr. Two"))
             Ui.Run(Async Function()
                        Dim main = Await Ui.EnterMain("admin@valdezo.example", "admin123")
                        main.AddExecutiveToolStripMenuItem.PerformClick()
                        Dim a = Forms.ExecutiveAdd
-                       Await Ui.Until(Function() a.ranks.Items.Count = 1)
+                       Await Ui.Until(Function() a.ranks.Items.Count = 2)
                        a.memberid.Text = "M0002"
                        a.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.Count(a.DataGridView1) = 1)
@@ -193,9 +195,12 @@ Public Class MembersTests
                        a.memberid.Text = "M0404"
                        a.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
+                       a.ranks.SelectedIndex = 1
+                       Await a.UPDATE_USER_RANKHttp()
+                       Assert.Equal("Agent", api.Rows("members")(1)("rank").ToString())
                        main.ActiveExecutivesToolStripMenuItem.PerformClick()
                        Dim l = Forms.ExecutiveList
-                       Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 1)
+                       Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 2 AndAlso l.ranks.Items.Count = 2)
                        Assert.Equal({"", "Agent"}, Cells(l.DataGridView1, "Rank"))
                        Assert.Equal("", l.uuid.Text)
                        Ui.ClickCell(l.DataGridView1, 0, l.DataGridView1.Columns("Name").Index)
@@ -205,6 +210,12 @@ Public Class MembersTests
                        l.memberid.Text = "M0001"
                        l.Guna2Button1.PerformClick()
                        Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 1)
+                       l.memberid.Text = "M0404"
+                       l.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
+                       l.ranks.SelectedIndex = 1
+                       Await l.UPDATE_USER_RANKHttp()
+                       Assert.Equal("Agent", api.Rows("members")(0)("rank").ToString())
                        Ui.ClickCell(l.DataGridView1, 0, l.DataGridView1.Columns("DeleteButtonColumn").Index, True)
                        Await Ui.Until(Function() Ui.Count(l.DataGridView1) = 1 AndAlso api.Rows("members").Count = 1)
                        Assert.Equal("M0002", api.Rows("members")(0)("member_code").ToString())
@@ -236,7 +247,13 @@ Public Class MembersTests
                        Assert.Equal("", api.Rows("members")(2)("rank").ToString())
                        f.memberid.Text = "M0001"
                        f.Guna2Button1.PerformClick()
-                       Await Ui.Until(Function() Cells(f.DataGridView1, "Designation").SequenceEqual({"Manager"}))
+                       Await Ui.Until(Function() Cells(f.DataGridView1, "Designation").SequenceEqual({"Manager"}) AndAlso f.uuid.Text = "1")
+                       f.memberid.Text = "M0404"
+                       f.Guna2Button1.PerformClick()
+                       Await Ui.Until(Function() Ui.LastMessage() = "Member not found!")
+                       f.ranks.SelectedItem = "Agent"
+                       Await f.UPDATE_USER_RANKHttp()
+                       Assert.Equal("Manager", api.Rows("members")(0)("rank").ToString())
                    End Function)
         End Using
     End Sub
