@@ -47,8 +47,9 @@ Public Class AccountToAccountTransfer
     End Function
 
     ''' <summary>
-    ''' Checks the amount against the sender's balance. Empty or non-numeric text in either box
-    ''' makes the conversion throw, the Catch swallows it, and both checks below are skipped.
+    ''' Checks the amount against the sender's balance. Empty text in either box makes the
+    ''' conversion throw and both checks below are skipped; an amount that is not a number, or that
+    ''' is typed before the sender's balance is loaded, is refused and cleared.
     ''' </summary>
     Function checkAmount()
         Try
@@ -70,6 +71,10 @@ Public Class AccountToAccountTransfer
                 amount.Text = 0
             End If
         Catch ex As Exception
+            If amount.Text <> "" Then
+                alert("Please enter a valid amount!", "Balance does not exists!")
+                amount.Clear()
+            End If
         End Try
     End Function
 
@@ -198,11 +203,12 @@ Public Class AccountToAccountTransfer
             CircularProgressBar.Dispose()
             CircularProgressBar.Hide()
 
-            ' Any success status shows the raw body and clears both sides, whatever the body says.
+            ' Any success status shows the raw body; both sides are cleared unless the service
+            ' refused the transfer.
             If (apiResponse.IsSuccessStatusCode) Then
                 Dim apiResponseStr As String = Await apiResponse.Content.ReadAsStringAsync()
                 MessageBox.Show(apiResponseStr)
-                FormClear()
+                If Not apiResponseStr.StartsWith("Failed") Then FormClear()
             Else
                 MessageBox.Show("Error: " + apiResponse.StatusCode.ToString())
             End If

@@ -191,12 +191,21 @@ Public Class AccountsTests
                        Await Ui.Until(Function() Ui.LastMessage() = "Amount 300 transferred from SB00001 to SB00002" AndAlso f.acc_no.Text = "")
                        Assert.Equal({"700", "500"}, api.Rows("accounts").Select(Function(a) a("balance").ToString()))
                        Assert.Equal({"Withdrawl 700", "Diposit 500"}, api.Rows("transactions").Select(Function(t) t("txn_type").ToString() & " " & t("current_balance").ToString()))
-                       ' With no lookup the form cannot check the amount: the server refuses it.
+                       ' Before the sender's balance is loaded, or when it is no number, the amount is refused.
                        f.acc_no.Text = "SB00001"
-                       f.racc_no.Text = "SB00002"
                        f.amount.Text = "800"
+                       Assert.Equal("Please enter a valid amount!|", Ui.LastMessage() & "|" & f.amount.Text)
+                       PressEnter(f.acc_no)
+                       Await Ui.Until(Function() f.sbalance.Text = "700")
+                       f.amount.Text = "abc"
+                       Assert.Equal("", f.amount.Text)
+                       ' A transfer the server refuses keeps what was entered.
+                       f.racc_no.Text = "SB09999"
+                       f.amount.Text = "100"
                        f.acceptBTN.PerformClick()
-                       Await Ui.Until(Function() Ui.LastMessage() = "Failed: the amount is more than the sender's balance (700)")
+                       Await Ui.Until(Function() Ui.LastMessage() = "Failed: receiver account not found")
+                       Await Task.Delay(500)
+                       Assert.Equal("SB00001|SB09999|100", f.acc_no.Text & "|" & f.racc_no.Text & "|" & f.amount.Text)
                        Assert.Equal({"700", "500"}, api.Rows("accounts").Select(Function(a) a("balance").ToString()))
                    End Function)
         End Using
