@@ -36,10 +36,17 @@ Public Class Api
         Return Host.Store.Rows(table)
     End Function
 
-    ''' <summary>Logs in the way Login does, which fills GLobalData, and closes the forms it opened.</summary>
+    ''' <summary>
+    ''' Logs in the way Login does, which fills GLobalData, and waits for the Dashboard it opens to
+    ''' have its user, so no request of it is left to fail once the stand-in stops.
+    ''' </summary>
     Public Async Function LoginAs(email As String, password As String) As Task(Of Boolean)
         Dim login As New ValdeZo.Login()
         Dim ok = Await login.LoginAsync(GLobalData.APP_API, email, password)
+        If ok Then
+            Dim dash = Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Last()
+            Await Ui.Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
+        End If
         Return ok
     End Function
 

@@ -237,8 +237,10 @@ Public Class LoansTests
                        Ui.ClickCell(f.DataGridView1, 1)
                        f.reject_btn.PerformClick()
                        Await Ui.Until(Function() f.DataGridView1.Rows(1).Cells("Approval").Value.ToString() = "Reject")
+                       ' The list reloads after the refusal; the delete waits for that reload.
+                       Dim shown = f.DataGridView1.DataSource
                        f.distBTN.PerformClick()
-                       Await Ui.Until(Function() Ui.LastMessage() = "Only an approved group loan can be distributed.")
+                       Await Ui.Until(Function() Ui.LastMessage() = "Only an approved group loan can be distributed." AndAlso f.DataGridView1.DataSource IsNot shown)
                        Ui.ClickCell(f.DataGridView1, 1, f.DataGridView1.Columns("DeleteButtonColumn").Index, content:=True)
                        Await Ui.Until(Function() Ui.Count(f.DataGridView1) = 1)
                        Ui.ClickCell(f.DataGridView1, 0)
