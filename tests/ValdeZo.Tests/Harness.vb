@@ -45,7 +45,7 @@ Public Class Api
         Dim ok = Await login.LoginAsync(GLobalData.APP_API, email, password)
         If ok Then
             Dim dash = Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Last()
-            Await Ui.Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
+            Await Ui.UserShown(dash)
         End If
         Return ok
     End Function
@@ -152,6 +152,11 @@ Public Class Ui
         End While
     End Function
 
+    ''' <summary>Waits until a Dashboard shows its user's name, which its user-info request fills.</summary>
+    Public Shared Function UserShown(dash As ValdeZo.Dashboard) As Task
+        Return Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
+    End Function
+
     ''' <summary>The last message box's text.</summary>
     Public Shared Function LastMessage() As String
         Return If(Messages.Count = 0, Nothing, Messages(Messages.Count - 1))
@@ -165,7 +170,7 @@ Public Class Ui
         login.loginBTN.PerformClick()
         Await Until(Function() Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Any())
         Dim dash = Application.OpenForms.OfType(Of ValdeZo.Dashboard)().Single()
-        Await Until(Function() dash.useridLBL.Text <> "" AndAlso dash.useridLBL.Text <> "Guna2HtmlLabel1")
+        Await UserShown(dash)
         dash.gunaBTN2.PerformClick()
         Dim main = ValdeZo.My.MyProject.Forms.MainDashboard
         Await Until(Function() main.Visible)
